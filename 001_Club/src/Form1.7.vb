@@ -1,0 +1,75 @@
+Imports System.Data.OleDb
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub استيرادقاعدةبياناتمنجهازآخرToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' MdiChildren returns an array, so disposing children inside the loop does not change what
+        ' is iterated.
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        Dim cn As New OleDbConnection(Localtablecopy.database_USER_PSS)
+
+        Try
+            ' Removes only USERINFO rows with ID above 900000, so a row with ID 900000 or lower
+            ' stays; the import screen opens only after this delete.
+            Dim cm As New OleDbCommand("DELETE *" _
+                                  & " FROM USERINFO where ID > 900000", cn)
+
+            cn.Open()
+            cm.ExecuteNonQuery()
+
+            cn.Close()
+        Catch ex As Exception
+            ' Any failure opening the database or deleting still shows the import screen, but
+            ' MdiParent is not assigned on this path.
+            Dim f1 As New Form
+            Importdatabasefromanotherdevice.Show()
+            Exit Sub
+        End Try
+        Dim f11 As New Form
+        Importdatabasefromanotherdevice.MdiParent = Me
+        Importdatabasefromanotherdevice.Show()
+    End Sub
+
+    Private Sub البياناتالاساسيةToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub تسجيلغيابToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        Dim f11 As New Form
+        Absenceregistration.MdiParent = Me
+        Absenceregistration.Show()
+    End Sub
+
+    Private Sub تسجيلتأخرToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        For Each f1 As Form In Me.MdiChildren
+            f1.Dispose()
+        Next
+        Dim f11 As New Form
+        Latenessregistration.MdiParent = Me
+        Latenessregistration.Show()
+    End Sub
+End Class

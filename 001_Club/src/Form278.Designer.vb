@@ -1,0 +1,4 @@
+Partial Class Form278
+    Inherits System.Windows.Forms.Form
+
+End Class

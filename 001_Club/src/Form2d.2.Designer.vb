@@ -1,0 +1,4 @@
+Partial Class Form2d
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Form7
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+End Class

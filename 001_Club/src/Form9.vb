@@ -1,0 +1,37 @@
+Partial Public Class Form9
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Sms_MessageSent(ByVal sender As Object, ByVal message As String)
+        SmsStatusLabel.Text = message
+    End Sub
+
+    Private Sub Sms_MessageFailed(ByVal sender As Object, ByVal message As String)
+        SmsStatusLabel.Text = message
+    End Sub
+
+    Private Sub Sms_BalanceReceived(ByVal sender As Object, ByVal message As String)
+        SmsBalanceLabel.Text = message
+    End Sub
+
+    Private Sub PhoneTextBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ' Empty text is not numeric, giving 11; lowering MaxLength does not shorten text already
+        ' entered.
+        If IsNumeric(PhoneTextBox.Text) Then
+            PhoneTextBox.MaxLength = 15
+        Else
+            PhoneTextBox.MaxLength = 11
+        End If
+    End Sub
+
+    Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+        Try
+            Me.Hide()
+            ' Any exception here ends the program at once; a failed logout also skips the save
+            ' below.
+            CheckForm.LogOut(ComboBox5.Text)
+            Me.UserSettings.Save(Me.SettingsFile)
+        Catch ex As Exception
+            End
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,6 @@
+Partial Class att2000DataSet
+    Partial Public Class CHECKINOUTDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class clubDataSet10
+End Class

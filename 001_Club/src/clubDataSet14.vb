@@ -1,0 +1,3 @@
+Partial Class clubDataSet14
+
+End Class

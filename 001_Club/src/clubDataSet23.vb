@@ -1,0 +1,2 @@
+Partial Class clubDataSet23
+End Class

@@ -1,0 +1,6 @@
+Partial Class clubDataSet35
+    Partial Class allDataTable
+
+    End Class
+
+End Class

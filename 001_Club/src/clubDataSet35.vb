@@ -1,0 +1,4 @@
+Partial Public Class clubDataSet35
+    Inherits Global.System.Data.DataSet
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class clubDataSet39
+End Class

@@ -1,0 +1,3 @@
+Partial Class clubDataSet4
+
+End Class

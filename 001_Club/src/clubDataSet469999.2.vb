@@ -1,0 +1,5 @@
+Partial Class clubDataSet469999
+    Partial Class MokalfatDataTable
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class clubDataSet469999
+End Class

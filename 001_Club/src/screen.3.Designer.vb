@@ -1,0 +1,4 @@
+Partial Class screen
+    Inherits System.Windows.Forms.Form
+
+End Class
