@@ -30,6 +30,17 @@ Public Class SmsControl
     Private _Message As String
     Private _TelNumbers As ToolBoxItemCollection = New ToolBoxItemCollection
     Private _By As String
+    Private _GatewayAddress As String = "http://fennotor.net/gw/"
+
+    <System.ComponentModel.Description("عنوان بوابة الرسائل")> _
+    Public Property GatewayAddress() As String
+        Get
+            Return _GatewayAddress
+        End Get
+        Set(ByVal Value As String)
+            _GatewayAddress = Value
+        End Set
+    End Property
 
     <System.ComponentModel.Description("ادخل اسم المستخدم")> _
     Public Property UserName() As String
@@ -181,7 +192,7 @@ Public Class SmsControl
                 Exit Sub
             End If
 
-            Dim ChkInternet As ClsCheckInternetConnection = New ClsCheckInternetConnection
+            Dim ChkInternet As ClsCheckInternetConnection = New ClsCheckInternetConnection(GatewayAddress)
 
             If ChkInternet.IsConnected = False Then
                 RaiseEvent SendResult(Me, Me.GetMessageResult("NotConnected"))
@@ -255,7 +266,7 @@ Public Class SmsControl
                 End If
             Next
 
-            Dim Address = "http://fennotor.net/gw/?userName=" & struname & "&userPassword=" & strpassword & "&numbers=" & strnumber & "&userSender=" & strSenderName & "&msg=" & str & "&By=" & By
+            Dim Address = GatewayAddress & "?userName=" & struname & "&userPassword=" & strpassword & "&numbers=" & strnumber & "&userSender=" & strSenderName & "&msg=" & str & "&By=" & By
 
             Dim objRequest As System.Net.WebRequest
             objRequest = System.Net.WebRequest.Create(Address)
@@ -273,7 +284,7 @@ Public Class SmsControl
     End Sub
 
     Public Function GetCredits() As Integer
-        Dim ChkInternet As ClsCheckInternetConnection = New ClsCheckInternetConnection
+        Dim ChkInternet As ClsCheckInternetConnection = New ClsCheckInternetConnection(GatewayAddress)
 
         If ChkInternet.IsConnected = False Then
             RaiseEvent SendError(Me, Me.GetMessageResult("NotConnected"))
@@ -303,7 +314,7 @@ Public Class SmsControl
 
         Next
 
-        Dim Address = "http://fennotor.net/gw/Balance.php?userName=" & struname & "&userPassword=" & strpassword
+        Dim Address = GatewayAddress & "Balance.php?userName=" & struname & "&userPassword=" & strpassword
 
         Dim objRequest As System.Net.WebRequest
         objRequest = System.Net.WebRequest.Create(Address)
