@@ -1,0 +1,3 @@
+Public Class frmPRINT
+
+End Class
