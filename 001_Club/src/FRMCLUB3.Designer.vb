@@ -17,9 +17,12 @@ Partial Class frmClub3
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
+    Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
+    Friend WithEvents SqlDataAdapter1 As System.Data.SqlClient.SqlDataAdapter
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmClub3))
+        Me.SqlConnection1 = New System.Data.SqlClient.SqlConnection()
         Me.ButtonXP10 = New PinkieControls.ButtonXP
         Me.Label1 = New System.Windows.Forms.Label
         Me.TEXT2 = New System.Windows.Forms.TextBox

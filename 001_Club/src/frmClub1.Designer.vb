@@ -46,10 +46,13 @@ Partial Class frmClub1
     Friend WithEvents ListView1 As System.Windows.Forms.ListView
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
+    Friend WithEvents SqlDataAdapter1 As System.Data.SqlClient.SqlDataAdapter
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmClub1))
+        Me.SqlConnection1 = New System.Data.SqlClient.SqlConnection()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ListView1 = New System.Windows.Forms.ListView()
         Me.TEXT5 = New System.Windows.Forms.TextBox()

@@ -217,7 +217,8 @@ Public Class frmClub4
             .Parameters.Add("@D13", SqlDbType.NVarChar).Value = TEXT13.Text.Trim
             .Parameters.Add("@D14", SqlDbType.NVarChar).Value = TEXT14.Text.Trim
             .Parameters.Add("@D15", SqlDbType.NVarChar).Value = TEXT15.Text.Trim
-            .Parameters.Add("@D16", SqlDbType.Image).Value = image1
+            ' With no photo chosen the file cannot be read and image1 stays Nothing: store an empty photo then.
+            .Parameters.Add("@D16", SqlDbType.Image).Value = If(image1, New Byte() {})
 
             .CommandText = query
         End With

@@ -29,9 +29,12 @@ Partial Class frmClub5
     Friend WithEvents PREVIOUSBUTTON As PinkieControls.ButtonXP
     Friend WithEvents FIRSTBUTTON As PinkieControls.ButtonXP
     Friend WithEvents TEXT1 As System.Windows.Forms.TextBox
+    Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
+    Friend WithEvents SqlDataAdapter1 As System.Data.SqlClient.SqlDataAdapter
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmClub5))
+        Me.SqlConnection1 = New System.Data.SqlClient.SqlConnection()
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.TEXT2 = New System.Windows.Forms.TextBox

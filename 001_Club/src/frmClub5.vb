@@ -6,10 +6,8 @@ Public Class frmClub5
 
 
     Private Sub frmEgyClub5_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing this form disposes the shared connection and then End stops the whole
-        ' application, not just this window.
+        ' Closing this form disposes its connection; the rest of the program goes on.
         SqlConnection1.Dispose()
-        End
     End Sub
 
     ''' <summary>
