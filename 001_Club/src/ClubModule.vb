@@ -85,4 +85,13 @@ Module ClubModule
         CN.Close()
     End Sub
 
+    ''' <summary>
+    ''' Gives a report the logon of the club's server (the Data Source of constring4) and the named database.
+    ''' </summary>
+    Public Sub GETSERVERNAMEANDDATABASENAME(ByVal RPT As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByVal DATABASENAME As String, ByVal USERID As String, ByVal PASSWORD As String)
+        Dim CS As New Common.DbConnectionStringBuilder()
+        CS.ConnectionString = constring4
+        RPT.SetDatabaseLogon(USERID, PASSWORD, CStr(CS("Data Source")), DATABASENAME)
+    End Sub
+
 End Module
