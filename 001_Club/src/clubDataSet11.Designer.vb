@@ -10,6 +10,8 @@
 Partial Public Class clubDataSet11
     Inherits Global.System.Data.DataSet
     
+    Private tablemaindata As maindataDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

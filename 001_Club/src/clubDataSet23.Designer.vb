@@ -10,6 +10,8 @@
 Partial Public Class clubDataSet23
     Inherits Global.System.Data.DataSet
     
+    Private tableEnter As EnterDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -261,6 +263,8 @@ Partial Public Class clubDataSet23
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class EnterRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As EnterRow
         
         Private eventAction As Global.System.Data.DataRowAction
         

@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet27
     Inherits Global.System.Data.DataSet
     
+    Private yxr1QU7Owh As saDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -267,6 +269,8 @@ Partial Public Class clubDataSet27
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class saRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private DBfv8SHXMic As saRow
         
         Private eventAction As Global.System.Data.DataRowAction
         

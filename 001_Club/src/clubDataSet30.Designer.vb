@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet30
     Inherits Global.System.Data.DataSet
     
+    Private tablesms As smsDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -267,6 +269,8 @@ Partial Public Class clubDataSet30
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class smsRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private rowField As smsRow
         
         Private actionField As Global.System.Data.DataRowAction
         

@@ -7,6 +7,8 @@
 Partial Public Class clubDataSet35
     Inherits Global.System.Data.DataSet
     
+    Private tableall As allDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -258,6 +260,8 @@ Partial Public Class clubDataSet35
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class allRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As allRow
         
         Private eventAction As Global.System.Data.DataRowAction
         

@@ -1,10 +1,4 @@
 
-<System.Serializable(),  _
- System.ComponentModel.DesignerCategoryAttribute("code"),  _
- System.ComponentModel.ToolboxItem(true),  _
- System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- System.Xml.Serialization.XmlRootAttribute("clubDataSet4"),  _
- System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class clubDataSet4
     Inherits Global.System.Data.DataSet
     
@@ -334,6 +328,13 @@ Partial Public Class clubDataSet4
         Inherits Global.System.Data.DataRow
         
         Private tableRegistr As RegistrDataTable
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableRegistr = CType(Me.Table,RegistrDataTable)
+        End Sub
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

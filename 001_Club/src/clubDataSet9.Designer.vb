@@ -10,6 +10,8 @@
 Partial Public Class clubDataSet9
     Inherits Global.System.Data.DataSet
     
+    Private tablefull As fullDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -260,6 +262,8 @@ Partial Public Class clubDataSet9
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class fullRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As fullRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
