@@ -267,6 +267,8 @@ Partial Public Class clubDataSet18
     Partial Public Class classRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As classRow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

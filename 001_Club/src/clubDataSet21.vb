@@ -325,6 +325,8 @@ Partial Public Class clubDataSet21
     Partial Public Class date2RowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As date2Row
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

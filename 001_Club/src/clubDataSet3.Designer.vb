@@ -265,6 +265,8 @@ Partial Public Class clubDataSet3
     Partial Public Class ST_DATARowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As ST_DATARow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -268,6 +268,8 @@ Partial Public Class clubDataSet33
     Partial Public Class date2RowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As date2Row
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

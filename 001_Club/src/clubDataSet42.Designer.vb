@@ -268,6 +268,8 @@ Partial Public Class clubDataSet42
     Partial Public Class MokalfatRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As MokalfatRow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
