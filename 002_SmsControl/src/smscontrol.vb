@@ -274,6 +274,7 @@ Public Class SmsControl
             objStreamReader = New StreamReader(objRequest.GetResponse.GetResponseStream())
             Dim strResult As String
             strResult = objStreamReader.ReadToEnd()
+            objStreamReader.Close()
 
             strResult = strResult.Trim()
             RaiseEvent SendResult(Me, Me.GetMessageResult(strResult))
@@ -324,6 +325,7 @@ Public Class SmsControl
 
         Dim strRes As String
         strRes = objStreamReader.ReadToEnd()
+        objStreamReader.Close()
         strRes = strRes.Trim()
 
         Return CInt(strRes)
