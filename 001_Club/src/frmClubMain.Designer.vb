@@ -704,5 +704,6 @@ Partial Class frmClubMain
     Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend SqlConnection1 As New System.Data.SqlClient.SqlConnection
 
 End Class

@@ -117,17 +117,17 @@ Public Class frmClubMain
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         On Error Resume Next
         System.Windows.Forms.Application.DoEvents()
-        Dim bb As Boolean
+        Dim bb As String
         Dim Backupcombo As String
         bb = mykey.GetValue("BACKUPTIME", "NO")
         Backupcombo = CStr(mykey.GetValue("BACKUPCOMBO", "60"))
         ' Timer3 ticks every 10 s, so r counts ten-second steps. With the default BACKUPCOMBO of
-        ' 60, the backup runs on tick 60, about 600 s after start. Timer3 stays enabled only on a
-        ' tick where both checks pass; on any other tick it stops itself.
-        If bb = CBool("YES") And r = CDbl(Backupcombo) Then
+        ' 60, the backup runs on tick 60, about 600 s after start. Timer3 stops itself when
+        ' BACKUPTIME is not YES.
+        If bb = "YES" And r = CDbl(Backupcombo) Then
             Timer3.Enabled = True
             MENU1006_Click(sender, e)
-        Else
+        ElseIf bb <> "YES" Then
             Timer3.Enabled = False
         End If
         r = r + 1
