@@ -21,6 +21,9 @@ PY
     exit $rc ;;
   start)
     dotnet build 001_Club/src/Club.vbproj -c Release -nologo -v q
+    # Calc.exe and rundll32.exe stand-ins, found on the PATH by Shell (Mono runs an executable .exe with mono)
+    for p in Calc rundll32; do dotnet build stubs/$p/$p.vbproj -c Release -nologo -v q -o stubs/bin; done
+    chmod +x stubs/bin/*.exe
     export PATH="$PWD/stubs/bin:$PATH"
     cd 001_Club/src/bin/Release/net48
     exec xvfb-run -a -s "-screen 0 1280x1024x24" mono Club.exe ;;
