@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet469999
     Inherits Global.System.Data.DataSet
     
+    Private tableMokalfat As MokalfatDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -267,6 +269,8 @@ Partial Public Class clubDataSet469999
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class MokalfatRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As MokalfatRow
         
         Private eventAction As Global.System.Data.DataRowAction
         

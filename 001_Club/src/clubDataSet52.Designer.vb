@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet52
     Inherits Global.System.Data.DataSet
     
+    Private tableReg_M As Reg_MDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -267,6 +269,8 @@ Partial Public Class clubDataSet52
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class Reg_MRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As Reg_MRow
         
         Private eventAction As Global.System.Data.DataRowAction
         

@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet65
     Inherits Global.System.Data.DataSet
     
+    Private tableEnter As EnterDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -264,6 +266,8 @@ Partial Public Class clubDataSet65
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
     Partial Public Class EnterRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As EnterRow
         
         Private eventAction As Global.System.Data.DataRowAction
         

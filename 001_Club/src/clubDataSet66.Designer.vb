@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet66
     Inherits Global.System.Data.DataSet
     
+    Private tableEnter As EnterDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -10,6 +10,8 @@
 Partial Public Class clubDataSet71
     Inherits Global.System.Data.DataSet
     
+    Private tableclass As classDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -264,6 +266,8 @@ Partial Public Class clubDataSet71
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class classRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As classRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
