@@ -10,6 +10,8 @@
 Partial Public Class DataSet999999903
     Inherits Global.System.Data.DataSet
     
+    Private tableDataTable1 As DataTable1DataTable
+    
     ''' <summary>
     ''' Defaults to IncludeSchema, so XML and binary output carry the table layout along with the
     ''' rows; Clone copies whatever value is set here.
@@ -320,6 +322,8 @@ Partial Public Class DataSet999999903
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class DataTable1RowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private eventRow As DataTable1Row
         
         ''' <summary>
         ''' Holds what happened to the row (add, change, delete, commit and so on) for

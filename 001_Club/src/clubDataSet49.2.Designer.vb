@@ -36,8 +36,8 @@ Partial Public Class clubDataSet49
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("name")) Is Nothing) Then
-                Me.Tables.Add(New datenameDataTable(ds.Tables("name")))
+            If (Not (ds.Tables("datename")) Is Nothing) Then
+                Me.Tables.Add(New datenameDataTable(ds.Tables("datename")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -56,7 +56,7 @@ Partial Public Class clubDataSet49
         AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
     End Sub
     
-    Public Shadows ReadOnly Property name() As datenameDataTable
+    Public Shadows ReadOnly Property datename() As datenameDataTable
         Get
             Return Me.tabledatename
         End Get
@@ -81,8 +81,8 @@ Partial Public Class clubDataSet49
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
             ds.ReadXml(reader)
-            If (Not (ds.Tables("name")) Is Nothing) Then
-                Me.Tables.Add(New datenameDataTable(ds.Tables("name")))
+            If (Not (ds.Tables("datename")) Is Nothing) Then
+                Me.Tables.Add(New datenameDataTable(ds.Tables("datename")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -106,7 +106,7 @@ Partial Public Class clubDataSet49
     End Function
     
     Friend Sub InitVars()
-        Me.tabledatename = CType(MyBase.Tables("name"),datenameDataTable)
+        Me.tabledatename = CType(MyBase.Tables("datename"),datenameDataTable)
         If (Not (Me.tabledatename) Is Nothing) Then
             Me.tabledatename.InitVars
         End If
@@ -177,7 +177,7 @@ Partial Public Class clubDataSet49
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "name"
+            Me.TableName = "datename"
             Me.BeginInit
             Me.InitClass
             Me.EndInit

@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet63
     Inherits Global.System.Data.DataSet
     
+    Private tablenoor As daltelinDataTable
+    
     Public Sub New()
         MyBase.New
         Me.BeginInit
