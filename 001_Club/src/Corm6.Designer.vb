@@ -55,13 +55,13 @@ Partial Class Corm6
         '
         'STNUMDataGridViewTextBoxColumn
         '
-        Me.STNUMDataGridViewTextBoxColumn.DataPropertyName = "STNUM"
+        Me.STNUMDataGridViewTextBoxColumn.DataPropertyName = "ST_NUM"
         Me.STNUMDataGridViewTextBoxColumn.HeaderText = "STNUM"
         Me.STNUMDataGridViewTextBoxColumn.Name = "STNUMDataGridViewTextBoxColumn"
         '
         'STNAMEDataGridViewTextBoxColumn
         '
-        Me.STNAMEDataGridViewTextBoxColumn.DataPropertyName = "STNAME"
+        Me.STNAMEDataGridViewTextBoxColumn.DataPropertyName = "ST_NAME"
         Me.STNAMEDataGridViewTextBoxColumn.HeaderText = "STNAME"
         Me.STNAMEDataGridViewTextBoxColumn.Name = "STNAMEDataGridViewTextBoxColumn"
         '

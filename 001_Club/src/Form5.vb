@@ -17,7 +17,7 @@ Public Class Form5
             If Me.DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value IsNot Nothing Then
                 Try
                     Dim n As String = Me.DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString
-                    Form4.STDATABindingSource.Position = Form4.STDATABindingSource.Find("ST_NUM", n)
+                    Form4.ST_DATABindingSource.Position = Form4.ST_DATABindingSource.Find("ST_NUM", n)
                     n = ""
                     Me.Dispose()
                 Catch ex As Exception
@@ -43,7 +43,7 @@ Public Class Form5
                     If Me.DataGridView1.Rows(0).Cells(0).Value IsNot Nothing Then
                         Try
                             num = Me.DataGridView1.Rows(0).Cells(0).Value.ToString
-                            Form4.STDATABindingSource.Position = Form4.STDATABindingSource.Find("ST_NUM", num)
+                            Form4.ST_DATABindingSource.Position = Form4.ST_DATABindingSource.Find("ST_NUM", num)
                             num = ""
                             Me.Dispose()
                         Catch ex As Exception

@@ -146,11 +146,13 @@ Partial Class Form7
         My.Forms.Form1.Show()
     End Sub
 
+#If False Then ' Repeats MaindataBindingNavigatorSaveItem_Click of Form7.vb; built once, there.
     Private Sub MaindataBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
         Me.Validate()
         Me.MaindataBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.clubDataSet12)
     End Sub
+#End If
 
     Private Sub Label2_Click(sender As Object, e As EventArgs)
     End Sub

@@ -39,4 +39,9 @@ Partial Public Class Form7
     ''' </summary>
     Dim x As Integer
     Dim tableb As String
+    Dim connectionString As String = My.Settings.clubConnectionString
+
+    Private Shared Sub CloseConnection(ByVal connection As System.Data.OleDb.OleDbConnection)
+        connection.Close()
+    End Sub
 End Class

@@ -229,7 +229,7 @@ Partial Class Form8c
         'DataGridViewTextBoxColumn1
         '
         Me.DataGridViewTextBoxColumn1.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Class"
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "name1"
         Me.DataGridViewTextBoxColumn1.HeaderText = "الصف"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         Me.DataGridViewTextBoxColumn1.Width = 56
