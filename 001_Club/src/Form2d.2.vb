@@ -34,7 +34,7 @@ Partial Public Class Form2d
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label1 = New gLabel()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.MokalfatTableAdapter = New club.clubDataSet42TableAdapters.MokalfatTableAdapter()

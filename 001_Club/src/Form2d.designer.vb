@@ -35,4 +35,6 @@ Partial Class Form2d
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents EventLog1 As System.Diagnostics.EventLog
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbSearchField As System.Windows.Forms.ComboBox
+    Friend WithEvents gLabel20 As club.gLabel
 End Class

@@ -29,7 +29,7 @@ Partial Class Form6
         Me.ClubDataSet46 = New club.clubDataSet46()
         Me.Reg_MBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ClubDataSet29 = New club.clubDataSet29()
-        Me.Maindata888BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.maindata8888BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ClubDataSet22 = New club.clubDataSet22()
         Me.Registr1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ClubDataSet25 = New club.clubDataSet25()
@@ -47,7 +47,7 @@ Partial Class Form6
         Me.ClubDataSet = New club.clubDataSet()
         Me.RegistrTableAdapter = New club.clubDataSet6TableAdapters.RegistrTableAdapter()
         Me.ClubDataSet7 = New club.clubDataSet7()
-        Me.StTableAdapter = New club.clubDataSet7TableAdapters.RegistrTableAdapter7()
+        Me.RegistrTableAdapter7 = New club.clubDataSet7TableAdapters.RegistrTableAdapter7()
         Me.ClubDataSet91 = New club.clubDataSet9()
         Me.FullTableAdapter = New club.clubDataSet9TableAdapters.fullTableAdapter()
         Me.FullBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
@@ -55,12 +55,12 @@ Partial Class Form6
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.ClubDataSet8 = New club.clubDataSet8()
         Me.SmsTableAdapter = New club.clubDataSet24TableAdapters.smsTableAdapter()
-        Me.REG1TableAdapter = New club.clubDataSet25TableAdapters.Registr1TableAdapter()
+        Me.Registr1TableAdapter = New club.clubDataSet25TableAdapters.Registr1TableAdapter()
         Me.Maindata888TableAdapter = New club.clubDataSet22TableAdapters.maindata888TableAdapter()
         Me.REG_MTableAdapter = New club.clubDataSet29TableAdapters.Reg_MTableAdapter()
         Me.ClubDataSet35 = New club.clubDataSet35()
-        Me.AllBindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.AllTableAdapter1 = New club.clubDataSet35TableAdapters.allTableAdapter()
+        Me.allBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.allTableAdapter = New club.clubDataSet35TableAdapters.allTableAdapter()
         Me.ST_DATATableAdapter = New club.clubDataSet3TableAdapters.ST_DATATableAdapter()
         Me.Date2BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ClubDataSet21 = New club.clubDataSet21()
@@ -113,7 +113,7 @@ Partial Class Form6
         CType(Me.ClubDataSet46, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Reg_MBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet29, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Maindata888BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.maindata8888BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet22, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Registr1BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet25, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -130,7 +130,7 @@ Partial Class Form6
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet8, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet35, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AllBindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.allBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Date2BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet21, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClubDataSet55, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -225,10 +225,10 @@ Partial Class Form6
         Me.ClubDataSet29.DataSetName = "clubDataSet29"
         Me.ClubDataSet29.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
-        'Maindata888BindingSource
+        'maindata8888BindingSource
         '
-        Me.Maindata888BindingSource.DataMember = "maindata888"
-        Me.Maindata888BindingSource.DataSource = Me.ClubDataSet22
+        Me.maindata8888BindingSource.DataMember = "maindata888"
+        Me.maindata8888BindingSource.DataSource = Me.ClubDataSet22
         '
         'ClubDataSet22
         '
@@ -322,9 +322,9 @@ Partial Class Form6
         Me.ClubDataSet7.DataSetName = "clubDataSet7"
         Me.ClubDataSet7.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
-        'StTableAdapter
+        'RegistrTableAdapter7
         '
-        Me.StTableAdapter.ClearBeforeFill = True
+        Me.RegistrTableAdapter7.ClearBeforeFill = True
         '
         'ClubDataSet91
         '
@@ -353,9 +353,9 @@ Partial Class Form6
         '
         Me.SmsTableAdapter.ClearBeforeFill = True
         '
-        'REG1TableAdapter
+        'Registr1TableAdapter
         '
-        Me.REG1TableAdapter.ClearBeforeFill = True
+        Me.Registr1TableAdapter.ClearBeforeFill = True
         '
         'Maindata888TableAdapter
         '
@@ -370,14 +370,14 @@ Partial Class Form6
         Me.ClubDataSet35.DataSetName = "clubDataSet35"
         Me.ClubDataSet35.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
-        'AllBindingSource1
+        'allBindingSource
         '
-        Me.AllBindingSource1.DataMember = "all"
-        Me.AllBindingSource1.DataSource = Me.ClubDataSet35
+        Me.allBindingSource.DataMember = "all"
+        Me.allBindingSource.DataSource = Me.ClubDataSet35
         '
-        'AllTableAdapter1
+        'allTableAdapter
         '
-        Me.AllTableAdapter1.ClearBeforeFill = True
+        Me.allTableAdapter.ClearBeforeFill = True
         '
         'ST_DATATableAdapter
         '
@@ -647,7 +647,7 @@ Partial Class Form6
         CType(Me.ClubDataSet46, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Reg_MBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet29, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Maindata888BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.maindata8888BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet22, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Registr1BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet25, System.ComponentModel.ISupportInitialize).EndInit()
@@ -664,7 +664,7 @@ Partial Class Form6
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet8, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet35, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AllBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.allBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Date2BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet21, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClubDataSet55, System.ComponentModel.ISupportInitialize).EndInit()

@@ -133,13 +133,13 @@ Partial Class Form7
         'BindingNavigatorMoveFirstItem
         '
         Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.BindingNavigatorMoveFirstItem.Text = "
+        Me.BindingNavigatorMoveFirstItem.Text = "الأول"
         Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
         '
         'BindingNavigatorMovePreviousItem
         '
         Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.BindingNavigatorMovePreviousItem.Text = "<"
+        Me.BindingNavigatorMovePreviousItem.Text = "السابق"
         Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
         '
         'BindingNavigatorSeparator
@@ -165,13 +165,13 @@ Partial Class Form7
         'BindingNavigatorMoveNextItem
         '
         Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.BindingNavigatorMoveNextItem.Text = ">"
+        Me.BindingNavigatorMoveNextItem.Text = "التالي"
         Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
         '
         'BindingNavigatorMoveLastItem
         '
         Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.BindingNavigatorMoveLastItem.Text = ">
+        Me.BindingNavigatorMoveLastItem.Text = "الأخير"
         Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
         '
         'BindingNavigatorSeparator2
@@ -181,13 +181,13 @@ Partial Class Form7
         'BindingNavigatorAddNewItem
         '
         Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.BindingNavigatorAddNewItem.Text = "+"
+        Me.BindingNavigatorAddNewItem.Text = "جديد"
         Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
         '
         'BindingNavigatorDeleteItem
         '
         Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.BindingNavigatorDeleteItem.Text = "x"
+        Me.BindingNavigatorDeleteItem.Text = "حذف"
         Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
         '
         'MaindataBindingNavigatorSaveItem
@@ -594,6 +594,7 @@ Partial Class Form7
         Me.PerformLayout()
         
     End Sub
+
 
 
     Friend WithEvents EventLog1 As System.Diagnostics.EventLog
