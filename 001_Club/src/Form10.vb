@@ -24,4 +24,30 @@ Partial Public Class Form10
         MsgBox("لا يمكنك استخدام هذه الشاشة مباشرتا", MsgBoxStyle.Critical, "رساله خطأ")
     End Sub
 
+    ' The targets of the handlers attached in New: the buttons go to the message handlers
+    ' above, and the list shows the picture file it names.
+    Private Sub cmd1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Button1_Click(sender, e)
+    End Sub
+
+    Private Sub cmd2_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Button2_Click(sender, e)
+    End Sub
+
+    Private Sub cmd3_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Button3_Click(sender, e)
+    End Sub
+
+    Private Sub lst1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If lst1.SelectedItem IsNot Nothing AndAlso IO.File.Exists(CStr(lst1.SelectedItem)) Then
+            pView.ImageLocation = CStr(lst1.SelectedItem)
+        End If
+    End Sub
+
+    Private Sub Form10_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub Form10_Deactivate(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
