@@ -121,4 +121,9 @@ Partial Public Class Form9
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
+    ' Ends the edit of the current account row, so the save that follows writes it.
+    Private Sub oplata()
+        Me.SmsBindingSource.EndEdit()
+    End Sub
+
 End Class

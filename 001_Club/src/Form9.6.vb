@@ -5,10 +5,10 @@ Partial Public Class Form9
         ' Message is set first so the counts read next match the current text.
         Me.SmsControl1.Message = Me.txtMessage.Text
         Me.lblCharCount.Text = CStr(Me.SmsControl1.CharCount)
-        Me.lblPartCount.Text = CStr(Me.SmsControl1.PartCount)
+        Me.lblPartCount.Text = CStr(Me.SmsControl1.SmsCount)
         ' The limit is reset on every change. Text already longer than a new, lower limit is not
         ' cut.
-        If Me.SmsControl1.IsUnicode(Me.txtMessage.Text) Then
+        If Me.SmsControl1.CheckIfCharIsArabic(Me.txtMessage.Text) Then
             Me.txtMessage.MaxLength = 262
         Else
             Me.txtMessage.MaxLength = 484
@@ -43,9 +43,12 @@ Partial Public Class Form9
             ' Val yields 0 for empty or non-numeric text, so no branch runs and lblResult keeps
             ' its old text. Each channel reads its own message and number boxes.
             If Val(Me.txt_kind_send.Text) = 2 Then
-                Me.SmsControl1.PortName = Me.txtPort.Text
-                Me.SmsControl1.Send(Me.txtNumber.Text)
-                Me.lblResult.Text = CStr(Me.SmsControl1.Status)
+                ' The second account's login; the result reaches lblResult through SendResult.
+                Me.SmsControl1.UserName = Me.username1.Text
+                Me.SmsControl1.Password = Me.password1.Text
+                Me.SmsControl1.SenderName = Me.sender1.Text
+                Me.SmsControl1.TelNumbers.Add(Me.txtNumber.Text)
+                Me.SmsControl1.Send()
             ElseIf Val(Me.txt_kind_send.Text) = 1 Then
                 Dim chat As New OTSMS.sms
                 Me.lblResult.Text = chat.Send(Me.txtmessage1.Text, Me.Cmbtel.Text).ToString
@@ -56,5 +59,20 @@ Partial Public Class Form9
             ' Every channel failure shows the same fixed box, and the exception detail is dropped.
             MsgBox("نتیجه ارسال پیام", MsgBoxStyle.OkOnly)
         End Try
+    End Sub
+
+    ' The third channel: the third account's login on the second SmsControl.
+    Private Function SendMessage(ByVal message As String, ByVal tel As String) As String
+        Me.SmsControl2.UserName = Me.TextBox3.Text
+        Me.SmsControl2.Password = Me.TextBox8.Text
+        Me.SmsControl2.SenderName = Me.TextBox9.Text
+        Me.SmsControl2.Message = message
+        Me.SmsControl2.TelNumbers.Add(tel)
+        Me.SmsControl2.Send()
+        Return Me.lblResult.Text
+    End Function
+
+    Private Sub SmsControl_SendResult(ByVal sender As Object, ByVal ResultMsg As String) Handles SmsControl1.SendResult, SmsControl1.SendError, SmsControl2.SendResult, SmsControl2.SendError
+        Me.lblResult.Text = ResultMsg
     End Sub
 End Class
