@@ -22,4 +22,19 @@ Partial Class Form288
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents GLabel1 As gLabel
     Friend WithEvents GLabel2 As gLabel
+    Friend WithEvents txtid As System.Windows.Forms.TextBox
+    Friend WithEvents lblmsg As System.Windows.Forms.Label
+    Friend WithEvents txtnote As System.Windows.Forms.TextBox
+    Friend WithEvents picright As System.Windows.Forms.PictureBox
+    Friend WithEvents picwrong As System.Windows.Forms.PictureBox
+    Friend WithEvents txtname As System.Windows.Forms.TextBox
+    Friend WithEvents txtcode As System.Windows.Forms.TextBox
+    Friend WithEvents txtclub As System.Windows.Forms.TextBox
+    Friend WithEvents txtcol As System.Windows.Forms.TextBox
+    Friend WithEvents txtnameen As System.Windows.Forms.TextBox
+    Friend WithEvents txtcoden As System.Windows.Forms.TextBox
+    Friend WithEvents lblnameen As System.Windows.Forms.Label
+    Friend WithEvents lblsl As System.Windows.Forms.Label
+    Friend WithEvents lblinfo As System.Windows.Forms.Label
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
 End Class

@@ -223,4 +223,44 @@ Partial Public Class Form288
     Private Sub RefreshData(sender As Object, e As EventArgs)
         getDatacome()
     End Sub
+    ' The club database, as everywhere else in the program.
+    Private ReadOnly Property Getdata() As String
+        Get
+            Return My.Settings.clubConnectionString
+        End Get
+    End Property
+
+    ' The stored licence key.
+    Private ReadOnly Property Getlicense() As String
+        Get
+            Return My.Settings.Licesin
+        End Get
+    End Property
+
+    ' Only a licensed copy can record a scan: the number box is enabled here.
+    Private Sub activatelicense()
+        txtid.Enabled = True
+    End Sub
+
+    ' Ready for the next scan.
+    Private Sub gotoend()
+        Me.ActiveControl = txtid
+    End Sub
+
+    ' The status display starts empty.
+    Private Sub loadsettings()
+        lblmsg.Text = ""
+        picright.Visible = False
+        picwrong.Visible = False
+    End Sub
+
+    ' The member's photo, Images\<number>.jpg in the program's folder.
+    Public Sub change()
+        Dim photo As String = IO.Path.Combine(Application.StartupPath, "Images", txtcode.Text & ".jpg")
+        If IO.File.Exists(photo) Then
+            PictureBox3.ImageLocation = photo
+        Else
+            PictureBox3.Image = Nothing
+        End If
+    End Sub
 End Class
