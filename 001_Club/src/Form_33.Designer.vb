@@ -212,7 +212,8 @@ Partial Class Form_33
         '
         'BindingSource56
         '
-        Me.BindingSource56.DataSource = Me.components
+        Me.BindingSource56.DataMember = "maindata"
+        Me.BindingSource56.DataSource = Me.clubDataSet48
         '
         'GroupBox7
         '
@@ -249,7 +250,8 @@ Partial Class Form_33
         '
         'BindingSource57
         '
-        Me.BindingSource57.DataSource = Me.components
+        Me.BindingSource57.DataMember = "Enter_Out"
+        Me.BindingSource57.DataSource = Me.clubDataSet69
         '
         'Label36
         '
@@ -274,7 +276,8 @@ Partial Class Form_33
         '
         'BindingSource58
         '
-        Me.BindingSource58.DataSource = Me.components
+        Me.BindingSource58.DataMember = "Enter_Out"
+        Me.BindingSource58.DataSource = Me.clubDataSet69
         '
         'Label35
         '
@@ -295,7 +298,8 @@ Partial Class Form_33
         '
         'BindingSource59
         '
-        Me.BindingSource59.DataSource = Me.components
+        Me.BindingSource59.DataMember = "Enter_Out"
+        Me.BindingSource59.DataSource = Me.clubDataSet69
         '
         'Label32
         '
@@ -316,7 +320,8 @@ Partial Class Form_33
         '
         'BindingSource60
         '
-        Me.BindingSource60.DataSource = Me.components
+        Me.BindingSource60.DataMember = "n1"
+        Me.BindingSource60.DataSource = Me.clubDataSet83
         '
         'TextBox10
         '
@@ -328,7 +333,8 @@ Partial Class Form_33
         '
         'BindingSource61
         '
-        Me.BindingSource61.DataSource = Me.components
+        Me.BindingSource61.DataMember = "n1"
+        Me.BindingSource61.DataSource = Me.clubDataSet83
         '
         'Label33
         '
@@ -348,7 +354,8 @@ Partial Class Form_33
         '
         'BindingSource62
         '
-        Me.BindingSource62.DataSource = Me.components
+        Me.BindingSource62.DataMember = "n1"
+        Me.BindingSource62.DataSource = Me.clubDataSet83
         '
         'Label34
         '
@@ -369,29 +376,34 @@ Partial Class Form_33
         '
         'BindingSource63
         '
-        Me.BindingSource63.DataSource = Me.components
+        Me.BindingSource63.DataMember = "Enter_Out"
+        Me.BindingSource63.DataSource = Me.clubDataSet69
         '
         'BackgroundWorker2
         '
         '
         'BindingSource64
         '
-        Me.BindingSource64.DataSource = Me.components
+        Me.BindingSource64.DataMember = "maindata"
+        Me.BindingSource64.DataSource = Me.clubDataSet48
         '
         'BindingSource65
         '
-        Me.BindingSource65.DataSource = Me.components
+        Me.BindingSource65.DataMember = "maindata"
+        Me.BindingSource65.DataSource = Me.clubDataSet48
         '
         'BackgroundWorker1
         '
         '
         'BindingSource66
         '
-        Me.BindingSource66.DataSource = Me.components
+        Me.BindingSource66.DataMember = "maindata"
+        Me.BindingSource66.DataSource = Me.clubDataSet48
         '
         'timetableBindingSource
         '
-        Me.timetableBindingSource.DataSource = Me.components
+        Me.timetableBindingSource.DataMember = "Enter_Out"
+        Me.timetableBindingSource.DataSource = Me.clubDataSet69
         '
         'ComboBox4
         '
@@ -404,7 +416,8 @@ Partial Class Form_33
         '
         'BindingSource67
         '
-        Me.BindingSource67.DataSource = Me.components
+        Me.BindingSource67.DataMember = "Enter_Out"
+        Me.BindingSource67.DataSource = Me.clubDataSet69
         '
         'ComboBox5
         '
@@ -417,7 +430,8 @@ Partial Class Form_33
         '
         'CopyTimeTable1BindingSource
         '
-        Me.CopyTimeTable1BindingSource.DataSource = Me.components
+        Me.CopyTimeTable1BindingSource.DataMember = "Enter_Out"
+        Me.CopyTimeTable1BindingSource.DataSource = Me.clubDataSet69
         '
         'Label29
         '
@@ -441,7 +455,8 @@ Partial Class Form_33
         '
         'BindingSource68
         '
-        Me.BindingSource68.DataSource = Me.components
+        Me.BindingSource68.DataMember = "maindata"
+        Me.BindingSource68.DataSource = Me.clubDataSet48
         '
         'TextBox6
         '
@@ -454,7 +469,8 @@ Partial Class Form_33
         '
         'BindingSource69
         '
-        Me.BindingSource69.DataSource = Me.components
+        Me.BindingSource69.DataMember = "maindata"
+        Me.BindingSource69.DataSource = Me.clubDataSet48
         '
         'TextBox2
         '
@@ -467,7 +483,8 @@ Partial Class Form_33
         '
         'BindingSource70
         '
-        Me.BindingSource70.DataSource = Me.components
+        Me.BindingSource70.DataMember = "maindata"
+        Me.BindingSource70.DataSource = Me.clubDataSet48
         '
         'MokalfatTableAdapter
         '
@@ -483,7 +500,8 @@ Partial Class Form_33
         '
         'BindingSource71
         '
-        Me.BindingSource71.DataSource = Me.components
+        Me.BindingSource71.DataMember = "maindata"
+        Me.BindingSource71.DataSource = Me.clubDataSet48
         '
         'Label30
         '
@@ -503,7 +521,8 @@ Partial Class Form_33
         '
         'BindingSource72
         '
-        Me.BindingSource72.DataSource = Me.components
+        Me.BindingSource72.DataMember = "maindata"
+        Me.BindingSource72.DataSource = Me.clubDataSet48
         '
         'Label31
         '
@@ -523,7 +542,8 @@ Partial Class Form_33
         '
         'BindingSource73
         '
-        Me.BindingSource73.DataSource = Me.components
+        Me.BindingSource73.DataMember = "maindata"
+        Me.BindingSource73.DataSource = Me.clubDataSet48
         '
         'TextBox3
         '
@@ -535,7 +555,8 @@ Partial Class Form_33
         '
         'BindingSource74
         '
-        Me.BindingSource74.DataSource = Me.components
+        Me.BindingSource74.DataMember = "maindata"
+        Me.BindingSource74.DataSource = Me.clubDataSet48
         '
         'TextBox1
         '
@@ -556,7 +577,8 @@ Partial Class Form_33
         '
         'BindingSource75
         '
-        Me.BindingSource75.DataSource = Me.components
+        Me.BindingSource75.DataMember = "maindata"
+        Me.BindingSource75.DataSource = Me.clubDataSet48
         '
         'Label28
         '
@@ -568,7 +590,8 @@ Partial Class Form_33
         '
         'BindingSource76
         '
-        Me.BindingSource76.DataSource = Me.components
+        Me.BindingSource76.DataMember = "maindata"
+        Me.BindingSource76.DataSource = Me.clubDataSet48
         '
         'TextBox4
         '
@@ -580,7 +603,8 @@ Partial Class Form_33
         '
         'BindingSource77
         '
-        Me.BindingSource77.DataSource = Me.components
+        Me.BindingSource77.DataMember = "maindata"
+        Me.BindingSource77.DataSource = Me.clubDataSet48
         '
         'Button9
         '
@@ -594,7 +618,8 @@ Partial Class Form_33
         '
         'BindingSource78
         '
-        Me.BindingSource78.DataSource = Me.components
+        Me.BindingSource78.DataMember = "maindata"
+        Me.BindingSource78.DataSource = Me.clubDataSet48
         '
         'Button8
         '
@@ -608,7 +633,8 @@ Partial Class Form_33
         '
         'BindingSource79
         '
-        Me.BindingSource79.DataSource = Me.components
+        Me.BindingSource79.DataMember = "maindata"
+        Me.BindingSource79.DataSource = Me.clubDataSet48
         '
         'GroupBox3
         '
@@ -649,7 +675,8 @@ Partial Class Form_33
         '
         'BindingSource80
         '
-        Me.BindingSource80.DataSource = Me.components
+        Me.BindingSource80.DataMember = "Enter_Out"
+        Me.BindingSource80.DataSource = Me.clubDataSet69
         '
         'Label17
         '
@@ -674,7 +701,8 @@ Partial Class Form_33
         '
         'BindingSource81
         '
-        Me.BindingSource81.DataSource = Me.components
+        Me.BindingSource81.DataMember = "Enter_Out"
+        Me.BindingSource81.DataSource = Me.clubDataSet69
         '
         'Label15
         '
@@ -696,7 +724,8 @@ Partial Class Form_33
         '
         'BindingSource82
         '
-        Me.BindingSource82.DataSource = Me.components
+        Me.BindingSource82.DataMember = "n1"
+        Me.BindingSource82.DataSource = Me.clubDataSet83
         '
         'TextBox23
         '
@@ -708,7 +737,8 @@ Partial Class Form_33
         '
         'BindingSource83
         '
-        Me.BindingSource83.DataSource = Me.components
+        Me.BindingSource83.DataMember = "n1"
+        Me.BindingSource83.DataSource = Me.clubDataSet83
         '
         'Label14
         '
@@ -729,7 +759,8 @@ Partial Class Form_33
         '
         'BindingSource84
         '
-        Me.BindingSource84.DataSource = Me.components
+        Me.BindingSource84.DataMember = "Enter_Out"
+        Me.BindingSource84.DataSource = Me.clubDataSet69
         '
         'Label13
         '
@@ -754,7 +785,8 @@ Partial Class Form_33
         '
         'BindingSource85
         '
-        Me.BindingSource85.DataSource = Me.components
+        Me.BindingSource85.DataMember = "n1"
+        Me.BindingSource85.DataSource = Me.clubDataSet83
         '
         'GroupBox2
         '
@@ -788,7 +820,8 @@ Partial Class Form_33
         '
         'BindingSource86
         '
-        Me.BindingSource86.DataSource = Me.components
+        Me.BindingSource86.DataMember = "maindata"
+        Me.BindingSource86.DataSource = Me.clubDataSet48
         '
         'Label11
         '
@@ -809,7 +842,8 @@ Partial Class Form_33
         '
         'BindingSource87
         '
-        Me.BindingSource87.DataSource = Me.components
+        Me.BindingSource87.DataMember = "maindata"
+        Me.BindingSource87.DataSource = Me.clubDataSet48
         '
         'TextBox13
         '
@@ -834,7 +868,8 @@ Partial Class Form_33
         '
         'BindingSource88
         '
-        Me.BindingSource88.DataSource = Me.components
+        Me.BindingSource88.DataMember = "maindata"
+        Me.BindingSource88.DataSource = Me.clubDataSet48
         '
         'TextBox16
         '
@@ -846,7 +881,8 @@ Partial Class Form_33
         '
         'BindingSource89
         '
-        Me.BindingSource89.DataSource = Me.components
+        Me.BindingSource89.DataMember = "maindata"
+        Me.BindingSource89.DataSource = Me.clubDataSet48
         '
         'TextBox12
         '
@@ -859,7 +895,8 @@ Partial Class Form_33
         '
         'BindingSource90
         '
-        Me.BindingSource90.DataSource = Me.components
+        Me.BindingSource90.DataMember = "maindata"
+        Me.BindingSource90.DataSource = Me.clubDataSet48
         '
         'TextBox19
         '
@@ -871,7 +908,8 @@ Partial Class Form_33
         '
         'BindingSource91
         '
-        Me.BindingSource91.DataSource = Me.components
+        Me.BindingSource91.DataMember = "maindata"
+        Me.BindingSource91.DataSource = Me.clubDataSet48
         '
         'TextBox15
         '
@@ -883,7 +921,8 @@ Partial Class Form_33
         '
         'BindingSource92
         '
-        Me.BindingSource92.DataSource = Me.components
+        Me.BindingSource92.DataMember = "maindata"
+        Me.BindingSource92.DataSource = Me.clubDataSet48
         '
         'TextBox8sid
         '
@@ -895,7 +934,8 @@ Partial Class Form_33
         '
         'BindingSource93
         '
-        Me.BindingSource93.DataSource = Me.components
+        Me.BindingSource93.DataMember = "maindata"
+        Me.BindingSource93.DataSource = Me.clubDataSet48
         '
         'Label10
         '
@@ -916,7 +956,8 @@ Partial Class Form_33
         '
         'BindingSource94
         '
-        Me.BindingSource94.DataSource = Me.components
+        Me.BindingSource94.DataMember = "maindata"
+        Me.BindingSource94.DataSource = Me.clubDataSet48
         '
         'Label8
         '
@@ -937,7 +978,8 @@ Partial Class Form_33
         '
         'BindingSource95
         '
-        Me.BindingSource95.DataSource = Me.components
+        Me.BindingSource95.DataMember = "maindata"
+        Me.BindingSource95.DataSource = Me.clubDataSet48
         '
         'maindataTableAdapter
         '
@@ -983,7 +1025,8 @@ Partial Class Form_33
         '
         'groubmsgBindingSource
         '
-        Me.groubmsgBindingSource.DataSource = Me.components
+        Me.groubmsgBindingSource.DataMember = "n1"
+        Me.groubmsgBindingSource.DataSource = Me.clubDataSet83
         '
         'GroupBox8
         '
