@@ -1,0 +1,92 @@
+' Stands in for the OTSMS library's sms class (an SMS gateway client), with only the calls Club makes. It sends
+' nothing: each message is written, one line a number, to OTSMS.outbox.txt in the program's folder, and a send
+' answers 1 (sent) or 0 (no number or message, or no user or password where the call takes them). It has no credit account: GetBalance and signup
+' answer 0.
+Imports System.IO
+
+Public Class sms
+
+    Private Shared ReadOnly outboxLock As New Object()
+
+    Private Shared ReadOnly Property OutboxPath As String
+        Get
+            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OTSMS.outbox.txt")
+        End Get
+    End Property
+
+    ''' <summary>Writes the message to the outbox once per comma-separated number; 1 when written, else 0.</summary>
+    Private Shared Function Outbox(ByVal user As String, ByVal password As String, ByVal numbers As String,
+                                   ByVal sender As String, ByVal message As String, Optional ByVal needsLogin As Boolean = True) As Integer
+        If needsLogin AndAlso (String.IsNullOrEmpty(user) OrElse String.IsNullOrEmpty(password)) Then Return 0
+        If String.IsNullOrEmpty(message) Then Return 0
+        Dim list As New List(Of String)
+        For Each n As String In If(numbers, "").Split(","c, ";"c)
+            If n.Trim() <> "" Then list.Add(n.Trim())
+        Next
+        If list.Count = 0 Then Return 0
+        Dim flat As String = message.Replace(vbCr, " ").Replace(vbLf, " ").Replace(vbTab, " ")
+        SyncLock outboxLock
+            Using w As New StreamWriter(OutboxPath, True, Text.Encoding.UTF8)
+                For Each n As String In list
+                    w.WriteLine(String.Join(vbTab, Date.Now.ToString("yyyy-MM-dd HH:mm:ss"), user, If(sender, ""), n, flat))
+                Next
+            End Using
+        End SyncLock
+        Return 1
+    End Function
+
+    Public Function SendSms(ByVal user As String, ByVal password As String, ByVal numbers As String, ByVal sender As String,
+                            ByVal message As String, ByVal result As String) As Integer
+        Return Outbox(user, password, numbers, sender, message)
+    End Function
+
+    ''' <summary>A send that names no account: the number and the message only.</summary>
+    Public Function SendSms(ByVal number As String, ByVal message As String) As Integer
+        Return Outbox("", "", number, "", message, False)
+    End Function
+
+    ''' <summary>The bulk send: number is the recipient; name, city and gender describe the recipient.</summary>
+    Public Function SendSms(ByVal user As String, ByVal password As String, ByVal customerName As String,
+                            ByVal sender As String, ByVal message As String, ByVal number As String, ByVal name As String,
+                            ByVal city As String, ByVal gender As String, ByVal messageType As String) As Integer
+        Return Outbox(user, password, number, sender, message)
+    End Function
+
+    Public Function Send(ByVal user As String, ByVal password As String, ByVal numbers As String, ByVal sender As String,
+                         ByVal message As String, ByVal result As String) As Integer
+        Return Outbox(user, password, numbers, sender, message)
+    End Function
+
+    Public Function Send(ByVal message As String, ByVal number As String) As Integer
+        Return Outbox("", "", number, "", message, False)
+    End Function
+
+    Public Function SendMms(ByVal user As String, ByVal password As String, ByVal numbers As String, ByVal sender As String,
+                            ByVal message As String, ByVal validity As String) As Integer
+        Return Outbox(user, password, numbers, sender, message)
+    End Function
+
+    Public Function sendmessageall(ByVal user As String, ByVal password As String, ByVal numbers As String,
+                                   ByVal sender As String, ByVal message As String, ByVal result As String) As Integer
+        Return Outbox(user, password, numbers, sender, message)
+    End Function
+
+    Public Function GetBalance(ByVal user As String, ByVal password As String) As Integer
+        Return 0
+    End Function
+
+    Public Function signup(ByVal user As String, ByVal password As String) As Integer
+        Return 0
+    End Function
+
+End Class
+
+''' <summary>The library's DataSet (Form40's designer creates one); it holds no tables.</summary>
+Public Class OTSMS_DataSet
+    Inherits Data.DataSet
+
+    Public Sub New()
+        DataSetName = "OTSMS_DataSet"
+    End Sub
+
+End Class
