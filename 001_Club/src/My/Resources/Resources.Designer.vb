@@ -134,5 +134,244 @@ Namespace My.Resources
                 Return ResourceManager.GetStream("vipos1", resourceCulture)
             End Get
         End Property
+        
+        Friend ReadOnly Property ErrorSound() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("ErrorSound", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Form4_12() As String
+            Get
+                Return ResourceManager.GetString("Form4_12", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property Form4_4() As String
+            Get
+                Return ResourceManager.GetString("Form4_4", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property KF_AskId() As String
+            Get
+                Return ResourceManager.GetString("KF_AskId", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ok() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("ok", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property p1() As String
+            Get
+                Return ResourceManager.GetString("p1", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property p2() As String
+            Get
+                Return ResourceManager.GetString("p2", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property print() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("print", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property SearchImage() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("SearchImage", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property SR_rpt_kf() As String
+            Get
+                Return ResourceManager.GetString("SR_rpt_kf", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property sound_error() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("sound_error", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property sound_ok() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("sound_ok", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property SuccessSound() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("SuccessSound", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property wrong() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("wrong", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property _1414937485_search() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("_1414937485_search", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
+    
+    '''<summary>
+    '''  The strings of clubDataSet45's Reg_MTableAdapter.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend NotInheritable Class clubDataSet45
+        
+        Friend Shared ReadOnly Property SourceTable0() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_SourceTable0", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property DataSetTable0() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_DataSetTable0", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property CommandText0() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_CommandText0", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping0() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping0", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping1() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping1", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping2() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping2", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping3() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping3", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping4() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping4", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping5() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping5", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping6() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping6", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping7() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping7", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping8() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping8", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping9() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping9", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping10() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping10", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping11() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping11", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping12() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping12", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping13() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping13", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping14() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping14", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping15() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping15", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping16() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping16", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping17() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping17", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping18() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping18", Resources.Culture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property ColumnMapping19() As String
+            Get
+                Return Resources.ResourceManager.GetString("clubDataSet45_ColumnMapping19", Resources.Culture)
+            End Get
+        End Property
+    End Class
 End Namespace
