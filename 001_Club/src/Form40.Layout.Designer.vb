@@ -102,7 +102,6 @@ Partial Class Form40
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.Max_regTableAdapter = Me.Max_regTableAdapter
         Me.TableAdapterManager.UpdateOrder = club.clubDataSet56TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'ClubDataSet31
@@ -122,7 +121,6 @@ Partial Class Form40
         'TableAdapterManager1
         '
         Me.TableAdapterManager1.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager1.smsTableAdapter = Me.SmsTableAdapter
         Me.TableAdapterManager1.UpdateOrder = club.clubDataSet31TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'ClubDataSet50
@@ -142,7 +140,6 @@ Partial Class Form40
         'TableAdapterManager2
         '
         Me.TableAdapterManager2.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager2.Enter_OutTableAdapter = Me.Enter_OutTableAdapter
         Me.TableAdapterManager2.UpdateOrder = club.clubDataSet50TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'Timer1

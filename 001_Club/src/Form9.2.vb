@@ -5,8 +5,8 @@ Partial Public Class Form9
         Me.ToolStripLabel1.Text = Me.TextBox2.Text
         Try
             ' Each range uses .Date, so both bounds are whole days with the time of day dropped.
-            Me.ClassTableAdapter.Fill(Me.ClubDataSet19._class, CDate(DateTime1.Value.Date), CDate(DateTime2.Value.Date))
-            Me.ClassTableAdapter1.Fill(Me.ClubDataSet18._class, CDate(Now.Date))
+            Me.ClassTableAdapter.Fill(Me.ClubDataSet18._class, CDate(DateTime1.Value.Date), CDate(DateTime2.Value.Date))
+            Me.ClassTableAdapter1.Fill(Me.ClubDataSet19._class, CDate(Now.Date))
             Me.RegistrTableAdapter.Fill(Me.ClubDataSet17.Registr, CDate(TimeOfDay1.Value.Date), CDate(TimeOfDay2.Value.Date))
 
             Dim g As Integer = (DataGridView5.Rows.Count - 1)

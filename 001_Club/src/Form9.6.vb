@@ -18,7 +18,7 @@ Partial Public Class Form9
     Private Sub btnLoadClass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim i, j As Integer
         ' Only the date parts are passed, so the range covers whole days.
-        Me.classTableAdapter.Fill(Me.clubDataSet19._class, Me.dtpFrom.Value.Date, Me.dtpTo.Value.Date)
+        Me.classTableAdapter.Fill(Me.clubDataSet18._class, Me.dtpFrom.Value.Date, Me.dtpTo.Value.Date)
 
         For i = 0 To Me.DataGridView1.Rows.Count - 1
             Me.DataGridView1.Rows(i).Cells(0).Value = True

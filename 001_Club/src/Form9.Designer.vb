@@ -1335,7 +1335,7 @@ Partial Class Form9
         Me.DataGridView2.Size = New System.Drawing.Size(870, 490)
         Me.DataGridView2.TabIndex = 1
         Me.DataGridView2.AutoGenerateColumns = False
-        Me.DataGridView2.DataSource = Me.ClassBindingSource
+        Me.DataGridView2.DataSource = Me.ClassBindingSource1
         Me.DataGridView2.AllowUserToAddRows = False
         '
         'DataGridViewCheckBoxColumn1
@@ -1447,7 +1447,7 @@ Partial Class Form9
         Me.DataGridView3.Size = New System.Drawing.Size(870, 240)
         Me.DataGridView3.TabIndex = 8
         Me.DataGridView3.AutoGenerateColumns = False
-        Me.DataGridView3.DataSource = Me.ClassBindingSource1
+        Me.DataGridView3.DataSource = Me.ClassBindingSource
         Me.DataGridView3.AllowUserToAddRows = False
         '
         'DataGridViewCheckBoxColumn3
@@ -1505,7 +1505,7 @@ Partial Class Form9
         Me.DataGridView1.Size = New System.Drawing.Size(870, 240)
         Me.DataGridView1.TabIndex = 9
         Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.DataSource = Me.ClassBindingSource1
+        Me.DataGridView1.DataSource = Me.ClassBindingSource
         Me.DataGridView1.AllowUserToAddRows = False
         '
         'Column1

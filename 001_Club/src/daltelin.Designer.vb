@@ -152,7 +152,6 @@ Partial Class daltelin
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.daltelinTableAdapter = Me.DaltelinTableAdapter
         Me.TableAdapterManager.UpdateOrder = club.clubDataSet67TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'ClubDataSet79

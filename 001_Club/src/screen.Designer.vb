@@ -129,7 +129,6 @@ Partial Class screen
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.USERINFOTableAdapter = Me.USERINFOTableAdapter
         Me.TableAdapterManager.UpdateOrder = club.clubDataSet72TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'ContextMenuStrip1

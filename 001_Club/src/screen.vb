@@ -10,8 +10,8 @@ Partial Public Class screen
                 Me.Close()
                 ' EndEdit must run before Update so that an edit still open in the current row is
                 ' committed to the dataset and included in the save.
-                Me.USERINFOBindingSource.EndEdit()
-                Me.USERINFOTableAdapter.Update(Me.ClubDataSet72.USERINFO)
+                Me.ADSBindingSource.EndEdit()
+                Me.ADSTableAdapter.Update(Me.BookDataSet)
 
             End If
         Catch ex As Exception
@@ -22,9 +22,9 @@ Partial Public Class screen
     End Sub
 
     Private Sub ADSBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Only the USERINFO table is written back; the adapter sends only rows whose state is added,
+        ' Only the Stud table is written back; the adapter sends only rows whose state is added,
         ' modified or deleted.
-        Me.USERINFOTableAdapter.Update(Me.ClubDataSet72.USERINFO)
+        Me.StudTableAdapter.Update(Me.BookDataSet.Stud)
 
     End Sub
 
@@ -46,23 +46,6 @@ Partial Public Class screen
 
             Clipboard.SetDataObject(CopyDAT)
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Pastes the clipboard's tab-separated rows into the grid from the current cell on.
-    ''' </summary>
-    Private Sub PasteP()
-        If DataGridView1.CurrentCell Is Nothing OrElse Not Clipboard.ContainsText() Then Exit Sub
-        Dim row As Integer = DataGridView1.CurrentCell.RowIndex
-        For Each line As String In Clipboard.GetText().Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-            If row >= DataGridView1.Rows.Count Then Exit For
-            Dim col As Integer = DataGridView1.CurrentCell.ColumnIndex
-            For Each cell As String In line.Split(CChar(vbTab))
-                If col < DataGridView1.Columns.Count Then DataGridView1.Rows(row).Cells(col).Value = cell
-                col += 1
-            Next
-            row += 1
-        Next
     End Sub
 
 End Class

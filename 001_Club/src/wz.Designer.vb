@@ -90,7 +90,6 @@ Partial Class wz
         'TableAdapterManager
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
-        Me.TableAdapterManager.saTableAdapter = Me.SaTableAdapter
         Me.TableAdapterManager.UpdateOrder = club.clubDataSet27TableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'OpenFileDialog1
