@@ -12,7 +12,7 @@ Partial Public Class Form288
         ' The drive serial is reversed before its licence ID is computed, and activation runs only
         ' when the stored licence equals that ID.
         Dim hddsn As String = StrReverse(License.GetHDDSerialN(""))
-        If Getlicense = License.GetLicenseID(hddsn) Then
+        If Getlicense = License.GetFinalKey(License.PrimaryKey(hddsn)) Then
             activatelicense()
         End If
         gotoend()
