@@ -47,6 +47,7 @@ Partial Public Class Form9
                 Me.SmsControl1.UserName = Me.username1.Text
                 Me.SmsControl1.Password = Me.password1.Text
                 Me.SmsControl1.SenderName = Me.sender1.Text
+                Me.SmsControl1.TelNumbers.Clear()
                 Me.SmsControl1.TelNumbers.Add(Me.txtNumber.Text)
                 Me.SmsControl1.Send()
             ElseIf Val(Me.txt_kind_send.Text) = 1 Then
@@ -67,6 +68,7 @@ Partial Public Class Form9
         Me.SmsControl2.Password = Me.TextBox8.Text
         Me.SmsControl2.SenderName = Me.TextBox9.Text
         Me.SmsControl2.Message = message
+        Me.SmsControl2.TelNumbers.Clear()
         Me.SmsControl2.TelNumbers.Add(tel)
         Me.SmsControl2.Send()
         Return Me.lblResult.Text
