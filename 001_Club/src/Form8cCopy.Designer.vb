@@ -94,7 +94,6 @@ Partial Class Form8cCopy
         '
         'ClubDataSet80
         '
-        Me.ClubDataSet80.DataSetName = ""
         Me.ClubDataSet80.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'MokalfatBindingSource1

@@ -184,7 +184,6 @@ Partial Public Class clubDataSet59
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitClass()
-        Me.DataSetName = ""
         Me.Prefix = ""
         Me.Namespace = "http://tempuri.org/clubDataSet59.xsd"
         Me.EnforceConstraints = true
