@@ -48,31 +48,19 @@ Namespace Global.System.Data.SqlClient
                 Backup1(backup.Groups(1).Value, backup.Groups(2).Success)
                 Return -1
             End If
-            Try
-                Using cmd As SqliteCommand = ToSqlite()
-                    Return cmd.ExecuteNonQuery()
-                End Using
-            Catch ex As SqliteException
-                Throw New SqlException(ex.Message, ex)
-            End Try
+            Using cmd As SqliteCommand = ToSqlite()
+                Return cmd.ExecuteNonQuery()
+            End Using
         End Function
 
         Public Function ExecuteScalar() As Object
-            Try
-                Using cmd As SqliteCommand = ToSqlite()
-                    Return cmd.ExecuteScalar()
-                End Using
-            Catch ex As SqliteException
-                Throw New SqlException(ex.Message, ex)
-            End Try
+            Using cmd As SqliteCommand = ToSqlite()
+                Return cmd.ExecuteScalar()
+            End Using
         End Function
 
         Public Function ExecuteReader() As SqlDataReader
-            Try
-                Return New SqlDataReader(ToSqlite().ExecuteReader())
-            Catch ex As SqliteException
-                Throw New SqlException(ex.Message, ex)
-            End Try
+            Return New SqlDataReader(ToSqlite().ExecuteReader())
         End Function
 
         ''' <summary>BACKUP DATABASE: a consistent copy of the connection's database into the file (a parameter or a quoted name).</summary>
@@ -85,7 +73,7 @@ Namespace Global.System.Data.SqlClient
             End If
             file = file.Replace("\"c, IO.Path.DirectorySeparatorChar)
             If IO.File.Exists(file) Then
-                If Not init Then Throw New SqlException("The backup file " & file & " already exists.")
+                If Not init Then Throw New IO.IOException("The backup file " & file & " already exists.")
                 IO.File.Delete(file)
             End If
             Using cmd As New SqliteCommand("VACUUM INTO @file", Connection.Inner)

@@ -36,8 +36,6 @@ Namespace Global.System.Data.SqlClient
                 Using cmd As SqliteCommand = SelectCommand.ToSqlite(), a As New SqliteDataAdapter(cmd)
                     Return fill1(a)
                 End Using
-            Catch ex As SqliteException
-                Throw New SqlException(ex.Message, ex)
             Finally
                 If wasClosed Then connection.Close()
             End Try

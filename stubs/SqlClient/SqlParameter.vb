@@ -19,7 +19,7 @@ Namespace Global.System.Data.SqlClient
         ''' <summary>The value as the statement gets it; a parameter with no value is refused as SQL Server refuses it.</summary>
         Friend Function StatementValue() As Object
             If Value Is Nothing Then
-                Throw New SqlException("The parameterized query expects the parameter '" & ParameterName & "', which was not supplied.")
+                Throw New InvalidOperationException("The parameterized query expects the parameter '" & ParameterName & "', which was not supplied.")
             End If
             If Value Is DBNull.Value OrElse Not TypeOf Value Is String Then Return Value
             Dim text As String = CStr(Value)
