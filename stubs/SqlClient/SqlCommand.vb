@@ -7,8 +7,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.SqlClient
 
     Public Class SqlCommand
-        Implements IDisposable
-
         Public CommandText As String = ""
         Public CommandType As CommandType = CommandType.Text
         Public Connection As SqlConnection
@@ -80,9 +78,6 @@ Namespace Global.System.Data.SqlClient
                 cmd.Parameters.AddWithValue("@file", file)
                 cmd.ExecuteNonQuery()
             End Using
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
     End Class

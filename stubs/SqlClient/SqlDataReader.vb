@@ -4,8 +4,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.SqlClient
 
     Public Class SqlDataReader
-        Implements IDisposable
-
         Private ReadOnly _inner As SqliteDataReader
 
         Friend Sub New(ByVal inner As SqliteDataReader)
@@ -31,20 +29,6 @@ Namespace Global.System.Data.SqlClient
                 Return _inner.GetValue(i)
             End Get
         End Property
-
-        Default Public ReadOnly Property Item(ByVal name As String) As Object
-            Get
-                Return _inner(name)
-            End Get
-        End Property
-
-        Public Sub Close()
-            _inner.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _inner.Dispose()
-        End Sub
 
     End Class
 
