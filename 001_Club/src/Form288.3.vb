@@ -8,7 +8,7 @@ Partial Public Class Form288
     Inherits Form
 
     Dim timer As Date
-    Private Sub Form288_Load(sender As Object, e As EventArgs)
+    Private Sub Form288_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The drive serial is reversed before its licence ID is computed, and activation runs only
         ' when the stored licence equals that ID.
         Dim hddsn As String = StrReverse(License.GetHDDSerialN(""))
@@ -21,7 +21,7 @@ Partial Public Class Form288
         timer = Date.Now()
     End Sub
 
-    Private Sub txtid_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtid_KeyDown(sender As Object, e As KeyEventArgs) Handles txtid.KeyDown
         Dim id As String
         Dim connect As OleDbConnection
         Dim sqlr As OleDbCommand

@@ -1,7 +1,7 @@
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form9_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form9_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.ToolStripLabel1.Text = Me.TextBox2.Text
         Try
             ' Each range uses .Date, so both bounds are whole days with the time of day dropped.
@@ -92,10 +92,10 @@ Partial Public Class Form9
         End Try
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
     End Sub
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         Try
             ' oplata runs and the add button's click is performed before UpdateAll, so the save
             ' includes what both of them changed.
@@ -114,11 +114,11 @@ Partial Public Class Form9
         Me.TableAdapterManager.UpdateAll(Me.ClubDataSet)
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         System.Diagnostics.Process.Start("www.sportcenter.example")
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
     End Sub
 
     ' Ends the edit of the current account row, so the save that follows writes it.

@@ -1,7 +1,7 @@
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtMessage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtMessage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMessage.TextChanged
         ' Message is set first so the counts read next match the current text.
         Me.SmsControl1.Message = Me.txtMessage.Text
         Me.lblCharCount.Text = CStr(Me.SmsControl1.CharCount)
