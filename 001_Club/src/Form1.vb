@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             ' Button2 makes No the default, so pressing Enter keeps the program open.

@@ -142,11 +142,11 @@ Partial Public Class Form2d
 
 
 
-    Private Sub Form2d_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form2d_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         a1()
     End Sub
 
-    Private Sub Form2d_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form2d_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.ComboBox1.Focus()
         Me.Label2.Text = Me.TextBox3.Text
     End Sub
@@ -154,20 +154,20 @@ Partial Public Class Form2d
     Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub Form2d_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form2d_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Me.ComboBox1.Focus()
     End Sub
 
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         Me.ComboBox1.Focus()
     End Sub
 
-    Private Sub GroupBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
     End Sub
 End Class

@@ -84,7 +84,7 @@ Public Class Form5
         Me.ST_DATATableAdapter1.Fill(Me.ClubDataSet2.ST_DATA, ST_NUMTextBox.Text)
     End Sub
 
-    Private Sub Form5_Click(sender As Object, e As EventArgs)
+    Private Sub Form5_Click(sender As Object, e As EventArgs) Handles Me.Click
 
     End Sub
 End Class

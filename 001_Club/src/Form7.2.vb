@@ -71,7 +71,7 @@ Partial Class Form7
         BindingNavigatorMoveLastItem.Enabled = CBool(value)
     End Sub
 
-    Private Sub Form7_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Form7_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then
             ' This only repaints the form and does not reload data.
             Me.Refresh()
@@ -87,7 +87,7 @@ Partial Class Form7
         End If
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs)
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
     End Sub
 
     ''' <summary>
@@ -154,9 +154,9 @@ Partial Class Form7
     End Sub
 #End If
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs)
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
     End Sub
 
-    Private Sub MaskedTextBox1_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs)
+    Private Sub MaskedTextBox1_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles MaskedTextBox1.MaskInputRejected
     End Sub
 End Class

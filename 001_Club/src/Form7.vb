@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class Form7
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Me.MaindataTableAdapter.Fill(Me.ClubDataSet12.maindata)
         Catch ex As Exception
@@ -77,16 +77,16 @@ Partial Public Class Form7
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         getDatacome()
 
     End Sub
 
-    Private Sub GLabel1_Click(sender As Object, e As EventArgs)
+    Private Sub GLabel1_Click(sender As Object, e As EventArgs) Handles GLabel1.Click
 
     End Sub
 
-    Private Sub MaindataBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+    Private Sub MaindataBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles MaindataBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push pending control and binding-source edits into the dataset
         ' first, so UpdateAll includes the row being edited.
         Me.Validate()
