@@ -12,7 +12,7 @@ Partial Public Class Form3
                 If CDbl(Me.SettingsDataGridView.Rows(0).Cells(11).Value.ToString()) = 2 Then
                     Me.SmsControl1.UserName = Me.SettingsDataGridView.Rows(0).Cells(0).Value.ToString()
                     Me.SmsControl1.Password = Me.SettingsDataGridView.Rows(0).Cells(1).Value.ToString()
-                    Me.SmsControl1.SenderNumber = Me.SettingsDataGridView.Rows(0).Cells(2).Value.ToString()
+                    Me.SmsControl1.SenderName = Me.SettingsDataGridView.Rows(0).Cells(2).Value.ToString()
                     ' The count is reset on every click, so the label shows at most one send
                     ' per click.
                     Me.SentCountLabel.Text = CStr(0)
@@ -42,14 +42,14 @@ Partial Public Class Form3
                     ' The recipients come from the comma-split text box, not from the checked
                     ' list. Empty pieces are kept, so "a,,b" gives three entries.
                     recipients = Me.NumbersTextBox.Text.Split(separators)
-                    Me.SmsControl1.Recipients.AddRange(recipients)
+                    Me.SmsControl1.TelNumbers.AddRange(recipients)
                     Me.SmsControl1.Send()
                     Me.SentCountLabel.Text = CStr(CDbl(Me.SentCountLabel.Text) + 1)
                     Me.StatusLabel.Text = "Saved"
                     MsgBox("Saved")
                     Application.DoEvents()
                     ' Clearing the list keeps this click's numbers out of the next send.
-                    Me.SmsControl1.Recipients.Clear()
+                    Me.SmsControl1.TelNumbers.Clear()
                     Me.SendButton.Enabled = True
                 ElseIf CDbl(Me.SettingsDataGridView.Rows(0).Cells(11).Value.ToString()) = 1 Then
                     Dim smsClient As New OTSMS.sms()
@@ -119,12 +119,12 @@ Partial Public Class Form3
         ' Setting the control's message here keeps the message and character counts in step
         ' with each edit.
         Me.SmsControl1.Message = Me.MessageTextBox.Text
-        Me.SmsCountLabel.Text = CStr(Me.SmsControl1.MessageCount)
-        Me.CharCountLabel.Text = CStr(Me.SmsControl1.CharacterCount)
+        Me.SmsCountLabel.Text = CStr(Me.SmsControl1.SmsCount)
+        Me.CharCountLabel.Text = CStr(Me.SmsControl1.CharCount)
         ' The limit is checked again on every change, so one Unicode character switches the
         ' box to the lower limit. MaxLength only limits typing and does not cut text that is
         ' already there.
-        If Me.SmsControl1.IsUnicode(Me.MessageTextBox.Text) Then
+        If Me.SmsControl1.CheckIfCharIsArabic(Me.MessageTextBox.Text) Then
             Me.MessageTextBox.MaxLength = 262
         Else
             Me.MessageTextBox.MaxLength = 484

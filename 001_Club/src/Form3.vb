@@ -22,6 +22,7 @@ Partial Public Class Form3
 
     Private dTable1 As DataTable
     Private dSet As DataSet
+    Private SQLOLEDBCONNString As String = My.Settings.clubConnectionString
 
     Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
 
@@ -132,4 +133,62 @@ Partial Public Class Form3
         a1()
         aaaaa()
     End Sub
+
+    ''' <summary>
+    ''' Lists the club's members (ST_DATA) in the send list, by name.
+    ''' </summary>
+    Public Sub aaaaa()
+        Dim members As New clubDataSet.ST_DATADataTable()
+        Dim adapter As New clubDataSetTableAdapters.ST_DATATableAdapter()
+        Try
+            adapter.Fill(members)
+            Me.MembersCheckedListBox.DataSource = members
+            Me.MembersCheckedListBox.DisplayMember = "ST_NAME"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Looks the member up by number and shows the number, the name and the entry time. When
+    ''' no member has the number, the labels stay as clearall left them.
+    ''' </summary>
+    Public Sub getDataID(ByVal id As String)
+        Dim member As New clubDataSet1.ST_DATADataTable()
+        Dim adapter As New clubDataSet1TableAdapters.ST_DATATableAdapter()
+        Try
+            adapter.Fill(member, id)
+            If member.Rows.Count > 0 Then
+                Me.GLabel3.Text = member.Rows(0)("ST_NUM").ToString()
+                Me.GLabel5.Text = member.Rows(0)("ST_NAME").ToString()
+                Me.Label10.Text = member.Rows(0)("timeenter").ToString()
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The report's parameters are the member name and the day of the attendance rows.
+    ''' </summary>
+    Private Sub SetReportParameters(ByVal report As Microsoft.Reporting.WinForms.LocalReport)
+        Dim parameters As New List(Of Microsoft.Reporting.WinForms.ReportParameter)
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("name", Me.nameComboBox.Text))
+        parameters.Add(New Microsoft.Reporting.WinForms.ReportParameter("dateenter", Me.DateTimePicker1.Value.Date.ToShortDateString()))
+        report.SetParameters(parameters)
+    End Sub
+
+    ''' <summary>
+    ''' Shows how many attendance rows the report holds.
+    ''' </summary>
+    Private Sub RefreshTotals()
+        Me.Label9.Text = "العدد : " & Me.ClubDataSet61.finger1.Rows.Count
+    End Sub
+
+    ''' <summary>
+    ''' The third gateway: the same HTTP post as SendSms.
+    ''' </summary>
+    Private Function SendWebServiceSms(ByVal userName As String, ByVal password As String, ByVal senderName As String, ByVal numbers As String, ByVal message As String) As Object
+        Return SendSms(userName, password, senderName, numbers, message)
+    End Function
 End Class
