@@ -1,7 +1,7 @@
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-    Private Sub SendButton_Click(sender As Object, e As EventArgs)
+    Private Sub SendButton_Click(sender As Object, e As EventArgs) Handles SendButton.Click
         If Me.GroupComboBox.Text = "" Then
             MsgBox("")
         Else
@@ -115,7 +115,7 @@ Partial Public Class Form3
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub MessageTextBox_TextChanged(sender As Object, e As EventArgs)
+    Private Sub MessageTextBox_TextChanged(sender As Object, e As EventArgs) Handles MessageTextBox.TextChanged
         ' Setting the control's message here keeps the message and character counts in step
         ' with each edit.
         Me.SmsControl1.Message = Me.MessageTextBox.Text
@@ -137,7 +137,7 @@ Partial Public Class Form3
     Private Sub NumericUpDown1_Click(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub MembersCheckedListBox_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub MembersCheckedListBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MembersCheckedListBox.SelectedIndexChanged
         Dim selectedIndex As Integer
         Dim lastIndex As Integer
         Dim i As Integer

@@ -24,12 +24,12 @@ Partial Public Class Form3
     Private dSet As DataSet
     Private SQLOLEDBCONNString As String = My.Settings.clubConnectionString
 
-    Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Me.Dispose()
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Label3.Text = Form1.Label3.Text
         Me.Label2.Text = Form1.label8.Text ' Date 
     End Sub
@@ -56,7 +56,7 @@ Partial Public Class Form3
 
 
     End Function
-    Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
         Try
             ' Keys are ignored while Form1.TextBox1 is empty.
             If Form1.TextBox1.Text <> "" Then
@@ -129,7 +129,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' The grid is filled before aaaaa runs.
     ''' </summary>
-    Private Sub Form3_Load_1(sender As Object, e As EventArgs)
+    Private Sub Form3_Load_1(sender As Object, e As EventArgs) Handles MyBase.Load
         a1()
         aaaaa()
     End Sub
