@@ -39,6 +39,8 @@ Partial Public Class Form2d
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.MokalfatTableAdapter = New club.clubDataSet42TableAdapters.MokalfatTableAdapter()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label2 = New System.Windows.Forms.Label()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.EventLog1 = New System.Diagnostics.EventLog()
@@ -130,6 +132,18 @@ Partial Public Class Form2d
         '
         resources.ApplyResources(Me.TextBox3, "TextBox3")
         Me.TextBox3.Name = "TextBox3"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.Location = New System.Drawing.Point(560, 215)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(330, 26)
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(560, 250)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(330, 26)
         '
         'TextBox2
         '
@@ -588,6 +602,8 @@ Partial Public Class Form2d
         Me.Controls.Add(Me.gLabel16)
         Me.Controls.Add(Me.gLabel17)
         Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.gLabel18)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.gLabel19)
