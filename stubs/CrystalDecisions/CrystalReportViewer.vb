@@ -14,7 +14,6 @@ Namespace CrystalDecisions.Windows.Forms
             grid.ReadOnly = True
             grid.AllowUserToAddRows = False
             grid.AllowUserToDeleteRows = False
-            grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
             Controls.Add(grid)
         End Sub
 
@@ -39,10 +38,13 @@ Namespace CrystalDecisions.Windows.Forms
             If report Is Nothing Then Return
             report.Refresh()
             Dim table As DataTable = report.SelectedRows()
-            grid.DataSource = table
-            For Each c As DataGridViewColumn In grid.Columns
-                c.HeaderText = table.Columns(c.DataPropertyName).Caption
+            grid.AutoGenerateColumns = False
+            grid.Columns.Clear()
+            For Each c As DataColumn In table.Columns
+                grid.Columns.Add(New DataGridViewTextBoxColumn With {.Name = c.ColumnName, .DataPropertyName = c.ColumnName, .HeaderText = c.Caption})
             Next
+            grid.DataSource = table
+            grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
         End Sub
 
     End Class
