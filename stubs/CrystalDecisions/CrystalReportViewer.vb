@@ -1,6 +1,6 @@
 ' Stands in for CrystalDecisions.Windows.Forms.CrystalReportViewer (Crystal Reports' viewer control): a plain
 ' read-only grid that shows the rows its report selects, one column for each field, headed by the field's caption.
-Namespace CrystalDecisions.Windows.Forms
+Namespace Windows.Forms
 
     Public Class CrystalReportViewer
         Inherits UserControl

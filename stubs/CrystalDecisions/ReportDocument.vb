@@ -3,7 +3,7 @@
 ' the rows that pass the formula. Of the formula language only {Table.Field} like 'text' is read (* and ? as wildcards).
 Imports System.Text.RegularExpressions
 
-Namespace CrystalDecisions.CrystalReports.Engine
+Namespace CrystalReports.Engine
 
     Public Class ReportDocument
         Inherits System.ComponentModel.Component
