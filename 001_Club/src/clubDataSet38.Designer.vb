@@ -265,6 +265,8 @@ Partial Public Class clubDataSet38
     Partial Public Class sa111RowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private rowessa111 As sa111Row
+        
         Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -268,6 +268,8 @@ Partial Public Class clubDataSet43
     Partial Public Class datenameRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As datenameRow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -316,6 +316,8 @@ Partial Public Class clubDataSet5
     Partial Public Class RegistrRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As RegistrRow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

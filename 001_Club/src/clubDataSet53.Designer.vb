@@ -268,6 +268,8 @@ Partial Public Class clubDataSet53
     Partial Public Class Reg_MRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As Reg_MRow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -265,6 +265,8 @@ Partial Public Class clubDataSet81
     Partial Public Class daltelinRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private _row As daltelinRow
+        
         Private _action As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

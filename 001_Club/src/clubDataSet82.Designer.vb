@@ -265,6 +265,8 @@ Partial Public Class clubDataSet82
     Partial Public Class USERINFORowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As USERINFORow
+        
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
