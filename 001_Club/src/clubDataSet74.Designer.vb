@@ -13,6 +13,8 @@ Option Explicit On
 Partial Public Class clubDataSet74
     Inherits Global.System.Data.DataSet
     
+    Private U8flRL0wlK As EnterDataTable
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -267,6 +269,8 @@ Partial Public Class clubDataSet74
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Partial Public Class EnterRowChangeEvent
         Inherits Global.System.EventArgs
+        
+        Private R00vE6rKOUa As EnterRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
