@@ -1,14 +1,6 @@
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(True),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("clubDataSet10"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
  Partial Public Class clubDataSet10
       Inherits Global.System.Data.DataSet
       
-      <Global.System.Serializable(),  _
-       Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
       Partial Public Class d3DataTable
           Inherits Global.System.Data.TypedTableBase(Of d3Row)
           

@@ -1,9 +1,3 @@
-<Global.System.Serializable(),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("clubDataSet10")>  _
 Partial Public Class clubDataSet10
     Inherits Global.System.Data.DataSet
     
