@@ -135,45 +135,9 @@ Namespace My.Resources
             End Get
         End Property
         
-        Friend ReadOnly Property ErrorSound() As System.IO.UnmanagedMemoryStream
-            Get
-                Return ResourceManager.GetStream("ErrorSound", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property Form4_12() As String
-            Get
-                Return ResourceManager.GetString("Form4_12", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property Form4_4() As String
-            Get
-                Return ResourceManager.GetString("Form4_4", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property KF_AskId() As String
-            Get
-                Return ResourceManager.GetString("KF_AskId", resourceCulture)
-            End Get
-        End Property
-        
         Friend ReadOnly Property ok() As System.IO.UnmanagedMemoryStream
             Get
                 Return ResourceManager.GetStream("ok", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property p1() As String
-            Get
-                Return ResourceManager.GetString("p1", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property p2() As String
-            Get
-                Return ResourceManager.GetString("p2", resourceCulture)
             End Get
         End Property
         
@@ -188,30 +152,6 @@ Namespace My.Resources
             Get
                 Dim obj As Object = ResourceManager.GetObject("SearchImage", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property SR_rpt_kf() As String
-            Get
-                Return ResourceManager.GetString("SR_rpt_kf", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property sound_error() As System.IO.UnmanagedMemoryStream
-            Get
-                Return ResourceManager.GetStream("sound_error", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property sound_ok() As System.IO.UnmanagedMemoryStream
-            Get
-                Return ResourceManager.GetStream("sound_ok", resourceCulture)
-            End Get
-        End Property
-        
-        Friend ReadOnly Property SuccessSound() As System.IO.UnmanagedMemoryStream
-            Get
-                Return ResourceManager.GetStream("SuccessSound", resourceCulture)
             End Get
         End Property
         
