@@ -1,7 +1,6 @@
 ' Stands in for the OTSMS library's sms class (an SMS gateway client), with only the calls Club makes. It sends
 ' nothing: each message is written, one line a number, to OTSMS.outbox.txt in the program's folder, and a send
-' answers 1 (sent) or 0 (no number or message, or no user or password where the call takes them). It has no credit account: GetBalance and signup
-' answer 0.
+' answers 1 (sent) or 0 (no number or message, or no user or password where the call takes them).
 Imports System.IO
 
 Public Class sms
@@ -40,53 +39,8 @@ Public Class sms
         Return Outbox(user, password, numbers, sender, message)
     End Function
 
-    ''' <summary>A send that names no account: the number and the message only.</summary>
-    Public Function SendSms(ByVal number As String, ByVal message As String) As Integer
-        Return Outbox("", "", number, "", message, False)
-    End Function
-
-    ''' <summary>The bulk send: number is the recipient; name, city and gender describe the recipient.</summary>
-    Public Function SendSms(ByVal user As String, ByVal password As String, ByVal customerName As String,
-                            ByVal sender As String, ByVal message As String, ByVal number As String, ByVal name As String,
-                            ByVal city As String, ByVal gender As String, ByVal messageType As String) As Integer
-        Return Outbox(user, password, number, sender, message)
-    End Function
-
-    Public Function Send(ByVal user As String, ByVal password As String, ByVal numbers As String, ByVal sender As String,
-                         ByVal message As String, ByVal result As String) As Integer
-        Return Outbox(user, password, numbers, sender, message)
-    End Function
-
     Public Function Send(ByVal message As String, ByVal number As String) As Integer
         Return Outbox("", "", number, "", message, False)
     End Function
-
-    Public Function SendMms(ByVal user As String, ByVal password As String, ByVal numbers As String, ByVal sender As String,
-                            ByVal message As String, ByVal validity As String) As Integer
-        Return Outbox(user, password, numbers, sender, message)
-    End Function
-
-    Public Function sendmessageall(ByVal user As String, ByVal password As String, ByVal numbers As String,
-                                   ByVal sender As String, ByVal message As String, ByVal result As String) As Integer
-        Return Outbox(user, password, numbers, sender, message)
-    End Function
-
-    Public Function GetBalance(ByVal user As String, ByVal password As String) As Integer
-        Return 0
-    End Function
-
-    Public Function signup(ByVal user As String, ByVal password As String) As Integer
-        Return 0
-    End Function
-
-End Class
-
-''' <summary>The library's DataSet (Form40's designer creates one); it holds no tables.</summary>
-Public Class OTSMS_DataSet
-    Inherits Data.DataSet
-
-    Public Sub New()
-        DataSetName = "OTSMS_DataSet"
-    End Sub
 
 End Class
