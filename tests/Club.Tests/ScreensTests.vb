@@ -59,7 +59,7 @@ Public Class ScreensTests
     End Function
 
     Private Shared Function C(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
+        Return CType(Box(f, name), T)
     End Function
 
     Private Shared Sub Press(ByVal f As Form, ByVal name As String)
