@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub استيرادقاعدةبياناتمنجهازآخرToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub استيرادقاعدةبياناتمنجهازآخرToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles استيرادقاعدةبياناتمنجهازآخرToolStripMenuItem.Click
         ' MdiChildren returns an array, so disposing children inside the loop does not change what
         ' is iterated.
         For Each f1 As Form In Me.MdiChildren
@@ -39,11 +39,11 @@ Partial Public Class Form1
         Importdatabasefromanotherdevice.Show()
     End Sub
 
-    Private Sub البياناتالاساسيةToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub البياناتالاساسيةToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles البياناتالاساسيةToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub تسجيلغيابToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub تسجيلغيابToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles تسجيلغيابToolStripMenuItem.Click
         For Each f1 As Form In Me.MdiChildren
             f1.Dispose()
         Next
@@ -58,7 +58,7 @@ Partial Public Class Form1
         Absenceregistration.Show()
     End Sub
 
-    Private Sub تسجيلتأخرToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub تسجيلتأخرToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles تسجيلتأخرToolStripMenuItem.Click
         For Each f1 As Form In Me.MdiChildren
             f1.Dispose()
         Next

@@ -1,0 +1,13 @@
+''' <summary>
+''' The screen that Form1's "تسجيل غياب" menu item opens (Form1.7.vb). Nothing in the first commit tells more of
+''' it than its name and that menu, so it is a plain window under that title.
+''' </summary>
+Public Class Absenceregistration
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.Text = "تسجيل غياب"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.RightToLeftLayout = True
+    End Sub
+End Class
