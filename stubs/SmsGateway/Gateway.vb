@@ -86,12 +86,13 @@ Public Class Gateway
         End SyncLock
     End Function
 
-    'A text value comes as the character codes (Asc) joined by "+".
+    'A text value comes as the character codes (Asc, the sender's ANSI code page) joined by "+"; read as Windows-1256,
+    'as an Arabic SMS gateway does.
     Private Shared Function Decode(ByVal Query As Dictionary(Of String, String), ByVal Key As String) As String
         If Not Query.ContainsKey(Key) Then Return ""
         Dim Result As New Text.StringBuilder
         For Each Code In Query(Key).Split(New Char() {"+"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
-            Result.Append(Chr(CInt(Code)))
+            Result.Append(Text.Encoding.GetEncoding(1256).GetString({CByte(Code)}))
         Next
         Return Result.ToString
     End Function

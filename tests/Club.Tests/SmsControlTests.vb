@@ -61,6 +61,19 @@ Public Class SmsControlTests
         Assert.Contains("0500000001" & vbTab & "1" & vbTab & "Hello from the club", File.ReadAllText(LogFile))
     End Sub
 
+    'Arabic under an Arabic culture (code page 1256, as on the club's machines): sent whole, 71 letters are 2 parts.
+    <Fact>
+    Public Sub SendsArabicMessage()
+        Dim Saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-EG")
+        Dim Sms = NewSms("club", "0500000001")
+        Sms.Message = "مرحبا بكم في النادي، موعد التدريب القادم يوم السبت الساعة الخامسة مساءً"
+        Sms.Send()
+        Threading.Thread.CurrentThread.CurrentCulture = Saved
+        Assert.Equal({"SMS Sent Successfully."}, Results)
+        Assert.Contains("0500000001" & vbTab & "2" & vbTab & Sms.Message, File.ReadAllText(LogFile))
+    End Sub
+
     <Fact>
     Public Sub WrongLogin()
         Dim Sms = NewSms("club", "0500000001")
