@@ -17,4 +17,19 @@ Public Class FormsTests
             main.Dispose()
         End Try
     End Sub
+
+    ' C_Form6 and delete_f bind their typed DataSets (clubDataSet43_, clubDataSet51) as the first commit writes them:
+    ' a row added through the form's binding source is the typed row, and Registr takes one row a date.
+    <Fact>
+    Public Sub FormsBindTheFirstCommitsTypedTables()
+        Using reports As New C_Form6, deletion As New delete_f
+            Dim names = CType(GetType(C_Form6).GetProperty("datenameBindingSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(reports), BindingSource)
+            CType(CType(names.AddNew(), DataRowView).Row, clubDataSet43_.datenameRow).ST_NAME = "طالب"
+            names.EndEdit()
+            Assert.Equal("طالب", CType(names.DataSource, clubDataSet43_).datename(0).ST_NAME)
+            Dim registr = CType(CType(GetType(delete_f).GetProperty("RegistrBindingSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(deletion), BindingSource).DataSource, clubDataSet51).Registr
+            registr.AddRegistrRow(#10/1/2017#, "7")
+            Assert.Throws(Of ConstraintException)(Sub() registr.AddRegistrRow(#10/1/2017#, "8"))
+        End Using
+    End Sub
 End Class
