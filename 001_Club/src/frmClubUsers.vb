@@ -42,7 +42,7 @@ Public Class frmClubUsers
         CHECK5.Checked = CBool(ROW("BUTTON3"))
     End Sub
 
-    Private Sub BS_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BS.PositionChanged
+    Private Sub BS_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BS.PositionChanged, USERSLIST.Click
         DISPLAYRECORD()
     End Sub
 
@@ -101,6 +101,11 @@ Public Class frmClubUsers
     ''' <summary>Changes the user chosen in the list: name, password and permissions.</summary>
     Private Sub EDITBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
         If CURRENTROW() Is Nothing OrElse Not CHECKDATA() Then Exit Sub
+        Dim FOUND As Integer = BS.Find("USERNAME", TEXT1.Text.Trim)
+        If FOUND >= 0 And FOUND <> BS.Position Then
+            MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         Dim CMD As New SqlCommand
         CMD.CommandText = "UPDATE TUSERS SET USERNAME = @USERNAME, USERPASSWORD = @USERPASSWORD, M1 = @M1, M2 = @M2, BUTTON1 = @BUTTON1, BUTTON2 = @BUTTON2, BUTTON3 = @BUTTON3 WHERE USERNAME = @OLDNAME"
         ADDPARAMETERS(CMD)

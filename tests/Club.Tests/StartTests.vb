@@ -181,4 +181,17 @@ Public Class StartTests
         Assert.Equal(1L, Scalar(Path.Combine(Folder, "CLUBDB.db"), "SELECT COUNT(*) FROM TUSERS"))
     End Sub
 
+    <Fact>
+    Public Sub UserNameTakenIsNotTakenByEdit()
+        Dim users As New frmClubUsers
+        users.Show()
+        CType(Box(users, "NEWBUTTON"), Button).PerformClick()
+        Box(users, "TEXT1").Text = "clerk"
+        Box(users, "TEXT2").Text = "123"
+        CType(Box(users, "SAVEBUTTON"), Button).PerformClick()
+        Box(users, "TEXT1").Text = "admin"
+        Assert.Equal({"تم تسجيل بيانات المستخدم سابقاً"}, Answering(DialogResult.OK, Sub() CType(Box(users, "EDITBUTTON"), Button).PerformClick()))
+        Assert.Equal(1L, Scalar(Path.Combine(Folder, "CLUBDB.db"), "SELECT COUNT(*) FROM TUSERS WHERE USERNAME = 'clerk'"))
+    End Sub
+
 End Class
