@@ -304,9 +304,7 @@ Public Class frmClub3
         ds.Clear()
         da.Fill(ds)
         If ds.Tables(0).Rows.Count > 0 Then
-            ' The code is used as a position, which holds only while C1 codes run 1, 2, 3 in row
-            ' order. For example, code 5 selects index 4.
-            BS.Position = Val(ds.Tables(0).Rows(0).Item(0)) - 1
+            BS.Position = BS.Find("C1", ds.Tables(0).Rows(0).Item(0))
         End If
         da.Dispose()
         con.Close()

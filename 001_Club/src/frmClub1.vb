@@ -397,11 +397,9 @@ Public Class frmClub1
         ds.Clear()
         sqlDataAdapter.Fill(ds)
         If ds.Tables(0).Rows.Count > 0 Then
-            ' Maps the member code to a binding position: code 7 selects row index 6. This holds
-            ' only while codes run 1, 2, 3… in the A1 order that the form loads. Selecting a child
-            ' node searches for its text as a name, so it usually matches nothing and leaves the
-            ' position as it was.
-            BS.Position = Val(ds.Tables(0).Rows(0)(0)) - 1
+            ' Moves to the row holding the found code. Selecting a child node searches for its
+            ' text as a name, so it usually matches nothing and leaves the position as it was.
+            BS.Position = BS.Find("A1", ds.Tables(0).Rows(0)(0))
 
         End If
         sqlDataAdapter.Dispose()

@@ -286,9 +286,7 @@ Public Class frmClub2
         SDS_10.Fill(DS_10)
 
         If DS_10.Tables(0).Rows.Count > 0 Then
-            ' The code minus one is used as the position, e.g. code 7 goes to position 6. This
-            ' matches only while codes run 1, 2, 3 in the load order with no gaps.
-            BS.Position = CInt(Val(DS_10.Tables(0).Rows(0).Item(0))) - 1
+            BS.Position = BS.Find("B1", DS_10.Tables(0).Rows(0).Item(0))
         End If
         SDS_10.Dispose()
         sqlConn.Close()

@@ -271,7 +271,7 @@ Public Class frmClub4
 
             .TEXT5.Text = ds.Tables("TCLUB4").Rows(BS.Position)("D5").ToString
 
-            .TEXT6.Text = ds.Tables("TCLUB4").Rows(BS.Position)("D6").ToString
+            .TEXT6.Value = ds.Tables("TCLUB4").Rows(BS.Position)("D6")
 
             .TEXT7.Text = ds.Tables("TCLUB4").Rows(BS.Position)("D7").ToString
 
@@ -407,10 +407,7 @@ Public Class frmClub4
         SqlDataAdapter2.Fill(ds)
         If ds.Tables(0).Rows.Count > 0 Then
 
-            ' The position is taken as the code minus one, so this only lands on the right row
-            ' while D1 codes run 1, 2, 3 without gaps in ORDER BY D1 order. For example, code 7
-            ' selects position 6.
-            BS.Position = CInt(Val(ds.Tables(0).Rows(0).Item(0)) - 1)
+            BS.Position = BS.Find("D1", ds.Tables(0).Rows(0).Item(0))
 
         End If
 

@@ -338,9 +338,7 @@ Public Class frmClub5
         data_set.Clear()
         data_adapter.Fill(data_set)
         If data_set.Tables(0).Rows.Count > 0 Then
-            ' Position is taken as code minus one, e.g. code 4 goes to row 3. This holds only
-            ' while codes run 1, 2, 3… without gaps.
-            BS.Position = Val(data_set.Tables(0).Rows(0).Item(0)) - 1
+            BS.Position = BS.Find("F1", data_set.Tables(0).Rows(0).Item(0))
         End If
 
         data_adapter.Dispose()

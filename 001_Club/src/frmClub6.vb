@@ -227,7 +227,7 @@ Public Class frmClub6
             .TEXT4.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G4").ToString
             .TEXT5.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G5").ToString
             .TEXT6.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G6").ToString
-            .TEXT7.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G7").ToString
+            .TEXT7.Value = ds.Tables("TCLUB6").Rows(BS.Position).Item("G7")
             .TEXT8.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G8").ToString
             .TEXT9.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G9").ToString
             .TEXT10.Text = ds.Tables("TCLUB6").Rows(BS.Position).Item("G10").ToString
@@ -313,11 +313,9 @@ Public Class frmClub6
         SQLDS.Clear()
         SQLDA.Fill(SQLDS)
         If SQLDS.Tables(0).Rows.Count > 0 Then
-            ' The found G1 value minus one is used as the binding position, which matches the row
-            ' only while subscription numbers run 1, 2, 3 with no gaps in G1 order; e.g. G1 = 7
-            ' selects position 6. The search matches G3 against the clicked node's text, so a
-            ' child node only moves the position when its text equals a G3 value.
-            BS.Position = CInt(Val(SQLDS.Tables(0).Rows(0).Item(0)) - 1)
+            ' The search matches G3 against the clicked node's text, so a child node only moves
+            ' the position when its text equals a G3 value.
+            BS.Position = BS.Find("G1", SQLDS.Tables(0).Rows(0).Item(0))
         End If
         SQLDA.Dispose()
         connection1.Close()

@@ -250,4 +250,38 @@ Public Class ScreensTests
                                            "TEXT8", "مدرسة", "TEXT9", "حلوان", "TEXT10", "حلوان"}, "TEXT3", "TEXT10", blocks:=True)
     End Sub
 
+    ' Issue 17: moving to a member shows his stored birth date, and Edit keeps it.
+    <Fact>
+    Public Sub MemberBirthDateShownAndKeptByEdit()
+        Add(Of frmClub4)("MENU1011", "TEXT3", "الاول", "TEXT6", "25/12/2010")
+        Add(Of frmClub4)("MENU1011", "TEXT3", "الثاني", "TEXT6", "07/11/2012")
+        Dim f As frmClub4 = Open(Of frmClub4)("MENU1011")
+        Press(f, "LASTBUTTON")
+        Assert.Equal("07/11/2012", C(Of Control)(f, "TEXT6").Text)
+        C(Of Control)(f, "TEXT15").Text = "ملاحظة"
+        Press(f, "EDITBUTTON")
+        f.Close()
+        f = Open(Of frmClub4)("MENU1011")
+        Press(f, "LASTBUTTON")
+        Assert.Equal("07/11/2012", C(Of Control)(f, "TEXT6").Text)
+        f.Close()
+    End Sub
+
+    ' Issue 17: after a delete leaves a gap in the codes, a tree node still selects its own record.
+    <Fact>
+    Public Sub TreeSelectsItsRecordAfterDelete()
+        For Each job In {"مهندس", "طبيب", "محاسب"}
+            Add(Of frmClub3)("MENU1010", "TEXT2", job)
+        Next
+        Using d As New Dialogs
+            Dim f As frmClub3 = Open(Of frmClub3)("MENU1010")
+            Press(f, "DELETEBUTTON")
+            Press(f, "LASTBUTTON")
+            Dim tree = C(Of TreeView)(f, "TreeView1")
+            tree.SelectedNode = tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "طبيب")
+            Assert.Equal("2", C(Of Control)(f, "TEXT1").Text)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
