@@ -19,8 +19,9 @@ Public Class ScreensTests
         CultureInfo.CurrentCulture = culture
     End Sub
 
-    ' Answers every message box (Yes, else OK) from a timer, as a user would, keeping their captions, and picks the
-    ' file Pick in a file dialog.
+    ' Answers the topmost modal window from a timer, as a user would: a message box with Yes, else OK, keeping its
+    ' caption; a file dialog with the file Pick, or with Pick's folder first when the dialog refused Pick (Mono's dialog
+    ' does when the folder it opened in is gone). The click runs after the tick, so the timer answers what it raises.
     Private Class Dialogs
         Implements IDisposable
         Public ReadOnly Captions As New List(Of String)
@@ -33,17 +34,17 @@ Public Class ScreensTests
             Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
         End Function
         Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not f.Modal Then Continue For
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).Reverse().Take(1)
                 Dim buttons = All(f).OfType(Of Button)().ToList()
                 Dim b = buttons.FirstOrDefault(Function(x) {"Yes", "Open"}.Contains(x.Text.Replace("&", "")))
                 If f.GetType().Name.Contains("MessageBox") Then
                     Captions.Add(f.Text)
                     If b Is Nothing Then b = buttons.First()
                 Else
-                    All(f).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown).Text = Pick
+                    Dim name = All(f).OfType(Of ComboBox)().First(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
+                    name.Text = If(name.Text = Pick, IO.Path.GetDirectoryName(Pick), Pick)
                 End If
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+                f.BeginInvoke(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty}))
             Next
         End Sub
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -214,6 +215,8 @@ Public Class ScreensTests
         Using b As New Drawing.Bitmap(3, 2)
             b.Save(photo, Drawing.Imaging.ImageFormat.Png)
         End Using
+        ' Mono's file dialog opens in the folder it saved last: here one that is gone, as after a removed checkout.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", IO.Path.Combine(Folder, "gone")})
         Using d As New Dialogs With {.Pick = photo}
             Dim f As frmClub4 = Open(Of frmClub4)("MENU1011")
             Dim picture = C(Of PictureBox)(f, "PictureBox1")
