@@ -253,7 +253,7 @@ Public Class ScreensTests
                                            "TEXT8", "مدرسة", "TEXT9", "حلوان", "TEXT10", "حلوان"}, "TEXT3", "TEXT10", blocks:=True)
     End Sub
 
-    ' Issue 17: moving to a member shows his stored birth date, and Edit keeps it.
+    ' A10: moving to a member shows his stored birth date, and Edit keeps it.
     <Fact>
     Public Sub MemberBirthDateShownAndKeptByEdit()
         Add(Of frmClub4)("MENU1011", "TEXT3", "الاول", "TEXT6", "25/12/2010")
@@ -270,7 +270,7 @@ Public Class ScreensTests
         f.Close()
     End Sub
 
-    ' Issue 17: after a delete leaves a gap in the codes, a tree node still selects its own record.
+    ' A7-A12: after a delete leaves a gap in the codes, a tree node still selects its own record.
     <Fact>
     Public Sub TreeSelectsItsRecordAfterDelete()
         For Each job In {"مهندس", "طبيب", "محاسب"}
