@@ -65,6 +65,14 @@ Public Class frmClubUsers
         Return True
     End Function
 
+    ''' <summary>Whether a user other than the one at position OWN holds the typed name; says so.</summary>
+    Private Function NAMETAKEN(ByVal OWN As Integer) As Boolean
+        Dim FOUND As Integer = BS.Find("USERNAME", TEXT1.Text.Trim)
+        If FOUND < 0 Or FOUND = OWN Then Return False
+        MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+        Return True
+    End Function
+
     ''' <summary>The parameters of a user's row, from the boxes.</summary>
     Private Sub ADDPARAMETERS(ByVal CMD As SqlCommand)
         CMD.Parameters.Add("@USERNAME", SqlDbType.NVarChar, 50).Value = TEXT1.Text.Trim
@@ -88,10 +96,7 @@ Public Class frmClubUsers
 
     Private Sub SAVEBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVEBUTTON.Click
         If Not CHECKDATA() Then Exit Sub
-        If BS.Find("USERNAME", TEXT1.Text.Trim) >= 0 Then
-            MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
-            Exit Sub
-        End If
+        If NAMETAKEN(-1) Then Exit Sub
         Dim CMD As New SqlCommand
         CMD.CommandText = "INSERT INTO TUSERS (USERNAME, USERPASSWORD, M1, M2, BUTTON1, BUTTON2, BUTTON3) VALUES (@USERNAME, @USERPASSWORD, @M1, @M2, @BUTTON1, @BUTTON2, @BUTTON3)"
         ADDPARAMETERS(CMD)
@@ -101,11 +106,7 @@ Public Class frmClubUsers
     ''' <summary>Changes the user chosen in the list: name, password and permissions.</summary>
     Private Sub EDITBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
         If CURRENTROW() Is Nothing OrElse Not CHECKDATA() Then Exit Sub
-        Dim FOUND As Integer = BS.Find("USERNAME", TEXT1.Text.Trim)
-        If FOUND >= 0 And FOUND <> BS.Position Then
-            MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
-            Exit Sub
-        End If
+        If NAMETAKEN(BS.Position) Then Exit Sub
         Dim CMD As New SqlCommand
         CMD.CommandText = "UPDATE TUSERS SET USERNAME = @USERNAME, USERPASSWORD = @USERPASSWORD, M1 = @M1, M2 = @M2, BUTTON1 = @BUTTON1, BUTTON2 = @BUTTON2, BUTTON3 = @BUTTON3 WHERE USERNAME = @OLDNAME"
         ADDPARAMETERS(CMD)
