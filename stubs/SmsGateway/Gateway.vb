@@ -90,11 +90,8 @@ Public Class Gateway
     'as an Arabic SMS gateway does.
     Private Shared Function Decode(ByVal Query As Dictionary(Of String, String), ByVal Key As String) As String
         If Not Query.ContainsKey(Key) Then Return ""
-        Dim Result As New Text.StringBuilder
-        For Each Code In Query(Key).Split(New Char() {"+"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
-            Result.Append(Text.Encoding.GetEncoding(1256).GetString({CByte(Code)}))
-        Next
-        Return Result.ToString
+        Dim Codes As String() = Query(Key).Split(New Char() {"+"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
+        Return Text.Encoding.GetEncoding(1256).GetString(Array.ConvertAll(Codes, Function(Code) CByte(Code)))
     End Function
 
     'The parts of a message, by SmsControl's SmsCount rules; 0 when it is too long.
