@@ -88,7 +88,11 @@ Public Class BlendTypeEditor
                 ' one left after editing.
                 editorService.DropDownControl(myUserControl)
 
-                Return myUserControl.TheSample.ForeColorBlend
+                Try
+                    Return myUserControl.TheSample.ForeColorBlend
+                Finally
+                    myUserControl.Dispose()
+                End Try
             End If
         End If
 
