@@ -141,6 +141,7 @@ Public Class C_Form6
                 Me.classTableAdapter.Fill(Me.clubDataSet47._class)
                 Me.ReportViewer1.RefreshReport()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
         ElseIf "Report 6" = ComboBox1.Text Then
