@@ -43,7 +43,7 @@ Partial Public Class Cform3
                 connect1.Open()
                 dr1 = comm1.ExecuteReader
                 dr1.Read()
-                txt_date_member.Text = dr1.Item(1).ToString
+                txt_date_member.Text = dr1.Item(0).ToString
             Catch ex As Exception
                 connect1.Close()
                 connect2.Close()
@@ -70,7 +70,7 @@ Partial Public Class Cform3
         Dim part As String
         Try
             row_member.Text = 0
-            ID_CUSTOMER.Text = "SELECT * from TBCUSTOMER WHERE ID_CUSTOMER IN ("
+            ID_CUSTOMER.Text = "SELECT * from TBCUSTOMER WHERE ID_CUSTOMER IN (#)"
 
             For Each idx In id_ser.CheckedItems
                 ' Val reads the leading number of the text up to the first space, and String +
@@ -87,7 +87,7 @@ Partial Public Class Cform3
                 part = itemText.Substring(position + Len(separator) - 1)
                 list = list & part & ","
             Next
-            ID_CUSTOMER.Text = ID_CUSTOMER.Text.Trim.Replace("#", list.ToString)
+            ID_CUSTOMER.Text = ID_CUSTOMER.Text.Trim.Replace("#", list.ToString.TrimEnd(","c))
         Catch ex As Exception
         End Try
     End Sub
@@ -155,6 +155,8 @@ Partial Public Class Cform3
                             connect1.Close()
                             SENT.Close()
                         Catch ex As Exception
+                            connect1.Close()
+                            MsgBox(ex.Message, MsgBoxStyle.Critical, "پیام هاتریک")
                         End Try
                     Next
 
@@ -197,8 +199,8 @@ Partial Public Class Cform3
 
         Select Case Calendar
             Case "Jalali"
-                'Translate to Hijri
-                DtFormat.Calendar = New System.Globalization.HijriCalendar()
+                'Translate to Jalali
+                DtFormat.Calendar = New System.Globalization.PersianCalendar()
             Case "Gregorian"
                 'Translate to Georgian
                 DtFormat.Calendar = New System.Globalization.GregorianCalendar()
