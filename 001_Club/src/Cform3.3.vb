@@ -38,7 +38,7 @@ Partial Public Class Cform3
                         Dim line As String = item.Item("").ToString()
                         Dim marker As String = ""
                         Dim position As Integer = InStr(line, marker, CompareMethod.Binary)
-                        number = Mid(line, position + Len(marker) - 1)
+                        number = Mid(line, position + Len(marker))
                         numbers = numbers & number & ""
                     Next
                     ' With no checked items numbers stays Nothing, so ToString throws and the
@@ -51,6 +51,7 @@ Partial Public Class Cform3
                     ' Each comma-separated piece of txtNumbers becomes one recipient.
                     Dim abc As String() = txtNumbers.Text.Split(separator)
 
+                    Form3_In.PhoneNumbers.Clear()
                     Form3_In.PhoneNumbers.AddRange(abc)
                     Form3_In.addPhoneNumber()
 
@@ -76,7 +77,7 @@ Partial Public Class Cform3
                         Dim line As String = item.Item("").ToString()
                         Dim marker As String = ""
                         Dim position As Integer = InStr(line, marker, CompareMethod.Binary)
-                        number = Mid(line, position + Len(marker) - 1)
+                        number = Mid(line, position + Len(marker))
                         numbers = numbers & number & ""
                     Next
                     message = message.Replace("", numbers.ToString())
@@ -111,14 +112,14 @@ Partial Public Class Cform3
                         Dim line As String = item.Item("").ToString()
                         Dim marker As String = ""
                         Dim position As Integer = InStr(line, marker, CompareMethod.Binary)
-                        number = Mid(line, position + Len(marker) - 1)
+                        number = Mid(line, position + Len(marker))
                         numbers = numbers & number & ""
                     Next
                     message = message.Replace("", numbers.ToString())
 
-                    ' Gateway credentials come from cells 12 to 14. A WebException from a failed
-                    ' HTTP status ends up in the Catch.
-                    Dim result As Object = SendGatewaySms(dgSMS.Rows(0).Cells(12).Value.ToString(), dgSMS.Rows(0).Cells(13).Value.ToString(), dgSMS.Rows(0).Cells(14).Value.ToString(), txtNumbers.Text, message.ToString())
+                    ' Gateway credentials come from cells 12 and 13, the validity from cell 14. A
+                    ' WebException from a failed HTTP status ends up in the Catch.
+                    Dim result As Object = SendGatewaySms(dgSMS.Rows(0).Cells(12).Value.ToString(), dgSMS.Rows(0).Cells(13).Value.ToString(), message.ToString(), txtNumbers.Text, dgSMS.Rows(0).Cells(14).Value.ToString())
 
                     ' A reply other than these two strings leaves the counter and status
                     ' unchanged.
@@ -126,8 +127,7 @@ Partial Public Class Cform3
                         NgNbr.Text = NgNbr.Text + 1
                         lblStatus.Text = "Gửi tin nhắn thành công"
                     ElseIf result = "ERROR" Then
-                        NgNbr.Text = NgNbr.Text + 1
-                        lblStatus.Text = "Gửi tin nhắn thành công"
+                        lblStatus.Text = "Gửi tin nhắn thất bại"
                     End If
 
                     unreadOnlytxt()
@@ -136,6 +136,7 @@ Partial Public Class Cform3
 
                 btnSend.Enabled = True
             Catch ex As Exception
+                btnSend.Enabled = True
                 ' Shown for any exception here, whatever its source.
                 MsgBox("Không lấy dữ liệu được từ SQL Server")
             End Try
@@ -202,9 +203,8 @@ Partial Public Class Cform3
         Dim Response As WebResponse
         Dim strId As String
 
-        ' Values fill the fields by position, not by name. The provider value is added without URL
-        ' encoding.
-        data = "cmd=sendmsg&productId=" & WebUtility.UrlEncode(maThamChieu) & "&accesscode=" & WebUtility.UrlEncode(accesscode) & "&message=" & WebUtility.UrlEncode(contacts) & "&contacts=" & provider & "&validity=" & WebUtility.UrlEncode(Trim(Validity))
+        ' Values fill the fields by position, not by name. Every value is URL encoded.
+        data = "cmd=sendmsg&productId=" & WebUtility.UrlEncode(maThamChieu) & "&accesscode=" & WebUtility.UrlEncode(accesscode) & "&message=" & WebUtility.UrlEncode(contacts) & "&contacts=" & WebUtility.UrlEncode(provider) & "&validity=" & WebUtility.UrlEncode(Trim(Validity))
 
         ' Create a new WebRequest object from the address.
         Dim Request As WebRequest = WebRequest.Create("https://www.sendit.vn/gateway/smsapi.jsp?" & data)
@@ -222,7 +222,9 @@ Partial Public Class Cform3
         Request.ContentLength = byteData.Length
 
         ' Get the request stream.
+        Response = Nothing
         postStream = Request.GetRequestStream()
+        Try
 
         ' Write the data to the request stream.
         postStream.Write(byteData, 0, byteData.Length)
@@ -243,16 +245,17 @@ Partial Public Class Cform3
         strId = myStreamReader.ReadToEnd()
         myStreamReader.Close()
 
-        ' Clean up the streams and the response.
-        postStream.Close()
-        Response.Close()
-
         ' An empty reply body falls back to the status description.
         If Len(strId) > 0 Then
             result = strId
         Else
             result = DirectCast(Response, HttpWebResponse).StatusDescription
         End If
+        Finally
+            ' Clean up the streams and the response.
+            postStream.Close()
+            If Response IsNot Nothing Then Response.Close()
+        End Try
         Return result
     End Function
 
