@@ -67,6 +67,8 @@ Partial Public Class Cform3
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            cn.Close()
         End Try
 
     End Sub
@@ -98,7 +100,7 @@ Partial Public Class Cform3
     End Sub
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyEventArgs)
         Dim row As Integer
-        If Me.DataGridView1.Text = "" Then
+        If Me.DataGridView1.CurrentCell Is Nothing OrElse Convert.ToString(Me.DataGridView1.CurrentCell.Value) = "" Then
             Exit Sub
         End If
         If e.KeyCode = Keys.F5 Then
@@ -107,7 +109,7 @@ Partial Public Class Cform3
         If e.KeyCode = Keys.Enter Then
             ' Keeps the text up to and including the first hyphen, so "12-Name" gives "12-". With
             ' no hyphen, IndexOf is -1 and the result is empty.
-            Me.Textbox1.Text = Me.DataGridView1.Text.ToString.Substring(0, Me.DataGridView1.Text.ToString.IndexOf("-") + 1)
+            Me.Textbox1.Text = Convert.ToString(Me.DataGridView1.CurrentCell.Value).Substring(0, Convert.ToString(Me.DataGridView1.CurrentCell.Value).IndexOf("-") + 1)
             Me.TextBox6.Text = ""
             Me.Messeg2.Text = ""
 
