@@ -26,14 +26,15 @@ Public Class Corm6
     End Sub
 
     Private Sub PasteClipboard()
+        Dim allowAddRows As Boolean = Me.datagrid.AllowUserToAddRows
         Try
             Dim r As String() = Clipboard.GetText(TextDataFormat.Text).Split(New String() {Chr(13) & Chr(10)}, StringSplitOptions.None)
 
             Dim currentRowIndex As Integer = If(Me.datagrid.CurrentRow IsNot Nothing, Me.datagrid.CurrentRow.Index, 0)
             Dim currentColumnIndex As Integer = If(Me.datagrid.CurrentCell IsNot Nothing, Me.datagrid.CurrentCell.ColumnIndex, 0)
 
-            ' Hides the blank new-row line so Rows.Count counts data rows only, and it stays
-            ' hidden afterwards.
+            ' Hides the blank new-row line so Rows.Count counts data rows only, and it is
+            ' restored afterwards.
             Me.datagrid.AllowUserToAddRows = False
 
             For i As Integer = 0 To r.Length - 1 'Get The Array (Row by Row)
@@ -57,6 +58,9 @@ Public Class Corm6
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            Me.datagrid.AllowUserToAddRows = allowAddRows
         End Try
 
     End Sub
