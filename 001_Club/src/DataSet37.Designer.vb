@@ -163,7 +163,6 @@ Public Class DataSet37
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitClass()
-        Me.DataSetName = ""
         Me.Prefix = ""
         Me.Namespace = ""
         Me.EnforceConstraints = true
