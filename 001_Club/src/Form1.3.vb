@@ -44,9 +44,12 @@ Partial Public Class Form1
                     Age.MdiParent = Me
                     Age.Show()
                 End If
+                MyReader.Close()
 
             Catch ex As Exception
 
+            Finally
+                MyConnection.Dispose()
             End Try
             Try
                 Try
@@ -119,8 +122,11 @@ Partial Public Class Form1
                     Reminder.BringToFront()
                     Reminder.Activate()
                 End If
+                MyReader2.Close()
             Catch ex As Exception
 
+            Finally
+                MyConnection2.Dispose()
             End Try
 
             UpdateSystemModuleTable(Me, Me.ProgressBar1)
