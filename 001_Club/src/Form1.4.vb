@@ -80,13 +80,13 @@ Partial Public Class Form1
                     ' Parts are closed only when the first column's date has reached the reference
                     ' date; otherwise both connections are closed and nothing changes.
                     If CDate(dr(0).ToString) >= dtte Then
+                        Dim cnAccess1 As OleDbConnection = Nothing
+                        Dim dr2 As OleDbDataReader = Nothing
                         Try
-                            Dim cnAccess1 As OleDbConnection
                             Dim cmAccess1 As OleDbCommand
                             cnAccess1 = New OleDbConnection
                             cmAccess1 = New OleDbCommand
                             cnAccess1.ConnectionString = strConnectionString
-                            Dim dr2 As OleDbDataReader
                             Dim cnAccess3 As New OleDbConnection(strConnectionString)
                             With cmAccess1
                                 .Connection = cnAccess1
@@ -95,7 +95,8 @@ Partial Public Class Form1
                             ' The # marks make Access treat the values as date literals; a part
                             ' matches when it starts by the reference date and ends on or after
                             ' the session date.
-                            cmAccess1.CommandText = "select  name2  from partsin where start<= " & "#" & dtte & "#" & " and end>=  " & "#" & CDate(dr(0).ToString) & "#" & _
+                            cmAccess1.CommandText = "select  name2  from partsin where start<= " & "#" & dtte.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#" & _
+                                                    " and end>=  " & "#" & CDate(dr(0).ToString).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#" & _
                                                     " and patno="
                             cnAccess1.Open()
                             dr2 = cmAccess1.ExecuteReader
@@ -118,7 +119,7 @@ Partial Public Class Form1
                                 cnAccess2.Close()
                                 cnAccess2.Open()
                                 cnAccess.Open()
-                                cmAccess.CommandText = "update partsin set compl=" & CStr("True") & ",end=" & "#" & CStr(CDate(ds.Rows(i).Cells(0).Value.ToString)) & "#"
+                                cmAccess.CommandText = "update partsin set compl=" & CStr("True") & ",end=" & "#" & CDate(ds.Rows(i).Cells(0).Value.ToString).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#"
                                 Try
                                     ' A failure on one row is ignored so the remaining rows are
                                     ' still updated.
@@ -152,6 +153,11 @@ Partial Public Class Form1
                             cnAccess2.Close()
                         Catch exp As Exception
                             MsgBox(exp.Message)
+                            If dr2 IsNot Nothing Then dr2.Close()
+                            If cnAccess1 IsNot Nothing Then cnAccess1.Close()
+                            If dr IsNot Nothing Then dr.Close()
+                            cnAccess.Close()
+                            cnAccess2.Close()
                         End Try
                     Else
                         cnAccess.Close()
