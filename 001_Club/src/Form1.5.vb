@@ -29,6 +29,7 @@ Partial Public Class Form1
             closeconnection(con)
 
         Catch ex As Exception
+            con.Dispose()
             Using con3 As New OleDbConnection((getconstring))
                 Dim cm3 As New OleDbCommand("", con3)
                 openconnection(con3)
@@ -42,11 +43,12 @@ Partial Public Class Form1
                     Try
                         ' A separate connection is used because the reader is still open on con3
                         ' until after this block.
-                        Dim con4 As New OleDbConnection((getconstring))
+                        Using con4 As New OleDbConnection((getconstring))
                         Dim cm4 As New OleDbCommand("", con4)
                         openconnection(con4)
                         cm4.ExecuteNonQuery()
                         closeconnection(con4)
+                        End Using
                     Catch ex1 As Exception
                     End Try
                 End If
@@ -178,19 +180,21 @@ Partial Public Class Form1
         ' the second runs even if the first fails.
         If Not DoesFieldExist("", "") Then
             Try
-                Dim con As New OleDbConnection((getconstring))
+                Using con As New OleDbConnection((getconstring))
                 Dim cmd As New OleDbCommand("", con)
                 openconnection(con)
                 cmd.ExecuteNonQuery()
                 closeconnection(con)
+                End Using
             Catch ex As Exception
             End Try
             Try
-                Dim con1 As New OleDbConnection((getconstring))
+                Using con1 As New OleDbConnection((getconstring))
                 Dim cm1 As New OleDbCommand("", con1)
                 openconnection(con1)
                 cm1.ExecuteNonQuery()
                 closeconnection(con1)
+                End Using
             Catch ex As Exception
             End Try
         End If
@@ -221,6 +225,7 @@ Partial Public Class Form1
             cmd.ExecuteNonQuery()
             closeconnection(con)
         Catch ex As Exception
+            con.Dispose()
         End Try
 
         con1 = New OleDbConnection((getconstring))
@@ -230,6 +235,7 @@ Partial Public Class Form1
             cm1.ExecuteNonQuery()
             closeconnection(con1)
         Catch ex As Exception
+            con1.Dispose()
         End Try
 
         con2 = New OleDbConnection((getconstring))
@@ -239,6 +245,7 @@ Partial Public Class Form1
             cm2.ExecuteNonQuery()
             closeconnection(con2)
         Catch ex As Exception
+            con2.Dispose()
         End Try
 
         Dim reportfrm = New Maintenance
