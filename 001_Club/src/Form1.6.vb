@@ -68,7 +68,6 @@ Partial Public Class Form1
     ''' The prompt defaults to No (Button2), so pressing Enter keeps the entry.
     ''' </summary>
     Private Sub delete_Click_menu(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        delete1()
         If MessageBox.Show("Are you sure you want Delete This Item From Customer?", "Admin", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             delete1()
             MsgBox("Data Deleted")
@@ -166,9 +165,11 @@ Partial Public Class Form1
                         dbExecute(birdCmd2)
                         dbDisconnect(birdConnetor2)
                     Catch ex2 As Exception
+                        birdConnetor2.Dispose()
                     End Try
 
                 Catch ex As Exception
+                    birdConnetor.Dispose()
                     ' Reached only when the first customer delete throws; it retries the same
                     ' cutoff with the "Delete *" form on a new connection.
                     Dim birdConnetor3 As New OleDbConnection(s)
@@ -179,6 +180,9 @@ Partial Public Class Form1
                         dbExecute(birdCmd3)
                         dbDisconnect(birdConnetor3)
                     Catch ex1 As Exception
+                        birdConnetor3.Dispose()
+                        MsgBox(ex1.Message)
+                        Exit Sub
                     End Try
                 End Try
 
@@ -186,7 +190,7 @@ Partial Public Class Form1
                 ' Opens HKCU\Software for writing; the value name comes from Get_URL.
                 myRegistry = Registry.CurrentUser.OpenSubKey("Software", True)
                 ' The stored text wraps the user name in commas, so a user named abc is stored as
-                ' ",abc,". This runs even when the deletes above failed.
+                ' ",abc,". This runs only once one of the customer deletes above has succeeded.
                 myRegistry.SetValue(Get_URL, "," & Get_Username & ",")
 
 
@@ -222,9 +226,11 @@ Partial Public Class Form1
                     dbExecute(birdCmd2)
                     dbDisconnect(birdConnetor2)
                 Catch ex2 As Exception
+                    birdConnetor2.Dispose()
                 End Try
 
             Catch ex As Exception
+                birdConnetor.Dispose()
                 Dim birdConnetor3 As New OleDbConnection(s)
                 Dim birdCmd3 As OleDbCommand
                 Try
@@ -234,19 +240,21 @@ Partial Public Class Form1
                     dbExecute(birdCmd3)
                     dbDisconnect(birdConnetor3)
                 Catch ex1 As Exception
+                    birdConnetor3.Dispose()
                 End Try
             End Try
 
             Dim myRegistry As RegistryKey
             myRegistry = Registry.CurrentUser.OpenSubKey("Software", True)
-            ' DeleteValue throws when the value is missing, so the outer catch skips the message
-            ' and nothing is shown.
+            ' DeleteValue throws when the value is missing, so the outer catch skips the completion
+            ' message and shows the error instead.
             myRegistry.DeleteValue(Get_URL)
 
 
             myRegistry.Close()
             MsgBox("Reset Complete!")
         Catch ex3 As Exception
+            MsgBox(ex3.Message)
         End Try
 
     End Sub
