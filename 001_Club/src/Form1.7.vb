@@ -28,11 +28,11 @@ Partial Public Class Form1
 
             cn.Close()
         Catch ex As Exception
-            ' Any failure opening the database or deleting still shows the import screen, but
-            ' MdiParent is not assigned on this path.
+            ' Any failure opening the database or deleting is reported, and the import screen
+            ' still opens inside this window.
+            cn.Close()
             Dim f1 As New Form
-            Importdatabasefromanotherdevice.Show()
-            Exit Sub
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
         Dim f11 As New Form
         Importdatabasefromanotherdevice.MdiParent = Me
