@@ -2,6 +2,7 @@ Public Class Form13
 
     Private Declare Function WriteProfileStringA Lib "kernel32" (ByVal p1 As String, ByVal p2 As String, ByVal p3 As String) As Long
     Private Declare Function SendMessageA Lib "user32" (ByVal hWnd As Long, ByVal wMsg As Long, ByVal wParam As Long, ByVal lParam As String) As Long
+    Private Declare Unicode Function SetDefaultPrinterApi Lib "winspool.drv" Alias "SetDefaultPrinterW" (ByVal pszPrinter As String) As Boolean
 
     Private Sub Form13_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim MyFrm As New Form
@@ -56,9 +57,11 @@ Public Class Form13
             ' The entry has the form name,driver,port; with empty driver and port, "P1" becomes
             ' "P1,,".
             DeviceLine = PrinterName & "," & DriverName & "," & PrinterPort
-            ' Writes the device entry of the Windows section of the user profile, so the chosen
-            ' printer becomes the system default.
+            ' Writes the device entry of the Windows section of the user profile; the spooler call
+            ' then stores the full entry and announces the change, so the chosen printer becomes
+            ' the system default.
             Call WriteProfileStringA("Windows", "Device", DeviceLine)
+            Call SetDefaultPrinterApi(PrinterName)
         Catch ex As Exception
         End Try
     End Sub
