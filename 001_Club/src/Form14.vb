@@ -24,7 +24,10 @@ Public Class Form14
 
                 ' Sets the Device key in the profile's windows section, which Windows reads as the
                 ' default printer.
-                WriteString("windows", "Device", cboPrinter.SelectedItem)
+                Dim sbDevice As New System.Text.StringBuilder(256)
+                GetProfileString("Devices", CStr(cboPrinter.SelectedItem), "", sbDevice, sbDevice.Capacity)
+                WriteString("windows", "Device", CStr(cboPrinter.SelectedItem) & "," & sbDevice.ToString())
+                SetDefaultPrinterApi(CStr(cboPrinter.SelectedItem))
 
             End If
             ' Hiding does not raise FormClosed, so Form6 is shown here.
@@ -43,6 +46,18 @@ Public Class Form14
     (ByVal lpszSection As String, _
     ByVal lpszKeyName As String, _
     ByVal lpszString As String) As Long
+
+    Private Declare Function GetProfileString Lib "kernel32" _
+    Alias "GetProfileStringA" _
+    (ByVal lpAppName As String, _
+    ByVal lpKeyName As String, _
+    ByVal lpDefault As String, _
+    ByVal lpReturnedString As System.Text.StringBuilder, _
+    ByVal nSize As Integer) As Integer
+
+    Private Declare Unicode Function SetDefaultPrinterApi Lib "winspool.drv" _
+    Alias "SetDefaultPrinterW" _
+    (ByVal pszPrinter As String) As Boolean
 
     Private Declare Function SendMessage Lib "user32" _
     Alias "SendMessageA" _
