@@ -51,7 +51,7 @@ Partial Public Class Form2
             i = 1
             MsgBox(ate.ToShortTimeString)
             MsgBox(Now.ToShortTimeString)
-            If ate.ToShortTimeString < Now.ToShortTimeString Then
+            If New TimeSpan(ate.Hour, ate.Minute, 0) < New TimeSpan(Now.Hour, Now.Minute, 0) Then
                 i = 3
             End If
             cmd.CommandText = "" & id & "" & i & ""
@@ -106,6 +106,9 @@ Partial Public Class Form2
                             My.Computer.Audio.Play(My.Resources.sound_error, AudioPlayMode.Background)
                     End Select
                 Next
+            Finally
+                cn.Close()
+                con.Close()
             End Try
         End If
     End Sub
