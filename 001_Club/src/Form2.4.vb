@@ -39,18 +39,20 @@ Partial Public Class Form2
                 cbkNuocNgot.Text = reader(4).ToString()
                 reader.Close()
             Catch ex As Exception
-                reader.Close()
+                If reader IsNot Nothing Then reader.Close()
                 tcpconnect.Close()
 
             End Try
 
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             tcpconnect.Close()
         Catch ex As OleDb.OleDbException
 
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             tcpconnect.Close()
 
+        Finally
+            connection.Close()
         End Try
 
     End Sub
@@ -254,13 +256,17 @@ Partial Public Class Form2
     ''' keeps it from ending the process.
     ''' </summary>
     Public Sub a4()
-        Try
-            Render(Me.ReportViewer1.LocalReport)
-            PrintReport()
-        Catch ex As Exception
+        SyncLock m_printLock
+            Try
+                Render(Me.ReportViewer1.LocalReport)
+                PrintReport()
+            Catch ex As Exception
 
-        End Try
+            End Try
+        End SyncLock
     End Sub
+
+    Private ReadOnly m_printLock As New Object()
 
     Private Sub Render(ByVal report As LocalReport)
         Try
@@ -292,7 +298,8 @@ Partial Public Class Form2
                 stream.Position = 0
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Throw
         End Try
     End Sub
 
