@@ -14,7 +14,7 @@ Partial Public Class Form2
         Try
             ' PagesCounter picks the stream for this page; Print resets it to 0, so each PrintPage
             ' event draws the next stream in order.
-            Dim metafile As New Metafile(StreamsList(PagesCounter))
+            Using metafile As New Metafile(StreamsList(PagesCounter))
             Dim destRect As Rectangle
             Dim pageRect As Rectangle
             pageRect = e.PageBounds
@@ -26,10 +26,12 @@ Partial Public Class Form2
             ' Paint white first so transparent areas of the metafile print as white.
             e.Graphics.FillRectangle(Brushes.White, destRect)
             e.Graphics.DrawImage(metafile, destRect)
+            End Using
             PagesCounter += 1
             ' PrintPage keeps firing until every stream has been drawn once.
             e.HasMorePages = (PagesCounter < StreamsList.Count)
         Catch ex As Exception
+            win.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -42,6 +44,7 @@ Partial Public Class Form2
                 If Not PrintDoc.PrinterSettings.IsValid Then
                     Throw New Exception("Error, 0x0059")
                 End If
+                RemoveHandler PrintDoc.PrintPage, AddressOf DrawStream
                 AddHandler PrintDoc.PrintPage, AddressOf DrawStream
                 ' Must be reset before Print, or a repeat print starts past the last stream.
                 PagesCounter = 0
@@ -51,6 +54,7 @@ Partial Public Class Form2
             End If
 
         Catch ex As Exception
+            win.MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -67,6 +71,7 @@ Partial Public Class Form2
         con.ConnectionString = SmsControl1.get_club_ConnectionString
         con.Open()
         Try
+            dt = New DataTable
             ds.Tables.Add(dt)
             Dim da As New OleDbDataAdapter("", con)
             da.Fill(dt)
@@ -86,6 +91,10 @@ Partial Public Class Form2
 
             SmsControl1.Dispose_connection(con)
         Catch ex As Exception
+            ProgressBar1.Visible = False
+            win.MessageBox.Show(ex.Message)
+        Finally
+            con.Dispose()
         End Try
     End Sub
 
