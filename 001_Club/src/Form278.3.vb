@@ -93,6 +93,8 @@ Partial Public Class Form278
                 My.Computer.Audio.Play(My.Resources.SuccessSound, AudioPlayMode.Background)
 
             Catch ex As OleDbException
+                cn.Close()
+                cn1.Close()
                 ' Each provider error is checked by its SQLState as a string. Only the 3022 branch
                 ' still shows the member's details, so staff see who was scanned even though the
                 ' record was refused.
@@ -256,14 +258,16 @@ Partial Public Class Form278
 
             Catch ex As Exception
 
-                r.Close()
+                If r IsNot Nothing Then r.Close()
                 cn1.Close()
             End Try
-            r.Close()
+            If r IsNot Nothing Then r.Close()
+            cn.Close()
             cn1.Close()
 
         Catch ex As OleDbException
-            r.Close()
+            If r IsNot Nothing Then r.Close()
+            cn.Close()
             cn1.Close()
         End Try
 
@@ -305,15 +309,17 @@ Partial Public Class Form278
 
             Catch ex As Exception
 
-                r.Close()
+                If r IsNot Nothing Then r.Close()
                 cn1.Close()
             End Try
-            r.Close()
+            If r IsNot Nothing Then r.Close()
+            cn.Close()
             cn1.Close()
 
         Catch ex As OleDbException
 
-            r.Close()
+            If r IsNot Nothing Then r.Close()
+            cn.Close()
             cn1.Close()
         End Try
 
