@@ -26,7 +26,7 @@ Partial Public Class Form278
             Dim data As OleDbDataReader = cmd.ExecuteReader()
             data.Read()
             If data.HasRows Then
-                If data.Item(1).ToString = sysdate.Date Then
+                If data.Item(0).ToString = sysdate.Date Then
                     conn.Close()
                     data.Close()
                     conn2.Close()
@@ -45,6 +45,9 @@ Partial Public Class Form278
                         cmd.CommandText = "INSERT INTO DailyTBL(TDate,TYPE) VALUES('" & sysdate.ToShortDateString & "',8)"
                         data = cmd.ExecuteReader
                         data.Read()
+                        data.Close()
+                        conn.Close()
+                        conn2.Close()
                     Catch ex As Exception
                     End Try
                 End If
@@ -59,6 +62,9 @@ Partial Public Class Form278
                     cmd.CommandText = "INSERT INTO DailyTBL(TDate,TYPE) VALUES('" & sysdate.ToShortDateString & "',8)"
                     data = cmd.ExecuteReader
                     data.Read()
+                    data.Close()
+                    conn.Close()
+                    conn2.Close()
                 Catch ex As Exception
                 End Try
             End If
@@ -102,6 +108,8 @@ Partial Public Class Form278
             data = cmd.ExecuteReader
             data.Read()
             sd = CType(data.Item("max"), Object)
+            data.Close()
+            conn.Close()
         Catch ex As Exception
         End Try
         Return sd
@@ -179,22 +187,25 @@ Partial Public Class Form278
                 stream.Position = 0
             Next
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
     Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim adjustedRect As Rectangle
         Try
-            Dim pagesize As New Metafile(m_streams(m_currentPageIndex))
+            Using pagesize As New Metafile(m_streams(m_currentPageIndex))
             ' Shifting by the hard margins lines the image up with the physical paper edge instead
             ' of the printable area.
             adjustedRect = New Rectangle(e.PageBounds.Left - CInt(e.PageSettings.HardMarginX), e.PageBounds.Top - CInt(e.PageSettings.HardMarginY), e.PageBounds.Width, e.PageBounds.Height)
             e.Graphics.FillRectangle(Brushes.White, adjustedRect)
             e.Graphics.DrawImage(pagesize, adjustedRect)
+            End Using
             m_currentPageIndex = m_currentPageIndex + 1
             ' Printing continues until every stored page has been drawn.
             e.HasMorePages = (m_currentPageIndex < m_streams.Count)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -207,6 +218,7 @@ Partial Public Class Form278
             If Not printDoc.PrinterSettings.IsValid Then
                 Throw New Exception("")
             End If
+            RemoveHandler printDoc.PrintPage, AddressOf PrintPage
             AddHandler printDoc.PrintPage, AddressOf PrintPage
             ' Printing starts again from the first page on every call.
             m_currentPageIndex = 0
@@ -242,6 +254,8 @@ Partial Public Class Form278
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
