@@ -12,6 +12,7 @@ Partial Public Class Form278
     ''' </summary>
     Sub change()
         Dim a As String
+        Dim old As Image = PictureBox3.Image
         Try
             If TextBox3.Text = "" Then
                 PictureBox3.Image = PictureBox3.ErrorImage
@@ -29,6 +30,7 @@ Partial Public Class Form278
             PictureBox3.Image = PictureBox3.ErrorImage
             PictureBox3.Refresh()
         End Try
+        If old IsNot Nothing AndAlso old IsNot PictureBox3.Image AndAlso old IsNot PictureBox3.ErrorImage Then old.Dispose()
     End Sub
 #End Region
 #Region " Form278_Activated"
