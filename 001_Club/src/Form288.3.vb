@@ -80,6 +80,8 @@ Partial Public Class Form288
                 getDataID(id)
                 My.Computer.Audio.Play(My.Resources.ok, AudioPlayMode.Background)
             Catch ex As OleDbException
+                connect.Close()
+                conwork.Close()
                 Dim i As Integer
                 ' Every error in the collection updates the label and plays a sound, so the last
                 ' error decides the message shown.
@@ -209,13 +211,15 @@ Partial Public Class Form288
                 lblinfo.Text = reader(4).ToString
                 reader.Close()
             Catch ex As Exception
-                reader.Close()
+                If reader IsNot Nothing Then reader.Close()
                 conwork.Close()
             End Try
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
+            connect.Close()
             conwork.Close()
         Catch ex As OleDbException
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
+            connect.Close()
             conwork.Close()
         End Try
     End Sub
