@@ -38,14 +38,16 @@ Partial Public Class Form288
 
                 dr.Close()
             Catch ex As Exception
-                dr.Close()
+                If dr IsNot Nothing Then dr.Close()
                 cn1.Close()
             End Try
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             cn1.Close()
+            cn.Close()
         Catch ex As OleDbException
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             cn1.Close()
+            cn.Close()
         End Try
     End Sub
 
@@ -97,6 +99,9 @@ Partial Public Class Form288
                 End Try
             End If
         Catch ex As Exception
+        Finally
+            cn.Close()
+            cn1.Close()
 
         End Try
     End Sub
@@ -125,7 +130,10 @@ Partial Public Class Form288
             Dim t As Integer = 0
             dr.Read()
             printerName = CStr(dr(""))
+            dr.Close()
         Catch ex As Exception
+        Finally
+            cn.Close()
 
         End Try
         Return printerName
@@ -232,6 +240,7 @@ Partial Public Class Form288
                 stream.Position = 0
             Next
         Catch ex As Exception
+            Throw
 
         End Try
 
@@ -241,7 +250,7 @@ Partial Public Class Form288
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
         Try
             ' Load each stream (each page) and print it
-            Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
+            Using pageImage As New Metafile(m_streams(m_currentPageIndex))
 
             ' Adjust rendering area for margin
             Dim adj As Rectangle = New Rectangle(ev.PageBounds.Left - CInt(ev.PageSettings.HardMarginX), ev.PageBounds.Top - CInt(ev.PageSettings.HardMarginY), ev.PageBounds.Width, ev.PageBounds.Height)
@@ -249,12 +258,14 @@ Partial Public Class Form288
             ' white.
             ev.Graphics.FillRectangle(Brushes.White, adj)
             ev.Graphics.DrawImage(pageImage, adj)
+            End Using
             ' Prepare for the next page. Make sure we haven't hit the end.
             m_currentPageIndex += 1
             ' Printing continues only while an unprinted stream remains. After the last page,
             ' HasMorePages is False and the job ends.
             ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
@@ -271,6 +282,7 @@ Partial Public Class Form288
             If Not pD.PrinterSettings.IsValid Then
                 Throw New Exception("")
             End If
+            RemoveHandler pD.PrintPage, AddressOf PrintPage
             AddHandler pD.PrintPage, AddressOf PrintPage
             ' The page counter restarts at zero so every print job begins with the first rendered
             ' page.
@@ -280,6 +292,7 @@ Partial Public Class Form288
             ' and outputted to the printer
             pD.Print()
         Catch ex As Exception
+            Throw
 
         End Try
     End Sub
