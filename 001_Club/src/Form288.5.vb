@@ -20,6 +20,8 @@ Partial Public Class Form288
         ' Only failures after the connection is opened are reported here, as a message box. The
         ' progress bar then stays visible.
         Try
+            qVuTGvyyBE = New DataTable
+            n47T4iPbl6 = New DataSet
             n47T4iPbl6.Tables.Add(qVuTGvyyBE)
             Call New OleDbDataAdapter("SELECT mokalfat.moid, mokalfat.mo, mokalfat.date1, mokalfat.time1, mokalfat.masse, mokalfat.kol, mokalfat.meghdar, mokalfat.henke, mokalfat.masul FROM mokalfat", oleConnect).Fill(qVuTGvyyBE)
             ' Old suggestions are cleared first so that running this again does not list them
@@ -41,6 +43,7 @@ Partial Public Class Form288
             CloseConnection(oleConnect)
         Catch ex As Exception
             MsgBox(ex.Message)
+            CloseConnection(oleConnect)
         End Try
 
     End Sub
@@ -55,6 +58,7 @@ Partial Public Class Form288
         End Try
     End Sub
     Public Sub change()
+        Dim old As Image = Me.PictureBox3.Image
 
 
         Try
@@ -76,6 +80,7 @@ Partial Public Class Form288
             Me.PictureBox3.Image = Me.PictureBox3.ErrorImage
             Me.PictureBox3.Refresh()
         End Try
+        If old IsNot Nothing AndAlso old IsNot Me.PictureBox3.Image AndAlso old IsNot Me.PictureBox3.ErrorImage Then old.Dispose()
     End Sub
 
     Private Sub Form288_Load(sender As System.Object, e As System.EventArgs)
