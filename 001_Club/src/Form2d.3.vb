@@ -95,6 +95,8 @@ Partial Public Class Form2d
                     ' Any returned row takes the success path. No rows shows the error colours
                     ' and enables Save.
                     If dr.HasRows Then
+                        lblid_status.ForeColor = Color.Green
+                        lblid_status.BackColor = Color.White
                         lblid_status.Text = DecodeText(153410)
                         txt_cash.Text = ""
                         btnSave.Enabled = False
@@ -112,6 +114,9 @@ Partial Public Class Form2d
                         btnSave.Enabled = True
                         Button1.Enabled = False
                         My.Computer.Audio.Play(My.Resources.sound_error, AudioPlayMode.Background)
+                        dr.Close()
+                        con.Close()
+                        con2.Close()
                     End If
 
                     getDatacome()
@@ -119,6 +124,15 @@ Partial Public Class Form2d
                     ' If.
                     Exit Sub
                 Catch ex As Exception
+                    con.Close()
+                    con2.Close()
+                    lblid_status.BackColor = Color.White
+                    lblid_status.ForeColor = Color.Red
+                    lblid_status.Text = DecodeText(151004)
+                    btnSave.Enabled = True
+                    Button1.Enabled = False
+                    My.Computer.Audio.Play(My.Resources.sound_error, AudioPlayMode.Background)
+                    Exit Sub
                 End Try
             Else
                 ' In the other cashier modes this statement runs first, and then the shared
@@ -148,6 +162,8 @@ Partial Public Class Form2d
             My.Computer.Audio.Play(My.Resources.sound_ok, AudioPlayMode.Background)
 
         Catch ex As OleDbException
+            con.Close()
+            con2.Close()
             ' OleDbException cases are told apart by exact message text. Any other message
             ' falls to the generic branch.
             If ex.Message = DecodeText(153522) Then
@@ -237,7 +253,7 @@ Partial Public Class Form2d
 
             lblScore_user.Text = row(8).ToString
 
-            row_id.Close()
+            If row_id IsNot Nothing Then row_id.Close()
             con_id.Close()
             con2.Close()
 
