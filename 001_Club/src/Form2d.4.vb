@@ -36,6 +36,10 @@ Partial Public Class Form2d
 
                 dataread.Close()
             Catch ex As Exception
+                Me.TextBox2.Text = ""
+                Me.txtmemid.Text = ""
+                Me.txtnokk.Text = ""
+                Me.txtnama.Text = ""
                 dataread.Close()
 
                 conn2.Close()
@@ -44,9 +48,9 @@ Partial Public Class Form2d
 
             dataread.Close()
 
-            conn2.Close()
+            conn.Close()
         Catch oleEx As OleDbException
-            dataread.Close()
+            If dataread IsNot Nothing Then dataread.Close()
 
             conn2.Close()
         End Try
@@ -87,9 +91,9 @@ Partial Public Class Form2d
             End Try
 
             dataread.Close()
-            conn2.Close()
+            conn.Close()
         Catch oleEx As OleDbException
-            dataread.Close()
+            If dataread IsNot Nothing Then dataread.Close()
 
             conn2.Close()
         End Try
@@ -137,7 +141,13 @@ Partial Public Class Form2d
                         comm.CommandText = "update transaksi_reg set petugas='' where nomor_anggota=''"
                         dataread = comm.ExecuteReader
                         dataread.Read()
+                        dataread.Close()
+                        conn.Close()
+                        conn2.Close()
                     Catch ex2 As Exception
+                        conn.Close()
+                        conn2.Close()
+                        MessageBox.Show(ex2.Message)
                     End Try
 
                 End If
@@ -154,11 +164,17 @@ Partial Public Class Form2d
                     comm.CommandText = ""
                     dataread = comm.ExecuteReader
                     dataread.Read()
+                    dataread.Close()
+                    conn.Close()
+                    conn2.Close()
                 Catch ex2 As Exception
                 End Try
             End If
 
         Catch ex As Exception
+            If dataread IsNot Nothing Then dataread.Close()
+            conn.Close()
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -183,7 +199,10 @@ Partial Public Class Form2d
             ' Val takes the leading numeric part of the value's text and gives 0 when there is
             ' none. If any step fails, the function returns Nothing.
             getnumber = Val(dataread(""))
+            dataread.Close()
+            conn.Close()
         Catch ex As Exception
+            conn.Close()
         End Try
 
     End Function
@@ -238,10 +257,9 @@ Partial Public Class Form2d
         ' Runs TextBox3's key handler directly, with the same key arguments.
         Me.TextBox3_KeyDown(sender, e)
 
-        ' Printing goes ahead only when CheckTime.Status is 1 and the current time's text sorts
-        ' after startdate's. Both sides are strings, so they are ordered by character, not by
-        ' clock time.
-        If Not (startdate.ToLongTimeString < Date.Now.ToLongTimeString And CheckTime.Status = 1) Then
+        ' Printing goes ahead only when CheckTime.Status is 1 and the current time of day is
+        ' after startdate's. Both sides are compared by clock time.
+        If Not (startdate.TimeOfDay < Date.Now.TimeOfDay And CheckTime.Status = 1) Then
             Exit Sub
         End If
 
