@@ -14,17 +14,21 @@ Partial Public Class Form3
         'Main Query String
         Dim selectSQL As String = "SELECT * FROM Members"
         condb = New OleDbConnection(getConnectionString())
-        condb.Open()
-        Dim command As OleDbCommand = New OleDbCommand(selectSQL, condb)
-        reader = command.ExecuteReader
-        bs = New BindingSource
-        bs.DataSource = reader
-        DataListView1.DataSource = bs
+        Try
+            condb.Open()
+            Dim command As OleDbCommand = New OleDbCommand(selectSQL, condb)
+            reader = command.ExecuteReader
+            bs = New BindingSource
+            bs.DataSource = reader
+            DataListView1.DataSource = bs
 
-        'بعد از ست سورس
-        DataListView1.DisplayMember = "Name"
-        DataListView1.DisplayMember = ""
-        condb.Close()
+            'بعد از ست سورس
+            DataListView1.DisplayMember = "Name"
+            DataListView1.DisplayMember = ""
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            condb.Close()
+        End Try
     End Sub
 
 
@@ -106,11 +110,12 @@ Partial Public Class Form3
                 DRRr.Read()
                 txtnumbedarkar.Text = DRRr.Item(1).ToString
             Catch ex As Exception
+                txtnumbedarkar.Text = ""
                 dcon.Close()
                 dbcon.Close()
             End Try
             txtCodMelli.Text = DR.Item(2).ToString
-            DRRr.Close()
+            If DRRr IsNot Nothing Then DRRr.Close()
             dcon.Close()
             dbcon.Close()
             DR.Close()
@@ -119,6 +124,11 @@ Partial Public Class Form3
 
 
         Catch ex As Exception
+            txtnamekaruk.Text = ""
+            txtnam.Text = ""
+            txtnumbekaruk.Text = ""
+            txtCodMelli.Text = ""
+            txtnumbedarkar.Text = ""
             sql_con.Close()
             sql_con2.Close()
         End Try
@@ -141,9 +151,9 @@ Partial Public Class Form3
                 Dim itemText As String = p.Item("Name").ToString()
                 Dim separator As String = ":"
                 Dim position As Integer = InStr(itemText, separator)
-                ' Mid is 1-based, so this starts at the ":" itself. "12-Ali:0912" gives ":0912".
-                ' With no ":", InStr is 0 and Mid throws, which ends the loop early.
-                idd = Mid(itemText, position + Len(separator) - 1)
+                ' Mid is 1-based, so this starts just after the ":". "12-Ali:0912" gives "0912".
+                ' With no ":", InStr is 0 and the whole text is taken.
+                idd = Mid(itemText, position + Len(separator))
                 numppp = numppp & idd & vbCrLf
             Next
             ' When nothing is selected, numppp is still Nothing, so ToString throws and the text
@@ -173,7 +183,7 @@ Partial Public Class Form3
             Case Else
                 Return ""
         End Select
-        Return DateConv.Date.ToString()
+        Return DateConv.Date.ToString(DTFormat)
     End Function
 
 
