@@ -44,8 +44,12 @@ Partial Public Class Form3
 
                         ' InStr is 1-based and gives 0 when "_A" is missing, so this keeps the
                         ' text after the marker; "123_A45" gives InStr 4 and Substring(5),
-                        ' "45".
-                        S = code.Substring(ab + n.Length - 1)
+                        ' "45". A code without the marker is kept whole.
+                        If ab > 0 Then
+                            S = code.Substring(ab + n.Length - 1)
+                        Else
+                            S = code
+                        End If
                         AR = AR & S & ","
 
                     Next myrow
@@ -114,10 +118,11 @@ Partial Public Class Form3
                                 excelconecton.Open()
 
                                 Dim Reader As Object = excelcommand.ExecuteNonQuery
-                                excelconecton.Close()
 
 
                             Catch ex As Exception
+                            Finally
+                                excelconecton.Close()
                             End Try
                         Next myrow
 
@@ -145,8 +150,8 @@ Partial Public Class Form3
                             a4()
                         End If
 
-                    Catch
-
+                    Catch ex As Exception
+                        MsgBox(ex.Message, MsgBoxStyle.Critical, "هشدار")
                     End Try
                     CO = 3
 
