@@ -31,7 +31,7 @@ Partial Public Class Form3
                         ' InStr is 1-based and gives 0 when the marker is absent. Mid needs a
                         ' start of at least 1, so a bad start throws here.
                         Dim position As Integer = InStr(row, marker)
-                        Dim number As String = Mid(row, position + Len(marker) - 1)
+                        Dim number As String = Mid(row, position + Len(marker))
                         ' This starts from Nothing. With no checked item it stays Nothing, and
                         ' the ToString call after the loop throws.
                         numbers = numbers & number & ""
@@ -64,7 +64,7 @@ Partial Public Class Form3
                         Dim row As String = CallByName(item, "", CallType.Get, "").ToString()
                         Dim marker As String = ""
                         Dim position As Integer = InStr(row, marker)
-                        Dim number As String = Mid(row, position + Len(marker) - 1)
+                        Dim number As String = Mid(row, position + Len(marker))
                         numbers = numbers & number & ""
                     Next
                     message = CallByName(message, "", CallType.Get, "", numbers.ToString())
@@ -89,7 +89,7 @@ Partial Public Class Form3
                         Dim row As String = CallByName(item, "", CallType.Get, "").ToString()
                         marker = ""
                         position = InStr(row, marker)
-                        Dim number As String = Mid(row, position + Len(marker) - 1)
+                        Dim number As String = Mid(row, position + Len(marker))
                         numbers = numbers & number & ""
                     Next
                     message = CallByName(message, "", CallType.Get, "", numbers.ToString())
@@ -107,6 +107,8 @@ Partial Public Class Form3
                 End If
                 Me.SendButton.Enabled = True
             Catch ex As Exception
+                Me.SmsControl1.TelNumbers.Clear()
+                Me.SendButton.Enabled = True
                 MsgBox("Save Error")
             End Try
         End If
@@ -172,6 +174,7 @@ Partial Public Class Form3
             SetReportParameters(Me.VarzeshReportViewer.LocalReport)
             RefreshTotals()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
