@@ -40,22 +40,25 @@ Partial Public Class Form3
                 pageStream.Position = 0
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         Try
-            Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
+            Using pageImage As New Metafile(m_streams(m_currentPageIndex))
             ' The graphics origin sits at the printable area's corner, so shifting back by the
             ' hard margins puts the image at the paper's edge. For example, HardMarginX 25 gives a
             ' left edge of -25.
             Dim adjustedRect As New Rectangle(e.PageBounds.Left - CInt(e.PageSettings.HardMarginX), e.PageBounds.Top - CInt(e.PageSettings.HardMarginY), e.PageBounds.Width, e.PageBounds.Height)
             e.Graphics.FillRectangle(Brushes.White, adjustedRect)
             e.Graphics.DrawImage(pageImage, adjustedRect)
+            End Using
             m_currentPageIndex += 1
             ' Printing stops after the last rendered page.
             e.HasMorePages = (m_currentPageIndex < m_streams.Count)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -77,12 +80,14 @@ Partial Public Class Form3
             If Not printDocument1.PrinterSettings.IsValid Then
                 Throw New Exception("")
             Else
+                RemoveHandler printDocument1.PrintPage, AddressOf printDocument1_PrintPage
                 AddHandler printDocument1.PrintPage, AddressOf printDocument1_PrintPage
                 ' Resetting the index makes each print job start from the first page.
                 m_currentPageIndex = 0
                 printDocument1.Print()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -102,21 +107,30 @@ Partial Public Class Form3
         ' opened.
         request.ContentLength = byteArray.Length
         dataStream = request.GetRequestStream()
-        dataStream.Write(byteArray, 0, byteArray.Length)
-        dataStream.Close()
+        Try
+            dataStream.Write(byteArray, 0, byteArray.Length)
+        Finally
+            dataStream.Close()
+        End Try
         response = request.GetResponse()
-        dataStream = response.GetResponseStream()
-        Dim reader As New StreamReader(dataStream)
-        responseText = reader.ReadToEnd()
-        reader.Close()
-        dataStream.Close()
-        response.Close()
-        ' When the body is empty, the HTTP status description is returned instead.
-        If Len(responseText) > 0 Then
-            result = responseText
-        Else
-            result = CType(response, HttpWebResponse).StatusDescription
-        End If
+        Try
+            dataStream = response.GetResponseStream()
+            Dim reader As New StreamReader(dataStream)
+            Try
+                responseText = reader.ReadToEnd()
+            Finally
+                reader.Close()
+            End Try
+            dataStream.Close()
+            ' When the body is empty, the HTTP status description is returned instead.
+            If Len(responseText) > 0 Then
+                result = responseText
+            Else
+                result = CType(response, HttpWebResponse).StatusDescription
+            End If
+        Finally
+            response.Close()
+        End Try
         Return result
     End Function
 
@@ -126,7 +140,7 @@ Partial Public Class Form3
         Dim dataStream As Stream
         Dim response As WebResponse
         Dim responseText As String
-        postData = "" & userName & "" & password
+        postData = "" & WebUtility.UrlEncode(userName) & "" & WebUtility.UrlEncode(password)
         Dim request As WebRequest = WebRequest.Create("" & postData)
         request.Method = ""
         Dim byteArray As Byte() = Encoding.UTF8.GetBytes(postData)
@@ -141,12 +155,12 @@ Partial Public Class Form3
         responseText = reader.ReadToEnd()
         reader.Close()
         dataStream.Close()
-        response.Close()
         If Len(responseText) > 0 Then
             result = responseText
         Else
             result = CType(response, HttpWebResponse).StatusDescription
         End If
+        response.Close()
         Return result
     End Function
 
