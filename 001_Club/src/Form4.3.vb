@@ -1,6 +1,7 @@
 Imports Microsoft.Reporting.WinForms
 Imports System.Data.OleDb
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Partial Public Class Form4
     Inherits System.Windows.Forms.Form
@@ -116,6 +117,7 @@ Partial Public Class Form4
             If re IsNot Nothing Then
                 re.Close()
             End If
+            con.Close()
             con2.Close()
 
         Catch ex As OleDbException
@@ -151,7 +153,7 @@ Partial Public Class Form4
         Dim SumText As String
         Dim ThisChr As Integer
 
-        If IsNumeric(SEGEL_NO) Then
+        If IsNumeric(SEGEL_NO) AndAlso Regex.IsMatch(SEGEL_NO, "\A[0-9]*\z") Then
             ' Together with the next check, this accepts exactly 10 characters.
             If Len(SEGEL_NO) >= 10 Then
                 If Len(SEGEL_NO) <= 10 Then
@@ -212,19 +214,23 @@ Partial Public Class Form4
                 ' The image is redrawn at the control's size, so the saved bitmap matches what is
                 ' shown.
                 Dim bitmap = New System.Drawing.Bitmap(qrcode.Width, qrcode.Height)
+                Try
+                    Dim drawing = System.Drawing.Graphics.FromImage(bitmap)
+                    Try
+                        drawing.DrawImage(qrcode.Image, 0, 0, qrcode.Width, qrcode.Height)
+                    Finally
+                        ' The Graphics is disposed before saving, so all drawing is finished when the
+                        ' bitmap is written.
+                        drawing.Dispose()
+                    End Try
 
-                Dim drawing = System.Drawing.Graphics.FromImage(bitmap)
-
-                drawing.DrawImage(qrcode.Image, 0, 0, qrcode.Width, qrcode.Height)
-                ' The Graphics is disposed before saving, so all drawing is finished when the
-                ' bitmap is written.
-                drawing.Dispose()
-
-                bitmap.Save("" & txt_segel_no_.Text & txt_name.Text, System.Drawing.Imaging.ImageFormat.Bmp)
-                ' The same member number plus name is stored as the QR path that Form4_Load
-                ' reloads.
-                txt_qrcode.Text = "" & txt_segel_no_.Text & txt_name.Text
-                bitmap.Dispose()
+                    bitmap.Save("" & txt_segel_no_.Text & txt_name.Text, System.Drawing.Imaging.ImageFormat.Bmp)
+                    ' The same member number plus name is stored as the QR path that Form4_Load
+                    ' reloads.
+                    txt_qrcode.Text = "" & txt_segel_no_.Text & txt_name.Text
+                Finally
+                    bitmap.Dispose()
+                End Try
             End If
             txt_code.Text = "" & txt_segel_no_.Text & ""
             Me.Validate()
