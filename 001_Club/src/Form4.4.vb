@@ -52,6 +52,8 @@ Partial Public Class Form4
                 End If
             End If
         Catch ex As Exception
+            If DbData1 IsNot Nothing AndAlso DbData1.Con IsNot Nothing Then DbData1.Con.Close()
+            MessageBox.Show(ex.Message, My.Resources.Form4_4, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -151,6 +153,8 @@ Partial Public Class Form4
                 DbData1.Con.Close()
                 btnsave.Enabled = True
             Catch ex As Exception
+                If DbData1 IsNot Nothing AndAlso DbData1.Con IsNot Nothing Then DbData1.Con.Close()
+                MessageBox.Show(ex.Message, My.Resources.Form4_4, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
