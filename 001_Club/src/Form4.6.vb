@@ -27,6 +27,7 @@ Partial Public Class Form4
 
             Call Print()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -57,6 +58,7 @@ Partial Public Class Form4
             Next
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -69,10 +71,13 @@ Partial Public Class Form4
 
             ev.Graphics.FillRectangle(Brushes.White, d)
             ev.Graphics.DrawImage(k, d)
+            k.Dispose()
 
             Me.m_current += 1
             ev.HasMorePages = (Me.m_current < Me.m_streams.Count)
         Catch ex As Exception
+            ev.HasMorePages = False
+            Throw
         End Try
     End Sub
 
@@ -97,12 +102,14 @@ Partial Public Class Form4
                 Throw New Exception("Error: no stream to print.")
             End If
 
+            RemoveHandler PrintDocument.PrintPage, AddressOf pagePrinting
             AddHandler PrintDocument.PrintPage, AddressOf pagePrinting
             ' Printing always restarts from the first rendered page.
             m_current = 0
             Call PrintDocument.Print()
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
