@@ -28,6 +28,7 @@ Partial Class Form40
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -46,6 +47,10 @@ Partial Class Form40
             T_state.Text = 1
             GB_save.Visible = True
         Catch ex As Exception
+            e_edit(True)
+            enabled1(True)
+            GB_save.Visible = False
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -122,6 +127,7 @@ Partial Class Form40
                 Me.MemberBindingSource.CurrencyManager.Refresh()
                 GB_main.Enabled = True
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
@@ -150,8 +156,12 @@ Partial Class Form40
                 .FilterIndex = 2
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' Image.FromFile keeps the file open for as long as the image exists.
+                    Dim oldImage As Image = PIC_PATH_IMAG.Image
                     PIC_PATH_IMAG.Image = Image.FromFile(.FileName)
                     PIC_member.Image = PIC_PATH_IMAG.Image
+                    If oldImage IsNot Nothing AndAlso oldImage IsNot PIC_PATH_IMAG.InitialImage AndAlso oldImage IsNot PIC_PATH_IMAG.ErrorImage Then
+                        oldImage.Dispose()
+                    End If
                     PP = .FileName
                     T_pic.Text = PP
                 End If
