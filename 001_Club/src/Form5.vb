@@ -47,11 +47,13 @@ Public Class Form5
                             num = ""
                             Me.Dispose()
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     End If
                 Catch ex As Exception
                 End Try
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         ElseIf ComboBox1.Text = "اسم التلميذ" Then
             Try
