@@ -22,13 +22,15 @@ Public Class Form540
                 Catch
                 End Try
 
-            Catch
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         ElseIf Me.ComboBox1.Text = "الفصل" Then
             Try
                 Me.DataGridView1.DataSource = Me.Max_regBindingSource
                 Me.Max_regTableAdapter.Fill(Me.ClubDataSet57.Max_reg, Me.ST_NUMTextBox.Text)
-            Catch
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
         ' This fill sits outside every Try, so its errors are not swallowed.
