@@ -55,12 +55,13 @@ Public Class Form55_55
 
     Private Sub حذفToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles حذفToolStripMenuItem.Click
         Try
-            ' With no current row RemoveCurrent throws and the empty Catch hides it; an UpdateAll
-            ' failure is also silent, leaving the row removed only from the grid.
+            ' With no current row RemoveCurrent throws; that and any UpdateAll failure are
+            ' reported to the user by the Catch below.
             RegMBindingSource.RemoveCurrent()
             RegMBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ClubDataSet52)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
