@@ -251,6 +251,7 @@ Partial Public Class Form6
                 Me.SmsTableAdapter.Fill(Me.ClubDataSet24.sms, StartDate.Value.Date, EndDate.Value.Date)
                 Me.ReportViewer1.RefreshReport()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
         ElseIf TextBox2.Text = "ا ترحل5" Then
@@ -267,6 +268,7 @@ Partial Public Class Form6
                 Me.Registr1TableAdapter.Fill(Me.ClubDataSet25.Registr1, StartDate.Value.Date, EndDate.Value.Date)
                 Me.ReportViewer1.RefreshReport()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
         ElseIf TextBox2.Text = "" Then
