@@ -17,6 +17,7 @@ Partial Public Class Form6
             ' list is empty.
             Me.ComboBox1.SelectedIndex = Me.ComboBox1.FindString("")
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -64,7 +65,7 @@ Partial Public Class Form6
         Dim mmm As String
 
         ' DatePart counts Sunday as 1, giving 1 to 7.
-        mmm = WeekdayName(DatePart("w", strDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), True, FirstDayOfWeek.System)
+        mmm = WeekdayName(DatePart("w", strDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), True, FirstDayOfWeek.Sunday)
         Select Case mmm
             Case "Mar"
                 Return "ÂÐÇÑ"
