@@ -23,6 +23,7 @@ Partial Class Form7
             Button2.Enabled = False
             Me.MaindataTableAdapter.Fill(Me.clubDataSet12.Maindata)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -50,6 +51,7 @@ Partial Class Form7
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -138,6 +140,7 @@ Partial Class Form7
                 Me.TableAdapterManager.UpdateAll(Me.clubDataSet12)
                 Me.MaindataBindingSource.CurrencyManager.Refresh()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
