@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Text.RegularExpressions
 
 Partial Public Class Form7
     Inherits System.Windows.Forms.Form
@@ -35,6 +36,7 @@ Partial Public Class Form7
         Catch ex As OleDbException
             CloseConnection(connection)
             CloseConnection(cn)
+            Throw
         End Try
     End Sub
 
@@ -46,7 +48,7 @@ Partial Public Class Form7
 
         Dim connection As New OleDbConnection
         Dim Command As OleDbCommand
-        Dim dr As OleDbDataReader
+        Dim dr As OleDbDataReader = Nothing
         Dim cn As OleDbConnection
 
         Command = New OleDbCommand
@@ -64,15 +66,17 @@ Partial Public Class Form7
                 dr.Read()
                 dr.Close()
             Catch ex As Exception
-                dr.Close()
+                If dr IsNot Nothing Then dr.Close()
                 CloseConnection(cn)
             End Try
 
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             CloseConnection(cn)
+            CloseConnection(connection)
         Catch ex As OleDbException
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             CloseConnection(cn)
+            CloseConnection(connection)
         End Try
 
     End Sub
@@ -106,7 +110,7 @@ Partial Public Class Form7
         Dim secondChar As String
         Dim rawInt As Integer
 
-        If Not IsNumeric(SEGEL_NO) Then
+        If Not IsNumeric(SEGEL_NO) OrElse Not Regex.IsMatch(SEGEL_NO, "\A[0-9]*\z") Then
             ID_Validation = "False"
             Exit Function
         End If
