@@ -24,6 +24,9 @@ Partial Public Class Form8
             DataGridView1.DataSource = ds
             DataGridView1.DataMember = ""
         Catch ex As Exception
+            cn3.Close()
+            MessageBox.Show(ex.Message)
+            Return 0
         End Try
 
         cn4 = New OleDb.OleDbConnection
@@ -75,7 +78,7 @@ Partial Public Class Form8
             Try
                 hQ4v6nW42SM = 0
                 Dim selected As Object = ListBox1.SelectedItem
-                TextBox1.Text = ListBox1.SelectedItem.ToString()
+                If selected IsNot Nothing Then TextBox1.Text = selected.ToString()
                 Button1.Enabled = False
                 Button2.Enabled = False
                 If Not RadioButton5.Checked AndAlso RadioButton6.Checked Then
@@ -133,6 +136,7 @@ Partial Public Class Form8
                     End If
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
