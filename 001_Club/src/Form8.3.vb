@@ -40,7 +40,7 @@ Partial Public Class Form8
                     Command4.Parameters.AddWithValue("@jt", dataread1(0).ToString)
                     ' sjIndex starts as Nothing, which CInt turns into 0. It is never reset, so
                     ' each call continues from where the last one stopped.
-                    Command4.Parameters.AddWithValue("@bl", sj(CInt(sjIndex)))
+                    Command4.Parameters.AddWithValue("@bl", sj(CInt(sjIndex) Mod 6))
                     Command4.Connection = Connection4
                     sjIndex += 1
                     Try
@@ -53,10 +53,14 @@ Partial Public Class Form8
                     End Try
                 End If
             End While
+            dataread1.Close()
+            Connection3.Close()
 
         Catch ex As Exception
+            Connection3.Close()
+            Return 0
         End Try
-        ' This returns 1 even when the workbook cannot be read, because the outer Catch is empty.
+        ' This returns 0 when the workbook cannot be read, and 1 otherwise.
         Return 1
     End Function
     Private Sub shuaxin()
@@ -103,7 +107,7 @@ Partial Public Class Form8
         Dim rnd1 As Random
 
         ' The caller's connection is opened only when it is closed or broken. It is closed again
-        ' only on the success path.
+        ' before the function returns.
         If oledbConn.State = ConnectionState.Broken Then
             oledbConn.Open()
         ElseIf oledbConn.State = ConnectionState.Closed Then
@@ -179,8 +183,9 @@ Partial Public Class Form8
 
                         Next
                     Catch ex As Exception
-                        ' The first sheet that fails to read stops all remaining sheets and leaves
-                        ' oledbConn open.
+                        ' The first sheet that fails to read stops all remaining sheets.
+                        excelConn.Close()
+                        oledbConn.Close()
                         getExcelSheetNames = 0
                         Exit Function
                     End Try
