@@ -94,6 +94,7 @@ Partial Public Class Form8
                             End Try
                         Next
                     Catch ex As Exception
+                        st.Close()
                     End Try
                 End If
 
