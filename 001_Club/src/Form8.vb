@@ -74,11 +74,11 @@ Partial Public Class Form8
                 con3.ConnectionString = My.Settings.conString
                 Try
                     If Me.DataGridView1.Item(Me.DataGridView1.ColumnCount - 1, ROW).Value.ToString() = "Ø§ÙØ­Ù" Then
-                        command3.CommandText = "INSERT INTO register (nam,fath,fath0,date2,date3,tell,his) VALUES (?,?,?,?,?,?)"
+                        command3.CommandText = "INSERT INTO register (fath,fath0,date2,date3,tell,his) VALUES (?,?,?,?,?,?)"
                         SetRegisterValues(command3, Me.DataGridView1.Rows(ROW).Cells(4).Value.ToString(), Me.DataGridView1.Rows(ROW).Cells(3).Value, Me.DataGridView1.Rows(ROW).Cells(2).Value, Me.DataGridView1.Rows(ROW).Cells(1).Value, Me.DataGridView1.Rows(ROW).Cells(5).Value, Me.DataGridView1.Rows(ROW).Cells(5).Value)
                         command3.Connection = con3
                     Else
-                        command3.CommandText = "INSERT INTO register (nam,fath,fath0,date2,date3,tell,his) VALUES (?,?,?,?,?,?)"
+                        command3.CommandText = "INSERT INTO register (fath,fath0,date2,date3,tell,his) VALUES (?,?,?,?,?,?)"
                         SetRegisterValues(command3, Me.DataGridView1.Rows(ROW).Cells(3).Value.ToString(), Me.DataGridView1.Rows(ROW).Cells(2).Value, Me.DataGridView1.Rows(ROW).Cells(1).Value, Me.DataGridView1.Rows(ROW).Cells(0).Value, Me.DataGridView1.Rows(ROW).Cells(4).Value, Me.DataGridView1.Rows(ROW).Cells(4).Value)
                         command3.Connection = con3
                     End If
@@ -86,12 +86,12 @@ Partial Public Class Form8
                     command3.ExecuteNonQuery()
                     con3.Close()
                     Application.DoEvents()
+                    namber += 1
                     TextBox1.Text = "ØªÙ Ø°Ø®ÙØ±Ø©" + (namber).ToString()
                 Catch ex2 As Exception
-
+                    con3.Close()
                 End Try
                 Application.DoEvents()
-                namber += 1
                 ' Closing here lets the next row's Open succeed if this row failed while the
                 ' connection was open.
                 con2.Close()
