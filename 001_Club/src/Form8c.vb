@@ -12,6 +12,7 @@ Public Class Form8c
             Me.ClassBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ClubDataSet37)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -23,6 +24,7 @@ Public Class Form8c
             Me.ClassBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ClubDataSet37)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -38,6 +40,8 @@ Public Class Form8c
             End If
 
         Catch ex As Exception
+            Me.ClubDataSet37.RejectChanges()
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
