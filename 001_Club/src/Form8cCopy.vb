@@ -27,6 +27,7 @@ Public Class Form8cCopy
 
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         ' RemoveCurrent throws when there is no current row, as on an empty table.
+        If Me.MokalfatBindingSource1.Current Is Nothing Then Return
         Me.MokalfatBindingSource1.RemoveCurrent()
         Me.Validate()
         Me.MokalfatBindingSource.EndEdit()
