@@ -28,7 +28,6 @@ Partial Public Class Form9
                             re = CType(Regex.Split(dgList(4, i).Value, re2), String())
                             For Each val As String In re
 
-                                dgList.Rows(i).Cells(4).Value = val
                                 Dim o As New OTSMS.sms
                                 Dim result As Integer
                                 Dim vname As String
@@ -37,7 +36,7 @@ Partial Public Class Form9
                                 vname = dgList(5, i).Value.ToString
                                 vcity = dgList(2, i).Value
                                 vgender = dgList(3, i).Value.ToString
-                                result = o.sendsms(tUsername.Text, tPassword.Text, custName.Text, TextBox16.Text, tTitle.Text, dgList(4, i).Value, vname, vcity, vgender, "1")
+                                result = o.sendsms(tUsername.Text, tPassword.Text, custName.Text, TextBox16.Text, tTitle.Text, val, vname, vcity, vgender, "1")
 
                                 If result = 1 Then
 
@@ -149,7 +148,7 @@ Partial Public Class Form9
     Private Function getURLResult(ByVal caller As String, ByVal called As String, ByVal message As String, ByVal numbers As String, ByVal deviceId As String) As Object
 
         Const link As String = "http://www.otsv.net/api/smsout.aspx?class=sms&method_sendsms=SendSMS"
-        Dim sms As String = "&caller=" & WebUtility.UrlEncode(caller) & "&called=" & WebUtility.UrlEncode(called) & "&message=" & WebUtility.UrlEncode(message) & "&numbers=" & numbers & "&deviceId=" & WebUtility.UrlEncode(Convert.ToString(deviceId))
+        Dim sms As String = "&caller=" & WebUtility.UrlEncode(caller) & "&called=" & WebUtility.UrlEncode(called) & "&message=" & WebUtility.UrlEncode(message) & "&numbers=" & WebUtility.UrlEncode(numbers) & "&deviceId=" & WebUtility.UrlEncode(Convert.ToString(deviceId))
         Dim parametersConcated As String = sms
         Dim result As String = Nothing
         Dim Str As Stream
@@ -166,13 +165,14 @@ Partial Public Class Form9
         Str = resp.GetResponseStream
         Dim sr As StreamReader = New StreamReader(Str)
         result = sr.ReadToEnd
+        Dim status As String = DirectCast(resp, HttpWebResponse).StatusDescription
         sr.Close()
         Str.Close()
         resp.Close()
         If Len(result) > 0 Then
             Return result
         Else
-            Return DirectCast(resp, HttpWebResponse).StatusDescription
+            Return status
         End If
     End Function
 
@@ -180,7 +180,7 @@ Partial Public Class Form9
 
         Const link As String = "http://www.otsv.net/api/smsout.aspx?class=sms&method_sendsms=chkbalance"
 
-        Dim parametersConcated As String = "&caller=" & caller & "&called=" & called
+        Dim parametersConcated As String = "&caller=" & WebUtility.UrlEncode(caller) & "&called=" & WebUtility.UrlEncode(called)
         Dim result As String = Nothing
         Dim Str As Stream
         Dim resp As WebResponse
@@ -190,19 +190,27 @@ Partial Public Class Form9
         Dim byteArray As Byte() = System.Text.Encoding.UTF8.GetBytes(parametersConcated)
         req.ContentLength = byteArray.Length
         Str = req.GetRequestStream
-        Str.Write(byteArray, 0, byteArray.Length)
-        Str.Close()
+        Try
+            Str.Write(byteArray, 0, byteArray.Length)
+        Finally
+            Str.Close()
+        End Try
         resp = req.GetResponse
-        Str = resp.GetResponseStream
-        Dim sr As StreamReader = New StreamReader(Str)
-        result = sr.ReadToEnd
-        sr.Close()
-        Str.Close()
-        resp.Close()
+        Dim status As String = Nothing
+        Try
+            Str = resp.GetResponseStream
+            Dim sr As StreamReader = New StreamReader(Str)
+            result = sr.ReadToEnd
+            status = DirectCast(resp, HttpWebResponse).StatusDescription
+            sr.Close()
+            Str.Close()
+        Finally
+            resp.Close()
+        End Try
         If Len(result) > 0 Then
             Return result
         Else
-            Return DirectCast(resp, HttpWebResponse).StatusDescription
+            Return status
         End If
     End Function
 
