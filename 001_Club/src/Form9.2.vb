@@ -22,6 +22,7 @@ Partial Public Class Form9
 
             Dim k As Integer = (DataGridView2.Rows.Count - 1)
             For n As Integer = 0 To k
+                If DataGridView2.Rows(n).IsNewRow Then Continue For
                 ' A cell with no value throws here, and the Catch below then skips every later
                 ' step, including the radio button choice.
                 If DataGridView2.Rows(n).Cells(4).Value.ToString() = "158422" Then
