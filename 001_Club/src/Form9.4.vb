@@ -82,6 +82,7 @@ Partial Public Class Form9
                             ' Cell 5 may hold several numbers separated by commas, and each
                             ' one is added to the same message.
                             Att = NumbersTxtBx.Text.Split(d)
+                            SmsModem.Numbers.Clear()
                             SmsModem.Numbers.AddRange(Att)
                             SmsModem.Send()
                             SentCountLbl.Text = SentCountLbl.Text + 1
