@@ -75,6 +75,7 @@ Partial Public Class Form9
                                 ' Column 5 may hold several numbers separated by commas; each part
                                 ' becomes one recipient of the same message.
                                 bb = txt_PN.Text.Split(spl)
+                                SmsControl1.Numbers.Clear()
                                 SmsControl1.Numbers.AddRange(bb)
                                 SmsControl1.Send()
                                 ' The running count lives only in the label text and is read back
