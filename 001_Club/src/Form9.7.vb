@@ -7,6 +7,8 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class Form9
     Inherits System.Windows.Forms.Form
 
+    Private isSending As Boolean
+
 
     ''' <summary>
     ''' Sends the text in txtMessage to every ticked row in DgvSecondForm through the provider
@@ -21,6 +23,8 @@ Partial Public Class Form9
         Dim status As Integer
         Dim smsText3 As Object
         Dim reply As Object
+        If isSending Then Exit Sub
+        isSending = True
         Try
             ' cmbupd.Text is a string compared with a number, so VB converts it. Text that is not
             ' a number throws, and the outer catch shows a message box.
@@ -50,6 +54,7 @@ Partial Public Class Form9
                                 ' A cell may hold several comma-separated numbers, and one Send
                                 ' covers them all.
                                 numbers = Me.txtNumbers.Text.Split(separators)
+                                Me.SmsControl1.Numbers.Clear()
                                 Me.SmsControl1.Numbers.AddRange(numbers)
                                 Me.SmsControl1.Send()
                                 ' Counts every Send that returns without throwing. Provider 1
@@ -148,6 +153,8 @@ Partial Public Class Form9
 
             MsgBox("")
 
+        Finally
+            isSending = False
         End Try
 
     End Sub
