@@ -37,6 +37,7 @@ Partial Public Class Form9
                             ' them receive this one message.
                             separateurs = New Char() {","c}
                             numeros = TxtNumero.Text.Split(separateurs)
+                            SmsControl1.Recipients.Clear()
                             SmsControl1.Recipients.AddRange(numeros)
                             SmsControl1.Send()
                             ' The label text is converted back to a number and incremented. It is
