@@ -26,12 +26,11 @@ Partial Public Class Form9
     Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
         Try
             Me.Hide()
-            ' Any exception here ends the program at once; a failed logout also skips the save
-            ' below.
+            ' A failed logout is written to the trace output and the save below still runs.
             CheckForm.LogOut(ComboBox5.Text)
-            Me.UserSettings.Save(Me.SettingsFile)
         Catch ex As Exception
-            End
+            System.Diagnostics.Trace.WriteLine(ex.ToString())
         End Try
+        Me.UserSettings.Save(Me.SettingsFile)
     End Sub
 End Class
