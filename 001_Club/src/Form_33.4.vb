@@ -65,13 +65,15 @@ Partial Public Class Form_33
                 tqOYehB227.CommandText = "update club_info set H = ?,PAGESYS=?"
                 tqOYehB227.Parameters.Clear()
                 tqOYehB227.Parameters.AddWithValue("?", Text_6.Text)
-                tqOYehB227.Parameters.AddWithValue("?", CStr(ListBox1.SelectedIndex + 1))
-                ' A failed update is swallowed, and printing still goes ahead.
+                tqOYehB227.Parameters.AddWithValue("?", CStr(ListBox1.Items.IndexOf(selectedItem) + 1))
+                ' A failed update stops the run and its message is shown.
                 Try
                     vLiRe19k57.Open()
                     tqOYehB227.ExecuteNonQuery()
-                    vLiRe19k57.Close()
                 Catch ex As Exception
+                    Throw
+                Finally
+                    vLiRe19k57.Close()
                 End Try
                 Try
                     Dim param1 As New ReportParameter
@@ -85,9 +87,9 @@ Partial Public Class Form_33
                     Dim param3 As New ReportParameter
                     param3.Name = "pmText3"
                     param3.Values.Add(Text_3.Text & " ")
-                    ' SelectedIndex 0 to 4 picks Report1 to Report5; Report5 takes no
+                    ' The item's list index 0 to 4 picks Report1 to Report5; Report5 takes no
                     ' parameters.
-                    Select Case ListBox1.SelectedIndex + 1
+                    Select Case ListBox1.Items.IndexOf(selectedItem) + 1
                         Case 1
                             ' Reset drops the previous report and its data sources, so
                             ' DataSet1 is never added twice across iterations.
@@ -182,6 +184,7 @@ Partial Public Class Form_33
                 stream.Position = 0L
             Next
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
