@@ -15,23 +15,25 @@ Partial Public Class Form_33
         ' If anything throws before HasMorePages is set, it stays False, so the job ends after
         ' the current page.
         Try
-            Dim pageImage As New Metafile(reportPageSetup(currentPageIndex))
-            ' The page graphics start at the printable area, so moving left and up by the hard
-            ' margins makes the image cover the whole sheet. For example, a left margin of 20
-            ' gives X = -20.
-            Dim adjustedRect As New Rectangle(ev.PageBounds.Left - CInt(ev.PageSettings.HardMarginX), _
-                                              ev.PageBounds.Top - CInt(ev.PageSettings.HardMarginY), _
-                                              ev.PageBounds.Width, _
-                                              ev.PageBounds.Height)
-            ' The white fill goes under the metafile, so any area the image leaves transparent
-            ' prints blank.
-            ev.Graphics.FillRectangle(Brushes.White, adjustedRect)
-            ev.Graphics.DrawImage(pageImage, adjustedRect)
+            Using pageImage As New Metafile(reportPageSetup(currentPageIndex))
+                ' The page graphics start at the printable area, so moving left and up by the hard
+                ' margins makes the image cover the whole sheet. For example, a left margin of 20
+                ' gives X = -20.
+                Dim adjustedRect As New Rectangle(ev.PageBounds.Left - CInt(ev.PageSettings.HardMarginX), _
+                                                  ev.PageBounds.Top - CInt(ev.PageSettings.HardMarginY), _
+                                                  ev.PageBounds.Width, _
+                                                  ev.PageBounds.Height)
+                ' The white fill goes under the metafile, so any area the image leaves transparent
+                ' prints blank.
+                ev.Graphics.FillRectangle(Brushes.White, adjustedRect)
+                ev.Graphics.DrawImage(pageImage, adjustedRect)
+            End Using
             currentPageIndex += 1
             ' This decides whether another PrintPage call follows. With 3 pages, the third
             ' call raises the index to 3, and 3 < 3 is False, which ends the job.
             ev.HasMorePages = (currentPageIndex < reportPageSetup.Count)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -47,6 +49,7 @@ Partial Public Class Form_33
             End If
 
             If Me.reportPrintDocument.PrinterSettings.IsValid Then
+                RemoveHandler Me.reportPrintDocument.PrintPage, AddressOf reportPrintDocument_PrintPage
                 AddHandler Me.reportPrintDocument.PrintPage, AddressOf reportPrintDocument_PrintPage
                 ' Each job starts again from the first stored page.
                 Me.currentPageIndex = 0
@@ -76,13 +79,13 @@ Partial Public Class Form_33
                 btnOK.Enabled = False
 
                 Dim strMessage As Object = tbSMS.Text.Replace("", Trim(txtName.Text).Substring(0, Trim(txtName.Text).IndexOf("")))
-                Dim names As Object
+                Dim names As Object = ""
                 Dim firstName As String
                 For Each lg As Object In cblruam.CheckedItems
                     Dim itemText As String = lg.Item("").ToString
                     Dim key As String = "firstname"
                     Dim pos As Integer = InStr(itemText, key)
-                    firstName = Mid(itemText, pos + Len(key) - 1)
+                    firstName = Mid(itemText, pos + Len(key))
                     names = names & firstName & ""
                 Next
                 strMessage = strMessage.Replace("", names.ToString)
@@ -90,6 +93,7 @@ Partial Public Class Form_33
                 oSmsDll.Message = CStr(strMessage)
                 ' cbto holds comma-separated numbers, so "a,b" becomes two recipients.
                 Dim numbers() As String = cbto.Text.Split(","c)
+                oSmsDll.Recipients.Clear()
                 oSmsDll.Recipients.AddRange(numbers)
                 oSmsDll.Send()
 
@@ -110,13 +114,13 @@ Partial Public Class Form_33
                 btnOK.Enabled = False
 
                 Dim strMessage1 As Object = tbSMS.Text.Replace("", Trim(txtName.Text).Substring(0, Trim(txtName.Text).IndexOf("")))
-                Dim names1 As Object
+                Dim names1 As Object = ""
                 Dim firstName1 As String
                 For Each lg1 As Object In cblruam.CheckedItems
                     Dim itemText1 As String = lg1.Item("").ToString
                     Dim key1 As String = "firstname"
                     Dim pos1 As Integer = InStr(itemText1, key1)
-                    firstName1 = Mid(itemText1, pos1 + Len(key1) - 1)
+                    firstName1 = Mid(itemText1, pos1 + Len(key1))
                     names1 = names1 & firstName1 & ""
                 Next
                 strMessage1 = strMessage1.Replace("", names1.ToString)
@@ -155,6 +159,7 @@ Partial Public Class Form_33
             btnOK.Enabled = True
 
         Catch ex As Exception
+            btnOK.Enabled = True
             MsgBox(ex.Message, MsgBoxStyle.OkOnly)
         End Try
     End Sub
@@ -191,8 +196,8 @@ Partial Public Class Form_33
     Private Function SendHttpSms(ByVal appId As String, ByVal userId As String, ByVal password As String, ByVal mobile As String, ByVal message As String) As Object
         Dim result As Object
         Dim strFullData As String
-        Dim stream As Stream
-        Dim response As WebResponse
+        Dim stream As Stream = Nothing
+        Dim response As WebResponse = Nothing
         Dim responseText As String
 
         ' mobile is not URL-encoded, so the comma list reaches the service exactly as typed.
@@ -206,18 +211,25 @@ Partial Public Class Form_33
         ' ContentLength must equal the byte count of the body and must be set before
         ' GetRequestStream.
         req.ContentLength = bytefulldata.Length
-        stream = req.GetRequestStream()
-        stream.Write(bytefulldata, 0, bytefulldata.Length)
-        stream.Close()
-        response = req.GetResponse()
+        Dim srResp As StreamReader = Nothing
+        Try
+            stream = req.GetRequestStream()
+            stream.Write(bytefulldata, 0, bytefulldata.Length)
+            stream.Close()
+            response = req.GetResponse()
 
-        stream = response.GetResponseStream()
-        Dim srResp As StreamReader = New StreamReader(stream)
-        responseText = srResp.ReadToEnd
-        srResp.Close()
-        stream.Close()
+            stream = response.GetResponseStream()
+            srResp = New StreamReader(stream)
+            responseText = srResp.ReadToEnd
+            srResp.Close()
+            stream.Close()
 
-        response.Close()
+            response.Close()
+        Finally
+            If srResp IsNot Nothing Then srResp.Close()
+            If stream IsNot Nothing Then stream.Close()
+            If response IsNot Nothing Then response.Close()
+        End Try
 
         ' An empty reply body falls back to the HTTP status description.
         If Len(responseText) > 0 Then
