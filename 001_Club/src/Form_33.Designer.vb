@@ -1046,6 +1046,7 @@ Partial Class Form_33
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.Label29)
         Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.Label38)
         Me.Controls.Add(Me.GroupBox8)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Name = "Form_33"
