@@ -39,6 +39,10 @@ Public Class SForm55
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            CNN.Close()
+            CMD.Dispose()
+            CNN.Dispose()
         End Try
 
     End Sub
