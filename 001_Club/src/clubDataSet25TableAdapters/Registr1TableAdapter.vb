@@ -180,7 +180,7 @@ Namespace clubDataSet25TableAdapters
             ' Fill and GetData set the parameters by index: the first gets the earlier date, the
             ' second the later one. OleDb binds parameters by position, so the names given here do
             ' not decide which value is used. Keep the two Add calls in this order.
-            Me._commandCollection(0).CommandText = "SELECT * FROM Registr1 WHERE (date_enter >= # p1#) AND (date_enter <= # p2#)"
+            Me._commandCollection(0).CommandText = "SELECT * FROM Registr1 WHERE (date_enter >= ?) AND (date_enter <= ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             ' Both parameters have size 0 and OleDbType.Date, and they are bound to the date_enter
             ' column as source.
