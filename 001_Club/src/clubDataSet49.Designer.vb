@@ -185,7 +185,6 @@ Partial Public Class clubDataSet49
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitClass()
-        Me.DataSetName = ""
         Me.Prefix = ""
         Me.Namespace = ""
         Me.EnforceConstraints = true
