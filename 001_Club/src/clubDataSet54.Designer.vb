@@ -37,7 +37,7 @@ Partial Public Class clubDataSet54
             AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
             Return
         End If
-        Dim strSchema As String = CStr(info.GetValue("SCHEMA_KEY", GetType(String)))
+        Dim strSchema As String = CStr(info.GetValue("XmlSchema", GetType(String)))
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
