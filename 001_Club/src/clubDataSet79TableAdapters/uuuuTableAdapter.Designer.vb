@@ -157,7 +157,7 @@ Namespace clubDataSet79TableAdapters
             Me._commandCollection(0).CommandText = "SELECT  m.item_id as 'ddd',m.item_id , l.ListName as 'List', m.Description as 'De"& _ 
                 "sc',sum(m.Point) as 'Qtty',Sum(case m.Type when 1 then -m.Price else m.Price end"& _ 
                 "*m.Point ) as 'Money'" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM moneyinout as m, FoodLists as l" &
-                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE InForm=1 AND m.Item_id=item_id AND m.DateEnter=?  And m.No1=?" &
+                Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "WHERE InForm=1 AND m.Item_id=l.item_id AND m.DateEnter=?  And m.No1=?" &
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "GROUP BY m.item_id, l.ListName  , m.Description " & Global.Microsoft.VisualBasic.ChrW(13) &
                 Global.Microsoft.VisualBasic.ChrW(10) & "ORDER BY List,m.item_id"
             Me._commandCollection(0).CommandType = System.Data.CommandType.Text
