@@ -6,6 +6,7 @@ Public Class colClass1 : Inherits CollectionBase
         objNewMember.Name = Name
         ' A duplicate key, compared case-insensitively, throws ArgumentException.
         mCol.Add(objNewMember, Key)
+        List.Add(objNewMember)
         Return objNewMember
 
     End Function
@@ -16,5 +17,9 @@ Public Class colClass1 : Inherits CollectionBase
             Return mCol(Key)
         End Get
     End Property
+
+    Protected Overrides Sub OnClearComplete()
+        mCol.Clear()
+    End Sub
 
 End Class
