@@ -137,10 +137,11 @@ Partial Public Class daltelin
                     cmd.Connection = conn : cmd.CommandType = CommandType.Text
                     cmd.CommandText = "" & DataGridView1.Rows(0).Cells(5).Value & ""
                     conn.Open()
-
-                    Dim ftttt As Object = cmd.ExecuteNonQuery
-
-                    conn.Close()
+                    Try
+                        Dim ftttt As Object = cmd.ExecuteNonQuery
+                    Finally
+                        conn.Close()
+                    End Try
                     fromRow2Panel(Me.PnAcTv, Me.IdLbl.Text, DateTimePicker1.Value.Date)
                     Timer1.Enabled = True
                     stage = 0
@@ -222,10 +223,11 @@ Partial Public Class daltelin
                 cmd.Connection = conn : cmd.CommandType = CommandType.Text
                 cmd.CommandText = "" & DataGridView1.Rows(0).Cells(5).Value & ""
                 conn.Open()
-
-                Dim ftttt As Object = cmd.ExecuteNonQuery
-
-                conn.Close()
+                Try
+                    Dim ftttt As Object = cmd.ExecuteNonQuery
+                Finally
+                    conn.Close()
+                End Try
                 fromRow2Panel(Me.PnAcTv, Me.IdLbl.Text, DateTimePicker1.Value.Date)
                 If DataGridView1.Rows.Count = 0 Then Return
                 stage = 0
