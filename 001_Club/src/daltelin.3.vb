@@ -61,8 +61,11 @@ UTbW:
                 ' Non-numeric order text becomes id 0.
                 cmm.Parameters.AddWithValue("@id", Val(Me.orderidtb.Text))
                 cnm.Open()
-                cmm.ExecuteNonQuery()
-                cnm.Close()
+                Try
+                    cmm.ExecuteNonQuery()
+                Finally
+                    cnm.Close()
+                End Try
                 Me.BindingNavigatorPositionItem.Text = Me.OtschoMainBindingSource.Position
                 Me.uiarrival_date.Text = Me.uiarrival_date.Text
                 Me.uidepart_date.Text = Me.uidepart_date.Text
@@ -143,8 +146,11 @@ fxr1:
                 cmm.Parameters.AddWithValue("@FileNbr", Me.Label14.Text)
                 cmm.Parameters.AddWithValue("@id", Val(Me.orderidtb.Text))
                 cnm.Open()
-                cmm.ExecuteNonQuery()
-                cnm.Close()
+                Try
+                    cmm.ExecuteNonQuery()
+                Finally
+                    cnm.Close()
+                End Try
                 Me.BindingNavigatorPositionItem.Text = Me.OtschoMainBindingSource.Position
                 Me.uiarrival_date.Text = Me.uiarrival_date.Text
                 Me.uidepart_date.Text = Me.uidepart_date.Text
@@ -155,6 +161,7 @@ fxr1:
 ' Unlike the other steps, this one returns directly instead of going back through the dispatch.
 Backw3:
             wbf = 0
+            MessageBox.Show(ex.Message)
             Return
         End Try
 
