@@ -201,7 +201,7 @@ Partial Public Class daltelin
 
                 cmd.Connection = conn
                 cmd.CommandType = CommandType.Text
-                cmd.CommandText = "" & DataGridView1.Rows(rowIndex).Cells(5).Value & "'"
+                cmd.CommandText = "" & Convert.ToString(DataGridView1.Rows(rowIndex).Cells(5).Value).Replace("'", "''") & "'"
 
                 Try
                     conn.Open()
@@ -214,6 +214,9 @@ Partial Public Class daltelin
                     Return 1
                 Catch ex As Exception
                     Continue For
+                Finally
+                    conn.Close()
+                    cmd.Dispose()
                 End Try
 
             ElseIf dgg = 11 Then
