@@ -27,8 +27,11 @@ Public Class delete_f
             cmd.Parameters.Add("@d1", OleDbType.Date).Value = d
             cmd.Parameters.Add("@d2", OleDbType.Date).Value = d2
             conn.Open()
-            cmd.ExecuteReader()
-            conn.Close()
+            Try
+                cmd.ExecuteReader()
+            Finally
+                conn.Close()
+            End Try
 
             Dim conn2 As New OleDbConnection
             Dim cmd2 As New OleDbCommand
@@ -38,8 +41,11 @@ Public Class delete_f
             cmd2.CommandType = CommandType.Text
             cmd2.CommandText = ""
             conn2.Open()
-            cmd2.ExecuteReader()
-            conn2.Close()
+            Try
+                cmd2.ExecuteReader()
+            Finally
+                conn2.Close()
+            End Try
 
             ' del reads the pickers again, so they must still hold the same dates here.
             del()
