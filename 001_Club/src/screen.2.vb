@@ -22,7 +22,7 @@ Partial Public Class screen
             For Each key2 As Integer In map(key).Keys
                 If col <= dgv.Columns.Count - 1 AndAlso row <= dgv.Rows.Count - 1 Then
                     dgvc = dgv.Item(col, row)
-                    If map(key)(key2).Count() - key2 = 0 Then Exit Sub
+                    If key = map.Count - 1 AndAlso map(key).Count = 1 AndAlso map(key)(key2).Length = 0 Then Exit Sub
                     dgvc.Value = map(key)(key2)
                 End If
 
@@ -67,7 +67,7 @@ Partial Public Class screen
 
         For li As Integer = 0 To lines.Length - 1
             rval(li) = New Dictionary(Of Integer, String)
-            Dim row As String() = lines(li).Split(CChar(vbTab))
+            Dim row As String() = lines(li).TrimEnd(CChar(vbCr)).Split(CChar(vbTab))
 
             If row.Length = 0 Then
                 rval(li)(0) = String.Empty
@@ -180,7 +180,7 @@ Partial Public Class screen
         Dim c As Char() = {vbTab}
         ' Splitting on both CR and LF with RemoveEmptyEntries drops blank lines, so lines after a
         ' blank one move up a row.
-        Dim rows As String() = Clipboard.GetDataObject().GetData(DataFormats.Text).ToString().Split(seperators, StringSplitOptions.RemoveEmptyEntries)
+        Dim rows As String() = Clipboard.GetText(TextDataFormat.Text).Split(seperators, StringSplitOptions.RemoveEmptyEntries)
         ' The anchor is the first entry of SelectedCells, which is not always the top-left cell of
         ' the selection.
         Dim row As Integer = dgv.SelectedCells(0).RowIndex
