@@ -13,6 +13,8 @@ Partial Public Class screen
                 Me.ADSBindingSource.EndEdit()
                 Me.ADSTableAdapter.Update(Me.BookDataSet)
 
+            Else
+                e.Cancel = True
             End If
         Catch ex As Exception
             ' Any exception from closing or saving ends here with one generic message and is not
