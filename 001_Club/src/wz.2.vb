@@ -90,6 +90,7 @@ Partial Public Class wz
                     End If
                 End If
             Catch ex2 As Exception
+                MessageBox.Show(ex2.Message)
 
             End Try
         End If
