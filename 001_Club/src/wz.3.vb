@@ -50,6 +50,7 @@ Partial Public Class wz
             DataGridView1.DataMember = "ayar_id"
             baglanti.Close()
         Catch exc As Exception
+            baglanti.Close()
             MsgBox(exc.Message)
         End Try
 
@@ -93,11 +94,12 @@ Partial Public Class wz
                     komut2.ExecuteNonQuery()
                     baglanti2.Close()
                     Application.DoEvents()
+                    ok += 1
                     Label2.Text() = "" & ok
                 Catch ex2 As Exception
+                    baglanti2.Close()
                 End Try
                 Application.DoEvents()
-                ok += 1
                 konekt.Close()
             End Try
         Next
