@@ -68,8 +68,12 @@ Partial Public Class wz
                 If Not Me.TabControl1.Contains(Me.TabPage4) Then Me.TabControl1.Controls.Add(Me.TabPage4)
                 Me.TabControl1.SelectTab(Me.TabPage4)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            Finally
+                conn.Close()
             End Try
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
