@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Text
 Imports System.Net
 Imports System.ComponentModel
 
@@ -192,6 +193,11 @@ Public Class SmsControl
                 Exit Sub
             End If
 
+            If SenderName Is Nothing Then
+                RaiseEvent SendResult(Me, "Please Enter Sender Name .")
+                Exit Sub
+            End If
+
             Dim ChkInternet As ClsCheckInternetConnection = New ClsCheckInternetConnection(GatewayAddress)
 
             If ChkInternet.IsConnected = False Then
@@ -249,9 +255,9 @@ Public Class SmsControl
                 For Each c As Char In Message.ToCharArray(0, Message.Length)
 
                     If str = "" Then
-                        str = Asc(c)
+                        str = Encoding.GetEncoding(1256).GetBytes(c.ToString)(0)
                     Else
-                        str = str & "+" & Asc(c)
+                        str = str & "+" & Encoding.GetEncoding(1256).GetBytes(c.ToString)(0)
                     End If
 
                 Next
@@ -271,9 +277,12 @@ Public Class SmsControl
             Dim objRequest As System.Net.WebRequest
             objRequest = System.Net.WebRequest.Create(Address)
             Dim objStreamReader As StreamReader
-            objStreamReader = New StreamReader(objRequest.GetResponse.GetResponseStream())
             Dim strResult As String
-            strResult = objStreamReader.ReadToEnd()
+            Using objResponse As WebResponse = objRequest.GetResponse()
+                objStreamReader = New StreamReader(objResponse.GetResponseStream())
+                strResult = objStreamReader.ReadToEnd()
+                objStreamReader.Close()
+            End Using
             objStreamReader.Close()
 
             strResult = strResult.Trim()
@@ -321,10 +330,12 @@ Public Class SmsControl
         objRequest = System.Net.WebRequest.Create(Address)
 
         Dim objStreamReader As StreamReader
-        objStreamReader = New StreamReader(objRequest.GetResponse.GetResponseStream())
-
         Dim strRes As String
-        strRes = objStreamReader.ReadToEnd()
+        Using objResponse As WebResponse = objRequest.GetResponse()
+            objStreamReader = New StreamReader(objResponse.GetResponseStream())
+            strRes = objStreamReader.ReadToEnd()
+            objStreamReader.Close()
+        End Using
         objStreamReader.Close()
         strRes = strRes.Trim()
 
