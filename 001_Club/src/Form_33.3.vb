@@ -236,7 +236,7 @@ Partial Public Class Form_33
                 Dim newTemp As String = r.削除("選択").ToString
                 Dim allT As String = "物料編號："
                 Dim pos As Integer = InStr(newTemp, allT)
-                Dim no As String = Mid(newTemp, pos + Len(allT) - 1)
+                Dim no As String = Mid(newTemp, pos + Len(allT))
                 a = a & no & "、"
             Next
             ' After the first replacement "@PARTS@" is gone, so later clicks leave the text
