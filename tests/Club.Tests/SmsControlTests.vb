@@ -74,6 +74,18 @@ Public Class SmsControlTests
         Assert.Contains("0500000001" & vbTab & "2" & vbTab & Sms.Message, File.ReadAllText(LogFile))
     End Sub
 
+    'The same letters under a culture whose code page has none of them (en-US, 1252) still arrive as Arabic.
+    <Fact>
+    Public Sub SendsArabicUnderOtherCulture()
+        Dim Saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Dim Sms = NewSms("club", "0500000001")
+        Sms.Message = "مرحبا بكم"
+        Sms.Send()
+        Threading.Thread.CurrentThread.CurrentCulture = Saved
+        Assert.Contains("0500000001" & vbTab & "1" & vbTab & "مرحبا بكم", File.ReadAllText(LogFile))
+    End Sub
+
     <Fact>
     Public Sub WrongLogin()
         Dim Sms = NewSms("club", "0500000001")
