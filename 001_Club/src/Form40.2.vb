@@ -85,9 +85,11 @@ Partial Public Class Form40
             End Try
             If dr IsNot Nothing Then dr.Close()
             conn1.Close()
+            conn.Close()
         Catch ex As OleDbException
             If dr IsNot Nothing Then dr.Close()
             conn1.Close()
+            conn.Close()
         End Try
 
 
