@@ -122,6 +122,8 @@ Partial Public Class Form3
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            myConnection.Close()
         End Try
 
     End Sub
