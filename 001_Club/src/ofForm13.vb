@@ -5,6 +5,7 @@ Public Class ofForm13
 
     Private Declare Function WriteProfileString Lib "kernel32" Alias "WriteProfileStringA" (ByVal lpszSection As String, ByVal lpszKeyName As String, ByVal lpszString As String) As Long
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Long, ByVal msg As Long, ByVal wp As Long, ByVal lp As String) As Long
+    Private Declare Unicode Function SetDefaultPrinterApi Lib "winspool.drv" Alias "SetDefaultPrinterW" (ByVal pszPrinter As String) As Boolean
 
 
     Private Sub ofForm13_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -70,6 +71,7 @@ Public Class ofForm13
             Dim myA As String = ","""""
 
             WriteProfileString(what, myA, smem)
+            SetDefaultPrinterApi(printerName)
 
         Catch ex As Exception
 
