@@ -44,17 +44,19 @@ Partial Public Class Form2d
     End Function
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
         Try
-            Dim pageImage As New System.Drawing.Imaging.Metafile(streams(currentPageIndex))
+            Using pageImage As New System.Drawing.Imaging.Metafile(streams(currentPageIndex))
             ' MarginBounds is measured from the paper edge, but drawing starts at the printable
             ' corner. Subtracting the hard margins lines them up: a left margin of 100 with
             ' HardMarginX 25 draws at 75.
             Dim adjustedRect = New System.Drawing.Rectangle(ev.MarginBounds.Left - CInt(ev.PageSettings.HardMarginX), ev.MarginBounds.Top - CInt(ev.PageSettings.HardMarginY), ev.MarginBounds.Width, ev.MarginBounds.Height)
             ev.Graphics.FillRectangle(Brushes.White, adjustedRect)
             ev.Graphics.DrawImage(pageImage, adjustedRect)
+            End Using
             currentPageIndex += 1
             ' Printing stops after the last rendered stream.
             ev.HasMorePages = (currentPageIndex < streams.Count)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Print()
@@ -69,6 +71,7 @@ Partial Public Class Form2d
             If Not printDoc.PrinterSettings.IsValid Then
                 Throw New Exception("")
             Else
+                RemoveHandler printDoc.PrintPage, AddressOf PrintPage
                 AddHandler printDoc.PrintPage, AddressOf PrintPage
                 ' The index starts at zero so every print begins with the first page.
                 currentPageIndex = 0
@@ -82,6 +85,7 @@ Partial Public Class Form2d
         cn.ConnectionString = ""
         cn.Open()
         Try
+            Me.dt = New DataTable
             Me.ds.Tables.Add(Me.dt)
             Dim os As New OleDb.OleDbDataAdapter("", cn)
             os.Fill(Me.dt)
@@ -103,6 +107,8 @@ Partial Public Class Form2d
 
             Dim message As String = ex.Message
             MsgBox(message)
+        Finally
+            cn.Close()
         End Try
     End Sub
     Private Sub EnsureUiThread()
@@ -118,6 +124,7 @@ Partial Public Class Form2d
 
     Public Sub change()
         Dim imagePath As String
+        Dim old As Image = Me.PictureBox1.Image
         Try
             ' Empty text shows the error image instead of trying to load a file.
             If Me.TextBox1.Text <> "" Then
@@ -137,6 +144,7 @@ Partial Public Class Form2d
             Me.PictureBox1.Refresh()
 
         End Try
+        If old IsNot Nothing AndAlso old IsNot Me.PictureBox1.Image AndAlso old IsNot Me.PictureBox1.ErrorImage Then old.Dispose()
 
     End Sub
 
