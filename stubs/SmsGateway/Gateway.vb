@@ -86,7 +86,7 @@ Public Class Gateway
         End SyncLock
     End Function
 
-    'A text value comes as the character codes (Asc, the sender's ANSI code page) joined by "+"; read as Windows-1256,
+    'A text value comes as the character codes (Windows-1256 for the message, Asc for the others) joined by "+"; read as Windows-1256,
     'as an Arabic SMS gateway does.
     Private Shared Function Decode(ByVal Query As Dictionary(Of String, String), ByVal Key As String) As String
         If Not Query.ContainsKey(Key) Then Return ""
