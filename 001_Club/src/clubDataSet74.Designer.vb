@@ -13,7 +13,7 @@ Option Explicit On
 Partial Public Class clubDataSet74
     Inherits Global.System.Data.DataSet
     
-    Private U8flRL0wlK As EnterDataTable
+    Private tableEnter As EnterDataTable
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -70,7 +70,7 @@ Partial Public Class clubDataSet74
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property Enter() As EnterDataTable
         Get
-            Return Me.U8flRL0wlK
+            Return Me.tableEnter
         End Get
     End Property
     
@@ -176,10 +176,10 @@ Partial Public Class clubDataSet74
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.U8flRL0wlK = CType(MyBase.Tables("Enter"),EnterDataTable)
+        Me.tableEnter = CType(MyBase.Tables("Enter"),EnterDataTable)
         If (initTable = true) Then
-            If (Not (Me.U8flRL0wlK) Is Nothing) Then
-                Me.U8flRL0wlK.CKcvEtXsqQn
+            If (Not (Me.tableEnter) Is Nothing) Then
+                Me.tableEnter.InitVars
             End If
         End If
     End Sub
@@ -192,8 +192,8 @@ Partial Public Class clubDataSet74
         Me.Namespace = "http://tempuri.org/clubDataSet74.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.U8flRL0wlK = New EnterDataTable()
-        MyBase.Tables.Add(Me.U8flRL0wlK)
+        Me.tableEnter = New EnterDataTable()
+        MyBase.Tables.Add(Me.tableEnter)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -270,7 +270,7 @@ Partial Public Class clubDataSet74
     Partial Public Class EnterRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private R00vE6rKOUa As EnterRow
+        Private eventRow As EnterRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
@@ -278,7 +278,7 @@ Partial Public Class clubDataSet74
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As EnterRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.R00vE6rKOUa = row
+            Me.eventRow = row
             Me.eventAction = action
         End Sub
         
@@ -286,7 +286,7 @@ Partial Public Class clubDataSet74
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property Row() As EnterRow
             Get
-                Return Me.R00vE6rKOUa
+                Return Me.eventRow
             End Get
         End Property
         
