@@ -13,7 +13,7 @@ Option Explicit On
 Partial Public Class clubDataSet27
     Inherits Global.System.Data.DataSet
     
-    Private yxr1QU7Owh As saDataTable
+    Private tablesa As saDataTable
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -70,7 +70,7 @@ Partial Public Class clubDataSet27
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property sa() As saDataTable
         Get
-            Return Me.yxr1QU7Owh
+            Return Me.tablesa
         End Get
     End Property
     
@@ -176,10 +176,10 @@ Partial Public Class clubDataSet27
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.yxr1QU7Owh = CType(MyBase.Tables(""),saDataTable)
+        Me.tablesa = CType(MyBase.Tables(""),saDataTable)
         If (initTable = true) Then
-            If (Not (Me.yxr1QU7Owh) Is Nothing) Then
-                Me.yxr1QU7Owh.r7Cv8IVnMaZ
+            If (Not (Me.tablesa) Is Nothing) Then
+                Me.tablesa.InitVars
             End If
         End If
     End Sub
@@ -192,8 +192,8 @@ Partial Public Class clubDataSet27
         Me.Namespace = "http://tempuri.org/clubDataSet27.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.yxr1QU7Owh = New saDataTable()
-        MyBase.Tables.Add(Me.yxr1QU7Owh)
+        Me.tablesa = New saDataTable()
+        MyBase.Tables.Add(Me.tablesa)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -270,7 +270,7 @@ Partial Public Class clubDataSet27
     Partial Public Class saRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private DBfv8SHXMic As saRow
+        Private eventRow As saRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
@@ -278,7 +278,7 @@ Partial Public Class clubDataSet27
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As saRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.DBfv8SHXMic = row
+            Me.eventRow = row
             Me.eventAction = action
         End Sub
         
@@ -286,7 +286,7 @@ Partial Public Class clubDataSet27
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property Row() As saRow
             Get
-                Return Me.DBfv8SHXMic
+                Return Me.eventRow
             End Get
         End Property
         
