@@ -13,7 +13,7 @@ Option Explicit On
 Partial Public Class clubDataSet14
     Inherits Global.System.Data.DataSet
     
-    Private XXXtableClass As classDataTable
+    Private tableclass As classDataTable
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -70,7 +70,7 @@ Partial Public Class clubDataSet14
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property _class() As classDataTable
         Get
-            Return Me.XXXtableClass
+            Return Me.tableclass
         End Get
     End Property
     
@@ -176,10 +176,10 @@ Partial Public Class clubDataSet14
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.XXXtableClass = CType(MyBase.Tables("class"),classDataTable)
+        Me.tableclass = CType(MyBase.Tables("class"),classDataTable)
         If (initTable = true) Then
-            If (Not (Me.XXXtableClass) Is Nothing) Then
-                Me.XXXtableClass.InitVars
+            If (Not (Me.tableclass) Is Nothing) Then
+                Me.tableclass.InitVars
             End If
         End If
     End Sub
@@ -192,8 +192,8 @@ Partial Public Class clubDataSet14
         Me.Namespace = "http://tempuri.org/clubDataSet14.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.XXXtableClass = New classDataTable
-        MyBase.Tables.Add(Me.XXXtableClass)
+        Me.tableclass = New classDataTable
+        MyBase.Tables.Add(Me.tableclass)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
