@@ -72,8 +72,8 @@ Public Module ClubDriver
         frm.Show()
         Box(frm, "TEXT1").Text = user
         Box(frm, "TEXT2").Text = password
-        Dim form1 As frmClubLogin = frm
-        Return Answering(DialogResult.OK, Sub() CType(Box(form1, "OKBUTTON"), Button).PerformClick())
+        Dim login As frmClubLogin = frm
+        Return Answering(DialogResult.OK, Sub() CType(Box(login, "OKBUTTON"), Button).PerformClick())
     End Function
 
     ''' <summary>The main window that a login opened, or Nothing.</summary>
