@@ -18,11 +18,11 @@ Public Class SmsControl
 
     End Sub
 
-    Public Delegate Sub SendErrorEventHandler(ByVal senser As Object, ByVal ErrMsg As String)
+    Public Delegate Sub SendErrorEventHandler(ByVal sender As Object, ByVal ErrMsg As String)
     Public Event SendError As SendErrorEventHandler
 
 
-    Public Delegate Sub SendResultEventHandler(ByVal senser As Object, ByVal ResultMsg As String)
+    Public Delegate Sub SendResultEventHandler(ByVal sender As Object, ByVal ResultMsg As String)
     Public Event SendResult As SendResultEventHandler
 
     Private _UserName As String
