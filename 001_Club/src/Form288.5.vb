@@ -2,8 +2,8 @@ Imports System.Data.OleDb
 Partial Public Class Form288
     Inherits System.Windows.Forms.Form
 
-    Private qVuTGvyyBE As DataTable
-    Private n47T4iPbl6 As DataSet
+    Private mokalfatTable As DataTable
+    Private mokalfatSet As DataSet
 
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
 
@@ -20,18 +20,18 @@ Partial Public Class Form288
         ' Only failures after the connection is opened are reported here, as a message box. The
         ' progress bar then stays visible.
         Try
-            qVuTGvyyBE = New DataTable
-            n47T4iPbl6 = New DataSet
-            n47T4iPbl6.Tables.Add(qVuTGvyyBE)
-            Call New OleDbDataAdapter("SELECT mokalfat.moid, mokalfat.mo, mokalfat.date1, mokalfat.time1, mokalfat.masse, mokalfat.kol, mokalfat.meghdar, mokalfat.henke, mokalfat.masul FROM mokalfat", oleConnect).Fill(qVuTGvyyBE)
+            mokalfatTable = New DataTable
+            mokalfatSet = New DataSet
+            mokalfatSet.Tables.Add(mokalfatTable)
+            Call New OleDbDataAdapter("SELECT mokalfat.moid, mokalfat.mo, mokalfat.date1, mokalfat.time1, mokalfat.masse, mokalfat.kol, mokalfat.meghdar, mokalfat.henke, mokalfat.masul FROM mokalfat", oleConnect).Fill(mokalfatTable)
             ' Old suggestions are cleared first so that running this again does not list them
             ' twice.
             Me.TextBox2.AutoCompleteCustomSource.Clear()
             ' Maximum equals the row count so Value lands exactly on Maximum at the last row. With
             ' zero rows the loop never runs and the bar is simply hidden.
-            Me.ProgressBar1.Maximum = qVuTGvyyBE.Rows.Count
+            Me.ProgressBar1.Maximum = mokalfatTable.Rows.Count
             Dim i As Object
-            For Each myRow As DataRow In qVuTGvyyBE.Rows
+            For Each myRow As DataRow In mokalfatTable.Rows
                 ' Each suggestion is column 0 and column 1 joined by " - ", so moid 7 with mo
                 ' "abc" becomes "7 - abc".
                 Me.TextBox2.AutoCompleteCustomSource.Add(myRow(0).ToString & " - " & myRow(1))
