@@ -3,8 +3,8 @@ Imports System.Data.OleDb
 Partial Public Class Form_33
     Inherits System.Windows.Forms.Form
 
-    Private BOlzSfbW2O As System.Data.DataTable
-    Private gtDzm7MoMb As DataSet
+    Private partTable As System.Data.DataTable
+    Private partSet As DataSet
 
     Private Sub txtSearch_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
         If txtSearch.Text <> "" Then
@@ -34,19 +34,19 @@ Partial Public Class Form_33
         Con.Open()
         Try
 
-            gtDzm7MoMb.Tables.Add(BOlzSfbW2O)
+            partSet.Tables.Add(partTable)
             Dim SqlCommand As OleDbDataAdapter = New OleDbDataAdapter("SELECT *FROM  TPM_Part", Con)
-            SqlCommand.Fill(BOlzSfbW2O)
+            SqlCommand.Fill(partTable)
 
 
             cboPart.Items.Clear()
 
             ' The maximum equals the row count, so the bar is full when the last row is added and
             ' is then hidden.
-            pbLoading.Maximum = BOlzSfbW2O.Rows.Count
+            pbLoading.Maximum = partTable.Rows.Count
             Dim i As Object
 
-            For Each x As DataRow In BOlzSfbW2O.Rows
+            For Each x As DataRow In partTable.Rows
 
                 ' Items read "first column&&second column". cboPart_KeyDown splits on "&&" to get
                 ' the part back.
