@@ -52,28 +52,28 @@ Partial Public Class Form_33
         End If
 
         Try
-            Dim vLiRe19k57 As New OleDb.OleDbConnection
-            Dim tqOYehB227 As New OleDb.OleDbCommand
-            vLiRe19k57.ConnectionString = My.Settings.My_DB_Connection
-            tqOYehB227.Connection = vLiRe19k57
-            tqOYehB227.CommandType = CommandType.Text
+            Dim connection As New OleDb.OleDbConnection
+            Dim command As New OleDb.OleDbCommand
+            connection.ConnectionString = My.Settings.My_DB_Connection
+            command.Connection = connection
+            command.CommandType = CommandType.Text
             For Each selectedItem As Object In ListBox1.SelectedItems
                 pageCount += 1 '页码计算
                 ' OLE DB parameters are positional, so the AddWithValue calls must stay in the
                 ' same order as the ? marks. The statement has no WHERE clause, so it writes
                 ' every row of club_info.
-                tqOYehB227.CommandText = "update club_info set H = ?,PAGESYS=?"
-                tqOYehB227.Parameters.Clear()
-                tqOYehB227.Parameters.AddWithValue("?", Text_6.Text)
-                tqOYehB227.Parameters.AddWithValue("?", CStr(ListBox1.Items.IndexOf(selectedItem) + 1))
+                command.CommandText = "update club_info set H = ?,PAGESYS=?"
+                command.Parameters.Clear()
+                command.Parameters.AddWithValue("?", Text_6.Text)
+                command.Parameters.AddWithValue("?", CStr(ListBox1.Items.IndexOf(selectedItem) + 1))
                 ' A failed update stops the run and its message is shown.
                 Try
-                    vLiRe19k57.Open()
-                    tqOYehB227.ExecuteNonQuery()
+                    connection.Open()
+                    command.ExecuteNonQuery()
                 Catch ex As Exception
                     Throw
                 Finally
-                    vLiRe19k57.Close()
+                    connection.Close()
                 End Try
                 Try
                     Dim param1 As New ReportParameter
