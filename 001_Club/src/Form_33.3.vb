@@ -34,6 +34,8 @@ Partial Public Class Form_33
         Con.Open()
         Try
 
+            partTable = New DataTable
+            partSet = New DataSet
             partSet.Tables.Add(partTable)
             Dim SqlCommand As OleDbDataAdapter = New OleDbDataAdapter("SELECT *FROM  TPM_Part", Con)
             SqlCommand.Fill(partTable)
@@ -56,9 +58,10 @@ Partial Public Class Form_33
             Next
 
             pbLoading.Visible = False
-            Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
