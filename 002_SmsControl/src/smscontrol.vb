@@ -281,7 +281,6 @@ Public Class SmsControl
             Using objResponse As WebResponse = objRequest.GetResponse()
                 objStreamReader = New StreamReader(objResponse.GetResponseStream())
                 strResult = objStreamReader.ReadToEnd()
-                objStreamReader.Close()
             End Using
             objStreamReader.Close()
 
@@ -334,7 +333,6 @@ Public Class SmsControl
         Using objResponse As WebResponse = objRequest.GetResponse()
             objStreamReader = New StreamReader(objResponse.GetResponseStream())
             strRes = objStreamReader.ReadToEnd()
-            objStreamReader.Close()
         End Using
         objStreamReader.Close()
         strRes = strRes.Trim()
