@@ -186,18 +186,6 @@ Partial Public Class clubDataSet63
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Sub InitClass()
-        Me.DataSetName = "clubDataSet63"
-        Me.Prefix = ""
-        Me.Namespace = "http://tempuri.org/clubDataSet63.xsd"
-        Me.EnforceConstraints = true
-        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.tablenoor = New daltelinDataTable()
-        MyBase.Tables.Add(Me.tablenoor)
-    End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Function ShouldSerializenoor() As Boolean
         Return false
     End Function
