@@ -4,24 +4,10 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("clubDataSet68"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Public Class clubDataSet68
     Inherits Global.System.Data.DataSet
     
     Private tableuuuu As uuuuDataTable
-    
-    Public Sub New()
-        MyBase.New
-        Me.InitClass
-        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
-        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
-    End Sub
     
     Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
         MyBase.New(info, context, false)
@@ -56,26 +42,6 @@ Public Class clubDataSet68
         AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
     End Sub
     
-    Public Shadows ReadOnly Property uuuu() As uuuuDataTable
-        Get
-            Return Me.tableuuuu
-        End Get
-    End Property
-    
-    Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As clubDataSet68 = CType(MyBase.Clone,clubDataSet68)
-        cln.InitVars
-        Return cln
-    End Function
-    
-    Protected Overrides Function ShouldSerializeTables() As Boolean
-        Return false
-    End Function
-    
-    Protected Overrides Function ShouldSerializeRelations() As Boolean
-        Return false
-    End Function
-    
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
         If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Me.Reset
@@ -98,17 +64,6 @@ Public Class clubDataSet68
         End If
     End Sub
     
-    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
-        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
-        stream.Position = 0
-        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
-    End Function
-    
-    Friend Overloads Sub InitVars()
-        Me.InitVars(true)
-    End Sub
-    
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableuuuu = CType(MyBase.Tables("ST_"),uuuuDataTable)
         If (initTable = true) Then
@@ -117,28 +72,6 @@ Public Class clubDataSet68
             End If
         End If
     End Sub
-    
-    Private Sub InitClass()
-        Me.DataSetName = "clubDataSet68"
-        Me.Prefix = ""
-        Me.Namespace = "http://tempuri.org/clubDataSet68.xsd"
-        Me.EnforceConstraints = true
-        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.tableuuuu = New uuuuDataTable()
-        MyBase.Tables.Add(Me.tableuuuu)
-    End Sub
-    
-    Private Function ShouldSerializeuuuu() As Boolean
-        Return false
-    End Function
-    
-    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
-        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
-            Me.InitVars
-        End If
-    End Sub
-    
-    Public Delegate Sub uuuuRowChangeEventHandler(ByVal sender As Object, ByVal e As uuuuRowChangeEvent)
     
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -796,39 +729,5 @@ Public Class clubDataSet68
         Public Sub SetaamNull()
             Me(Me.tableuuuu.aamColumn) = Global.System.Convert.DBNull
         End Sub
-    End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Class uuuuRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As uuuuRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        Public Sub New(ByVal row As uuuuRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As uuuuRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 End Class
