@@ -277,7 +277,7 @@ Partial Class Form4
         '
         'uuuuBindingSource
         '
-        Me.uuuuBindingSource.DataMember = "uuuu"
+        Me.uuuuBindingSource.DataMember = "ST_"
         Me.uuuuBindingSource.DataSource = Me.clubDataSet68
         '
         'ST_DATATableAdapter
