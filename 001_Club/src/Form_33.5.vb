@@ -221,10 +221,6 @@ Partial Public Class Form_33
             stream = response.GetResponseStream()
             srResp = New StreamReader(stream)
             responseText = srResp.ReadToEnd
-            srResp.Close()
-            stream.Close()
-
-            response.Close()
         Finally
             If srResp IsNot Nothing Then srResp.Close()
             If stream IsNot Nothing Then stream.Close()
