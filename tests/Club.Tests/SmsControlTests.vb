@@ -41,6 +41,16 @@ Public Class SmsControlTests
         Return Sms
     End Function
 
+    Private Shared Sub SendUnder(ByVal Culture As String, ByVal Sms As SmsControl.SmsControl)
+        Dim Saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(Culture)
+        Try
+            Sms.Send()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Saved
+        End Try
+    End Sub
+
     'C3 (the README example's calls) and C1/C2: sent, credits taken, message recorded.
     <Fact>
     Public Sub SendsOneMessage()
@@ -64,12 +74,9 @@ Public Class SmsControlTests
     'Arabic under an Arabic culture (code page 1256, as on the club's machines): sent whole, 71 letters are 2 parts.
     <Fact>
     Public Sub SendsArabicMessage()
-        Dim Saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-EG")
         Dim Sms = NewSms("club", "0500000001")
         Sms.Message = "مرحبا بكم في النادي، موعد التدريب القادم يوم السبت الساعة الخامسة مساءً"
-        Sms.Send()
-        Threading.Thread.CurrentThread.CurrentCulture = Saved
+        SendUnder("ar-EG", Sms)
         Assert.Equal({"SMS Sent Successfully."}, Results)
         Assert.Contains("0500000001" & vbTab & "2" & vbTab & Sms.Message, File.ReadAllText(LogFile))
     End Sub
@@ -77,12 +84,9 @@ Public Class SmsControlTests
     'The same letters under a culture whose code page has none of them (en-US, 1252) still arrive as Arabic.
     <Fact>
     Public Sub SendsArabicUnderOtherCulture()
-        Dim Saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Dim Sms = NewSms("club", "0500000001")
         Sms.Message = "مرحبا بكم"
-        Sms.Send()
-        Threading.Thread.CurrentThread.CurrentCulture = Saved
+        SendUnder("en-US", Sms)
         Assert.Contains("0500000001" & vbTab & "1" & vbTab & "مرحبا بكم", File.ReadAllText(LogFile))
     End Sub
 
