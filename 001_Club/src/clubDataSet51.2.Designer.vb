@@ -71,6 +71,9 @@ Partial Public Class clubDataSet51
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
+            If (Not (ds.Tables("Registr")) Is Nothing) Then
+                MyBase.Tables.Add(New RegistrDataTable(ds.Tables("Registr")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace

@@ -30,6 +30,10 @@ Public Class FormsTests
             Dim registr = CType(CType(GetType(delete_f).GetProperty("RegistrBindingSource", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(deletion), BindingSource).DataSource, clubDataSet51).Registr
             registr.AddRegistrRow(#10/1/2017#, "7")
             Assert.Throws(Of ConstraintException)(Sub() registr.AddRegistrRow(#10/1/2017#, "8"))
+            ' the set, written with its schema and read back by XmlSerializer, keeps the row in its typed Registr
+            Dim xml As New Xml.Serialization.XmlSerializer(GetType(clubDataSet51)), text As New IO.StringWriter
+            xml.Serialize(text, registr.DataSet)
+            Assert.Equal("7", CType(xml.Deserialize(New IO.StringReader(text.ToString())), clubDataSet51).Registr(0).ST_NUM)
         End Using
     End Sub
 End Class
