@@ -64,8 +64,8 @@ Partial Public Class Form6
     Public Function datenamearab(ByVal strDate As Date) As Object
         Dim mmm As String
 
-        ' DatePart counts Sunday as 1, giving 1 to 7.
-        mmm = WeekdayName(DatePart("w", strDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), True, FirstDayOfWeek.Sunday)
+        ' MonthName gives the month's short name in the current culture, e.g. "Mar".
+        mmm = MonthName(Month(strDate), True)
         Select Case mmm
             Case "Mar"
                 Return "ÂÐÇÑ"

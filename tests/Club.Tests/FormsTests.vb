@@ -36,4 +36,18 @@ Public Class FormsTests
             Assert.Equal("7", CType(xml.Deserialize(New IO.StringReader(text.ToString())), clubDataSet51).Registr(0).ST_NUM)
         End Using
     End Sub
+
+    ' Form6 names the report's start month: under en-GB (the culture Form1 sets) a March date takes the "Mar" case.
+    <Fact>
+    Public Sub Form6NamesTheMonthOfTheDate()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Using reports As New Form6
+                Assert.Equal("ÂÐÇÑ", CStr(reports.datenamearab(#3/5/2024#)))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
 End Class
