@@ -131,8 +131,8 @@ Partial Public Class Form8
                     Dim dt As New DataSet
                     Dim excelConn As New OleDbConnection("provider=microsoft.ace.oledb.12.0;data source=" & tijian.Text & ";Extended Properties=Excel 12.0;")
                     ' The sheet name from the schema is followed by a fixed range, so only rows 4
-                    ' to 15 of column B are read.
-                    ac = New OleDbDataAdapter("select * from [" & row.Item(col) & "B4:B15]", excelConn)
+                    ' to 15 of columns B to K are read.
+                    ac = New OleDbDataAdapter("select * from [" & row.Item(col) & "B4:K15]", excelConn)
 
                     excelConn.Open()
 
