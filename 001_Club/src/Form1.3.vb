@@ -19,7 +19,7 @@ Partial Public Class Form1
             ' localtion for variable
             Dim ci As New System.Globalization.CultureInfo("en-GB")
             ' Pins the Gregorian calendar so dates format and parse as en-GB day/month/year on
-            ' this thread only; the thread started below keeps its own culture.
+            ' this thread, where update below also runs.
             ci.DateTimeFormat.Calendar = New System.Globalization.GregorianCalendar()
             System.Threading.Thread.CurrentThread.CurrentCulture = ci
             Dim ConStr As String = Variables.filename
@@ -254,9 +254,9 @@ Partial Public Class Form1
 
             End Try
 
-            ' The thread starts with the default culture, not the en-GB culture set above.
-            Dim Thread As New Threading.Thread(AddressOf update)
-            Thread.Start()
+            ' update runs later on this thread, from the form's message loop, with the en-GB
+            ' culture set above.
+            Me.BeginInvoke(New MethodInvoker(AddressOf update))
         Catch ex As Exception
 
         End Try
