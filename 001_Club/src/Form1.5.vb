@@ -122,10 +122,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs)
-        ' The update runs on a new thread so the window stays responsive. A new Thread is a
-        ' foreground thread by default, so it keeps the process alive until it finishes.
-        Dim worker As New Thread(AddressOf update)
-        worker.Start()
+        ' update clears and fills the grid, so it runs on the UI thread, from the form's message loop.
+        Me.BeginInvoke(New MethodInvoker(AddressOf update))
     End Sub
 
     Private Sub dashboardmenu_Click(sender As Object, e As EventArgs)
@@ -162,8 +160,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub updatemenu_Click(sender As Object, e As EventArgs)
-        Dim worker As New Thread(AddressOf update)
-        worker.Start()
+        Me.BeginInvoke(New MethodInvoker(AddressOf update))
     End Sub
 
     Private Sub procurementbtn_Click(sender As Object, e As EventArgs)
