@@ -193,9 +193,8 @@ Public Class frmClub1
         Static BCOUNT As Integer
         BCOUNT = BS.Count
 
-        ' SEARCHUSERS only warns. Its Exit Sub leaves SEARCHUSERS alone, so SAVERECORD below still
-        ' inserts the row when the name already exists.
-        SEARCHUSERS()
+        ' SEARCHUSERS warns and returns True when the name already exists, and then nothing is saved.
+        If SEARCHUSERS() Then Exit Sub
         SAVERECORD()
 
         frmClub1_Load(sender, e)
@@ -248,7 +247,7 @@ Public Class frmClub1
         SqlConnection1.Close()
     End Sub
 
-    Private Sub SEARCHUSERS()
+    Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
         Dim sqlConnection As New SqlClient.SqlConnection(constring4)
         Dim sqlDataAdapter As SqlClient.SqlDataAdapter
@@ -267,13 +266,13 @@ Public Class frmClub1
         If ds.Tables(0).Rows.Count >= 1 Then
             MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
             TEXT2.Focus()
-            Dim slove As Object = True
-            Exit Sub
+            SEARCHUSERS = True
+            Exit Function
         End If
 
         sqlDataAdapter.Dispose()
         sqlConnection.Close()
-    End Sub
+    End Function
 
     Private Sub DISPLAYRECORD()
         On Error Resume Next

@@ -185,7 +185,7 @@ Public Class ScreensTests
     <Fact>
     Public Sub A7_Supervisors()
         Exercise(Of frmClub1)("MENU1008", {"TEXT2", "مشرف", "TEXT3", "القاهرة", "TEXT4", "0223456789", "TEXT5", "0100000001",
-                                           "TEXT6", "a@b.eg", "TEXT8", "بكالوريوس", "TEXT9", "ملاحظة"}, "TEXT2", "TEXT3")
+                                           "TEXT6", "a@b.eg", "TEXT8", "بكالوريوس", "TEXT9", "ملاحظة"}, "TEXT2", "TEXT3", blocks:=True)
     End Sub
 
     <Fact>
