@@ -156,7 +156,7 @@ Public Class frmClub2
         On Error Resume Next
         Dim MAXRECORD1 As Integer = 0
         MAXRECORD1 = BS.Count
-        SEARCHUSERS()
+        If SEARCHUSERS() Then Exit Sub
         SAVERECORD()
         frmClub2_Load(sender, e)
         ' BindingSource clamps a position past the end to the last row, so this lands on the final
@@ -185,7 +185,7 @@ Public Class frmClub2
         SqlConnection1.Close()
     End Sub
 
-    Private Sub SEARCHUSERS()
+    Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
         Dim sqlCnn As New SqlConnection(constring4)
         Dim STRQuery As String = "SELECT B2  FROM TCLUB2 WHERE (TCLUB2.B2)=@B2"
@@ -199,11 +199,12 @@ Public Class frmClub2
             MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, _
             MessageBoxOptions.RtlReading)
             TEXT2.Focus()
-            Exit Sub
+            SEARCHUSERS = True
+            Exit Function
         End If
         DBDataAdapter.Dispose()
         sqlCnn.Close()
-    End Sub
+    End Function
 
     Private Sub DISPLAYRECORD()
         On Error Resume Next

@@ -192,7 +192,7 @@ Public Class ScreensTests
     Public Sub A8_Groups()
         Add(Of frmClub1)("MENU1008", "TEXT2", "مشرف المجموعة")
         Assert.True(ComboHas(Of frmClub2)("MENU1009", "TEXT2", "مشرف المجموعة"))
-        Exercise(Of frmClub2)("MENU1009", {"TEXT2", "مشرف المجموعة", "TEXT3", "مجموعة", "TEXT4", "بيان"}, "TEXT2", "TEXT4")
+        Exercise(Of frmClub2)("MENU1009", {"TEXT2", "مشرف المجموعة", "TEXT3", "مجموعة", "TEXT4", "بيان"}, "TEXT2", "TEXT4", blocks:=True)
     End Sub
 
     <Fact>
