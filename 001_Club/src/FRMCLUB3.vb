@@ -166,8 +166,8 @@ Public Class frmClub3
         On Error Resume Next
         Static x As Integer
         x = CInt(BS.Count)
-        ' A title already in C2 raises a warning. The insert below is called in either case.
-        SEARCHUSERS()
+        ' A title already in C2 raises a warning, and then the insert below is not called.
+        If SEARCHUSERS() Then Exit Sub
         SAVERECORD()
         frmClub3_Load(sender, e)
         BS.Position = x + 1
@@ -194,12 +194,11 @@ Public Class frmClub3
         cmd.ExecuteNonQuery()
         SqlConnection1.Close()
     End Sub
-    Private Sub SEARCHUSERS()
+    Private Function SEARCHUSERS() As Boolean
 
         On Error Resume Next
         Dim myConnection As New SqlConnection(constring4)
         Dim mydataset As DataSet
-        Dim userExists As Object
         Dim sqlstring As String
         Dim mysqldata As SqlDataAdapter
         sqlstring = "SELECT C2  FROM TCLUB3 WHERE (TCLUB3.C2)=@C2"
@@ -211,13 +210,13 @@ Public Class frmClub3
         If mydataset.Tables(0).Rows.Count >= 1 Then
             MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
             TEXT2.Focus()
-            userExists = True
-            Exit Sub
+            SEARCHUSERS = True
+            Exit Function
         End If
         mysqldata.Dispose()
         myConnection.Close()
 
-    End Sub
+    End Function
 
     Private Sub DISPLAYRECORD()
 

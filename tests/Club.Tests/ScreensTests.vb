@@ -197,7 +197,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub A9_Jobs()
-        Exercise(Of frmClub3)("MENU1010", {"TEXT2", "مهندس"}, "TEXT2", "TEXT2")
+        Exercise(Of frmClub3)("MENU1010", {"TEXT2", "مهندس"}, "TEXT2", "TEXT2", blocks:=True)
     End Sub
 
     ' A member with no photo, then a photo chosen, stored and shown again, and the member's report.
