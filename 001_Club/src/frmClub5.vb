@@ -192,7 +192,7 @@ Public Class frmClub5
         On Error Resume Next
         Static positionold As Integer
         positionold = BS.Count
-        SEARCHUSERS()
+        If SEARCHUSERS() Then Exit Sub
 
         SAVERECORD()
         frmClub5_Load(sender, e)
@@ -227,7 +227,7 @@ Public Class frmClub5
     ''' <summary>
     ''' This uses its own connection, which Fill opens and closes. The name must match F2 exactly.
     ''' </summary>
-    Private Sub SEARCHUSERS()
+    Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
         Dim constringsearch As New SqlConnection(constring4)
         Dim selectsearch As String
@@ -245,14 +245,14 @@ Public Class frmClub5
                 MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, _
                 MessageBoxOptions.RtlReading)
             TEXT2.Focus()
-            Dim abort As Object = True
-            Exit Sub
+            SEARCHUSERS = True
+            Exit Function
         End If
 
         data_adapter.Dispose()
         constringsearch.Close()
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Table rows are indexed by BS.Position, so this relies on BS having no sort or filter.

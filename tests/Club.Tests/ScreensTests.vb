@@ -239,7 +239,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub A11_Areas()
-        Exercise(Of frmClub5)("MENU1012", {"TEXT2", "منطقة"}, "TEXT2", "TEXT2")
+        Exercise(Of frmClub5)("MENU1012", {"TEXT2", "منطقة"}, "TEXT2", "TEXT2", blocks:=True)
     End Sub
 
     ' A member code has one subscription: the repeat is refused.
