@@ -77,7 +77,7 @@ Public Class frmClub6
         DELETEBUTTON.Enabled = BUTTON3
 
     End Sub
-    Private Sub TEXT1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT4.KeyDown, TEXT2.KeyDown, TEXT3.KeyDown, TEXT1.KeyDown, TEXT5.KeyDown, TEXT6.KeyDown, TEXT7.KeyDown, TEXT8.KeyDown, TEXT9.KeyDown
+    Private Sub TEXT1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT4.KeyDown, TEXT2.KeyDown, TEXT3.KeyDown, TEXT1.KeyDown, TEXT5.KeyDown, TEXT6.KeyDown, TEXT7.KeyDown, TEXT8.KeyDown, TEXT9.KeyDown, TEXT10.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -274,7 +274,7 @@ Public Class frmClub6
 
     End Sub
 
-    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT9.KeyUp, TEXT4.KeyUp, TEXT2.KeyUp, TEXT3.KeyUp, TEXT1.KeyUp, TEXT5.KeyUp, TEXT6.KeyUp, TEXT7.KeyUp, TEXT8.KeyUp, TEXT10.KeyUp
+    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
