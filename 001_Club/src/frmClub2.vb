@@ -251,7 +251,7 @@ Public Class frmClub2
     End Sub
 
 
-    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT1.KeyUp, TEXT2.KeyUp, TEXT3.KeyUp, TEXT4.KeyUp
+    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
