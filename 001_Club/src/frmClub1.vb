@@ -349,8 +349,7 @@ Public Class frmClub1
 
     End Sub
 
-    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT5.KeyUp, TEXT4.KeyUp, TEXT3.KeyUp, _
-        TEXT2.KeyUp, TEXT1.KeyUp, TEXT9.KeyUp, TEXT8.KeyUp, TEXT7.KeyUp, TEXT6.KeyUp
+    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
