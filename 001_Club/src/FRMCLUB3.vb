@@ -269,7 +269,7 @@ Public Class frmClub3
         SqlConnection1.Close()
     End Sub
 
-    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT1.KeyUp, TEXT2.KeyUp
+    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
         On Error Resume Next
         Select Case e.KeyCode
