@@ -356,7 +356,7 @@ Public Class frmClub4
     End Sub
 #End Region
 #Region ""
-    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT14.KeyDown, TEXT13.KeyDown, TEXT8.KeyUp, TEXT7.KeyUp, TEXT4.KeyUp, TEXT3.KeyUp, TEXT2.KeyUp, TEXT15.KeyDown, TEXT10.KeyDown, TEXT9.KeyUp, TEXT6.KeyUp, TEXT5.KeyUp, TEXT1.KeyUp
+    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
