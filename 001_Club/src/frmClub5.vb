@@ -301,7 +301,7 @@ Public Class frmClub5
     End Sub
 
 
-    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TEXT1.KeyUp, TEXT2.KeyUp
+    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
