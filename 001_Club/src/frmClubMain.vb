@@ -198,9 +198,10 @@ Public Class frmClubMain
         ' answers No. A result of 6 is DialogResult.Yes.
         M = MessageBox.Show("سيتم انشاء نسخه احتياطية من قاعدة البيانات الحالية" & vbCrLf & vbCrLf & "و مسح جميع بيانات الجداول الموجودة بالقاعده موافق؟", "ملف جديد", MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
         MENU1006_Click(sender, e)
-        If M = 6 Then
+        If M = 6 And Err.Number = 0 Then
             Me.Cursor = Cursors.WaitCursor
-            ' The tables are emptied only after the backup call, so the data can still be
+            ' The tables are emptied only when the backup call raised no error (MENU1006 clears Err
+            ' as it starts, and Err keeps its error after it returns), so the data can still be
             ' restored. Errors are skipped, so a failed delete leaves that table as it was and the
             ' next one still runs.
             NEWFILE("TCLUB1")

@@ -95,6 +95,19 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub NewFileStopsAndKeepsTheTablesWhenTheBackupFails()
+        FillTables()
+        File.WriteAllText(backupFolder, "")
+        Try
+            Dim shown = Answering(DialogResult.Yes, Sub() MenuItem(main, "MENU1007").PerformClick())
+            Assert.Equal("تم ايقاف العملية ", shown.Last())
+            Assert.Equal(1L, Rows("TCLUB4"))
+        Finally
+            File.Delete(backupFolder)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NewFileStopsOnNo()
         FillTables()
         Dim shown = Answering(DialogResult.No, Sub() MenuItem(main, "MENU1007").PerformClick())
