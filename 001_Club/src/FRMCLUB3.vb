@@ -269,15 +269,6 @@ Public Class frmClub3
         SqlConnection1.Close()
     End Sub
 
-    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-
-        On Error Resume Next
-        Select Case e.KeyCode
-            Case Keys.Enter
-                SendKeys.SendWait("{TAB}")
-        End Select
-    End Sub
-
     Private Sub DISPLAYTREEVIEW()
 
         On Error Resume Next

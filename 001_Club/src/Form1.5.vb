@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.Threading
 Imports OTSMS
 Imports System.Security.Cryptography
 Partial Public Class Form1

@@ -251,14 +251,6 @@ Public Class frmClub2
     End Sub
 
 
-    Private Sub TEXT1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        On Error Resume Next
-        Select Case e.KeyCode
-            Case Keys.Enter
-                System.Windows.Forms.SendKeys.SendWait("{TAB}")
-        End Select
-    End Sub
-
 
     Private Sub DISPLAYTREEVIEW()
         On Error Resume Next

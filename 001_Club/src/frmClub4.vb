@@ -355,16 +355,6 @@ Public Class frmClub4
         SqlConnection1.Close()
     End Sub
 #End Region
-#Region ""
-    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        On Error Resume Next
-        Select Case e.KeyCode
-            Case Keys.Enter
-                SendKeys.SendWait("{TAB}")
-        End Select
-    End Sub
-
-#End Region
 
     Private Sub DISPLAYTREEVIEW()
         On Error Resume Next

@@ -301,16 +301,6 @@ Public Class frmClub5
     End Sub
 
 
-    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        On Error Resume Next
-        Select Case e.KeyCode
-            Case Keys.Enter
-                SendKeys.SendWait("{TAB}")
-
-        End Select
-
-    End Sub
-
     ''' <summary>
     ''' Columns are read by ordinal from SELECT *, so the column order of TCLUB5 matters. Nodes(i)
     ''' is the parent added just before, because the list was cleared first.

@@ -274,13 +274,6 @@ Public Class frmClub6
 
     End Sub
 
-    Private Sub TEXT1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        On Error Resume Next
-        Select Case e.KeyCode
-            Case Keys.Enter
-                SendKeys.SendWait("{TAB}")
-        End Select
-    End Sub
     Private Sub DISPLAYTREEVIEW()
         On Error Resume Next
         Dim I As Integer
