@@ -195,7 +195,10 @@ Public Class frmClub1
 
         ' SEARCHUSERS warns and returns True when the name already exists, and then nothing is saved.
         If SEARCHUSERS() Then Exit Sub
-        SAVERECORD()
+        If Not SAVERECORD() Then
+            MessageBox.Show("لم يتم حفظ البيانات" & vbCrLf & Err.Description, "حفظ", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
 
         frmClub1_Load(sender, e)
         ' The count is taken before the reload. With 10 rows before saving, BCOUNT is 10 and the
@@ -205,7 +208,7 @@ Public Class frmClub1
 
     End Sub
 
-    Private Sub SAVERECORD()
+    Private Function SAVERECORD() As Boolean
         On Error Resume Next
         Dim InsertSQL As String 'Stores the SQL statement
         Dim sqlCommand As New SqlClient.SqlCommand 'Creates the new SqlCommand object
@@ -241,11 +244,11 @@ Public Class frmClub1
         'Open the connection.
         SqlConnection1.Open()
 
-        Dim intRecordsAffected As Integer = sqlCommand.ExecuteNonQuery()
+        SAVERECORD = (sqlCommand.ExecuteNonQuery() > 0)
 
         'Close the connection.
         SqlConnection1.Close()
-    End Sub
+    End Function
 
     Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
@@ -297,14 +300,17 @@ Public Class frmClub1
         ' The position is kept across the reload so that the same index is shown again after the
         ' update.
         BCOUNT = BS.Position
-        UPDATERECORD()
+        If Not UPDATERECORD() Then
+            MessageBox.Show("لم يتم تعديل البيانات" & vbCrLf & Err.Description, "تعديل", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub1_Load(sender, e)
         BS.Position = BCOUNT
         RecordCount()
 
     End Sub
 
-    Private Sub UPDATERECORD()
+    Private Function UPDATERECORD() As Boolean
 
         On Error Resume Next
         Dim sqlCommand As New SqlClient.SqlCommand
@@ -342,12 +348,12 @@ Public Class frmClub1
         'Open the connection.
         SqlConnection1.Open()
 
-        Dim intRecordsAffected As Integer = sqlCommand.ExecuteNonQuery()
+        UPDATERECORD = (sqlCommand.ExecuteNonQuery() > 0)
 
         'Close the connection.
         SqlConnection1.Close()
 
-    End Sub
+    End Function
 
     Private Sub DISPLAYTREEVIEW()
         On Error Resume Next
@@ -404,7 +410,7 @@ Public Class frmClub1
 
         ' Columns are selected in reverse field order, from A9 down to A1, with Arabic headers.
         ' This way they read right to left like the form.
-        selectSQL = "SELECT  A9 AS [البيان],A8 AS [المؤهل],A7 AS [تاريخ الميلاد],A6 AS [البريد الالكترونى],A5 AS [الجوال],A4 AS [الهاتف],A3 AS [العنوان],A2 AS [الاسم], A1 AS [كود]  FROM TCLUB1 "
+        selectSQL = "SELECT  A9 AS [البيان],A8 AS [المؤهل],A7 AS [تاريخ الميلاد],A6 AS [البريد الالكترونى],A5 AS [الجوال],A4 AS [الهاتف],A3 AS [العنوان],A2 AS [الاسم], A1 AS [كود]  FROM TCLUB1 ORDER BY A1"
 
 
         CON.ConnectionString = constring4

@@ -157,7 +157,12 @@ Public Class frmClub2
         Dim MAXRECORD1 As Integer = 0
         MAXRECORD1 = BS.Count
         If SEARCHUSERS() Then Exit Sub
-        SAVERECORD()
+        If Not SAVERECORD() Then
+            System.Windows.Forms.MessageBox.Show("لم يتم حفظ البيانات" & vbCrLf & Err.Description, "حفظ", MessageBoxButtons.OK, _
+            MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, _
+            MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub2_Load(sender, e)
         ' BindingSource clamps a position past the end to the last row, so this lands on the final
         ' record.
@@ -165,7 +170,7 @@ Public Class frmClub2
         RecordCount()
     End Sub
 
-    Private Sub SAVERECORD()
+    Private Function SAVERECORD() As Boolean
         On Error Resume Next
         Dim SQL As String = "INSERT INTO TCLUB2(B1, B2, B3, B4) VALUES     (@B1, @B2, @B3, @B4)"
         Dim SQLC As New SqlCommand
@@ -181,9 +186,9 @@ Public Class frmClub2
         ' The connection is closed first, so Open never runs on a connection that is already open.
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
-        SQLC.ExecuteNonQuery()
+        SAVERECORD = (SQLC.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
-    End Sub
+    End Function
 
     Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
@@ -223,14 +228,19 @@ Public Class frmClub2
         Dim i As Integer
         ' Reloading resets the position, so it is saved here and restored after the load.
         i = BS.Position
-        UPDATERECORD()
+        If Not UPDATERECORD() Then
+            System.Windows.Forms.MessageBox.Show("لم يتم تعديل البيانات" & vbCrLf & Err.Description, "تعديل", MessageBoxButtons.OK, _
+            MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, _
+            MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub2_Load(sender, e)
         BS.Position = i
         RecordCount()
     End Sub
 
 
-    Private Sub UPDATERECORD()
+    Private Function UPDATERECORD() As Boolean
         On Error Resume Next
         ' B1 identifies the row and is never changed by an edit.
         Dim SQL As String = " Update TCLUB2 SET  B2 = @B2, B3= @B3, B4 = @B4 WHERE B1 = @B1"
@@ -246,9 +256,9 @@ Public Class frmClub2
         End With
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
-        SQLC.ExecuteNonQuery()
+        UPDATERECORD = (SQLC.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
-    End Sub
+    End Function
 
 
 
@@ -293,7 +303,7 @@ Public Class frmClub2
         Dim sqlDR As SqlDataReader
         Dim i As Integer
         Dim strSQL As String = "SELECT  B4 AS [البيان],B3 AS [المجموعة],B2 AS [المشرف], B1 AS [كود] " +
-                                " FROM TCLUB2 "
+                                " FROM TCLUB2 ORDER BY B1"
         sqlConn.ConnectionString = constring4
         sqlConn.Open()
         sqlComm.Connection = sqlConn         'define connection
@@ -324,8 +334,8 @@ Public Class frmClub2
 
     Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.Click
         On Error Resume Next
-        ' The list index is used as the position, which matches only while the list rows come back
-        ' in the same order as the B1-sorted table. A click with nothing selected raises an error,
+        ' The list index is used as the position, which matches because the list rows come back
+        ' in the same B1 order as the table. A click with nothing selected raises an error,
         ' which is ignored.
         Me.BS.Position = CType(Val(ListView1.SelectedIndices.Item(0).ToString), Integer)
     End Sub
