@@ -168,12 +168,15 @@ Public Class frmClub3
         x = CInt(BS.Count)
         ' A title already in C2 raises a warning, and then the insert below is not called.
         If SEARCHUSERS() Then Exit Sub
-        SAVERECORD()
+        If Not SAVERECORD() Then
+            MessageBox.Show("لم يتم حفظ البيانات" & vbCrLf & Err.Description, "حفظ", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub3_Load(sender, e)
         BS.Position = x + 1
         RecordCount()
     End Sub
-    Private Sub SAVERECORD()
+    Private Function SAVERECORD() As Boolean
 
         On Error Resume Next
         Dim ssql As String
@@ -191,9 +194,9 @@ Public Class frmClub3
         End If
 
         SqlConnection1.Open()
-        cmd.ExecuteNonQuery()
+        SAVERECORD = (cmd.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
-    End Sub
+    End Function
     Private Function SEARCHUSERS() As Boolean
 
         On Error Resume Next
@@ -236,7 +239,10 @@ Public Class frmClub3
         On Error Resume Next
         Static x As Integer
         x = BS.Position
-        UPDATERECORD()
+        If Not UPDATERECORD() Then
+            MessageBox.Show("لم يتم تعديل البيانات" & vbCrLf & Err.Description, "تعديل", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub3_Load(sender, e)
         ' The same index is restored after the reload, which keeps the edited row in view while
         ' the order by C1 is unchanged.
@@ -244,7 +250,7 @@ Public Class frmClub3
         RecordCount()
 
     End Sub
-    Private Sub UPDATERECORD()
+    Private Function UPDATERECORD() As Boolean
 
         On Error Resume Next
         Dim ssql As String
@@ -265,9 +271,9 @@ Public Class frmClub3
         End If
 
         SqlConnection1.Open()
-        cmd.ExecuteNonQuery()
+        UPDATERECORD = (cmd.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
-    End Sub
+    End Function
 
     Private Sub DISPLAYTREEVIEW()
 
@@ -309,7 +315,7 @@ Public Class frmClub3
         Dim dr As SqlDataReader
         Dim ssql As String
         Dim i As Integer
-        ssql = "SELECT  C2 AS [الوظيفة], C1 AS [كود]  FROM TCLUB3 "
+        ssql = "SELECT  C2 AS [الوظيفة], C1 AS [كود]  FROM TCLUB3 ORDER BY C1"
         conn.ConnectionString = constring4
         conn.Open()
         cmd.Connection = conn

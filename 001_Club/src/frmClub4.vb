@@ -178,14 +178,17 @@ Public Class frmClub4
         h = BS.Count
 
         Call SEARCHUSERS()
-        Call SAVERECORD()
+        If Not SAVERECORD() Then
+            MessageBox.Show("لم يتم حفظ البيانات" & vbCrLf & Err.Description, "حفظ", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         Call frmClub4_Load(sender, e)
         ' h is the row count before the insert, so h + 1 lies past the last row.
         BS.Position = h + 1
         Call RecordCount()
     End Sub
 
-    Private Sub SAVERECORD()
+    Private Function SAVERECORD() As Boolean
         On Error Resume Next
 
         Dim query As String = "INSERT INTO TCLUB4(D1, D2, D3, D4, D5, D6, D7, D8, D9, D10, D11, D12, D13, D14, D15, D16) VALUES     (@D1, @D2, @D3, @D4, @D5, @D6, @D7, @D8, @D9, @D10, @D11, @D12, @D13, @D14, @D15, @D16)"
@@ -224,10 +227,10 @@ Public Class frmClub4
         End With
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
-        cmd.ExecuteNonQuery()
+        SAVERECORD = (cmd.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
 
-    End Sub
+    End Function
 
 #End Region
 #Region "Search Record"
@@ -306,7 +309,10 @@ Public Class frmClub4
         ' update.
         i = BS.Position
 
-        Call UPDATERECORD()
+        If Not UPDATERECORD() Then
+            MessageBox.Show("لم يتم تعديل البيانات" & vbCrLf & Err.Description, "تعديل", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         Call frmClub4_Load(sender, e)
         BS.Position = i
         Call RecordCount()
@@ -315,7 +321,7 @@ Public Class frmClub4
 
 #End Region
 #Region "UPDATE RECORD "
-    Private Sub UPDATERECORD()
+    Private Function UPDATERECORD() As Boolean
         On Error Resume Next
         Dim query As String
 
@@ -351,9 +357,9 @@ Public Class frmClub4
         cmd.CommandText = query
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
-        cmd.ExecuteNonQuery()
+        UPDATERECORD = (cmd.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
-    End Sub
+    End Function
 #End Region
 
     Private Sub DISPLAYTREEVIEW()
