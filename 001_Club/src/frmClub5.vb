@@ -194,7 +194,13 @@ Public Class frmClub5
         positionold = BS.Count
         If SEARCHUSERS() Then Exit Sub
 
-        SAVERECORD()
+        If Not SAVERECORD() Then
+            MessageBox.Show("لم يتم حفظ البيانات" & vbCrLf & Err.Description, _
+                "حفظ", MessageBoxButtons.OK, _
+                MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, _
+                MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub5_Load(sender, e)
         BS.Position = positionold + 1
         RecordCount()
@@ -203,7 +209,7 @@ Public Class frmClub5
 
     End Sub
 
-    Private Sub SAVERECORD()
+    Private Function SAVERECORD() As Boolean
         On Error Resume Next
         Dim SQLstring As String = "INSERT INTO TCLUB5(F1, F2) VALUES     (@F1, @F2)"
         Dim sqlcomm As New SqlCommand
@@ -211,18 +217,18 @@ Public Class frmClub5
             .CommandType = CommandType.Text
             .Connection = SqlConnection1
             ' The text is converted to int only when the command runs. Non-numeric text makes the
-            ' execute fail, and then nothing is written and no message is shown.
+            ' execute fail, and then nothing is written and SAVEBUTTON_Click shows the error.
             .Parameters.Add("@F1", SqlDbType.Int).Value = TEXT1.Text.Trim
             .Parameters.Add("@F2", SqlDbType.NVarChar).Value = TEXT2.Text.Trim
             .CommandText = SQLstring
         End With
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
-        sqlcomm.ExecuteNonQuery()
+        SAVERECORD = (sqlcomm.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
 
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' This uses its own connection, which Fill opens and closes. The name must match F2 exactly.
@@ -274,14 +280,20 @@ Public Class frmClub5
         On Error Resume Next
         Static positionold As Integer
         positionold = BS.Position
-        UPDATERECORD()
+        If Not UPDATERECORD() Then
+            MessageBox.Show("لم يتم تعديل البيانات" & vbCrLf & Err.Description, _
+                "تعديل", MessageBoxButtons.OK, _
+                MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, _
+                MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub5_Load(sender, e)
         BS.Position = positionold
         RecordCount()
 
     End Sub
 
-    Private Sub UPDATERECORD()
+    Private Function UPDATERECORD() As Boolean
         On Error Resume Next
         Dim SQLSTRING As String = " Update TCLUB5 SET  F2 = @F2 " & _
         " WHERE F1 = @F1"
@@ -294,11 +306,11 @@ Public Class frmClub5
             .CommandText = SQLSTRING
             If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
             SqlConnection1.Open()
-            .ExecuteNonQuery()
+            UPDATERECORD = (.ExecuteNonQuery() > 0)
             SqlConnection1.Close()
         End With
 
-    End Sub
+    End Function
 
 
     ''' <summary>
@@ -345,7 +357,7 @@ Public Class frmClub5
         Dim colNum5 As Integer
 
         Dim seltex5 As String = "SELECT  F2 AS [المنطقة], F1 AS [كود] " & _
-           " FROM TCLUB5 "
+           " FROM TCLUB5 ORDER BY F1"
         sqlconnect5.ConnectionString = constring4
         sqlconnect5.Open()
         With sqlcomm4

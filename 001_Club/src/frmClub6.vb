@@ -160,14 +160,17 @@ Public Class frmClub6
         ' An insert is refused when the member code G2 already exists; otherwise the function
         ' returns its default False.
         If SEARCHUSERS() Then Exit Sub
-        SAVERECORD()
+        If Not SAVERECORD() Then
+            MessageBox.Show("لم يتم حفظ البيانات" & vbCrLf & Err.Description, "حفظ", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub6_Load(sender, e)
         ' A position past the end is clamped to the last row; a row numbered by MAXRECORD sorts
         ' last under ORDER BY G1.
         BS.Position = SavedCount + 1
         RecordCount()
     End Sub
-    Private Sub SAVERECORD()
+    Private Function SAVERECORD() As Boolean
         On Error Resume Next
         Dim strsql As String
         strsql = "INSERT INTO TCLUB6(G1, G2, G3, G4, G5, G6, G7, G8, G9, G10) VALUES     (@G1, @G2, @G3, @G4, @G5, @G6, @G7, @G8, @G9, @G10)"
@@ -193,9 +196,9 @@ Public Class frmClub6
             SqlConnection1.Close()
         End If
         SqlConnection1.Open()
-        thisCmd.ExecuteNonQuery()
+        SAVERECORD = (thisCmd.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
-    End Sub
+    End Function
     Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
         Dim PATH As String = constring4
@@ -238,13 +241,16 @@ Public Class frmClub6
     Private Sub EDITBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
         On Error Resume Next
         SavedPosition = BS.Position
-        UPDATERECORD()
+        If Not UPDATERECORD() Then
+            MessageBox.Show("لم يتم تعديل البيانات" & vbCrLf & Err.Description, "تعديل", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
         frmClub6_Load(sender, e)
         ' Because G1 is unchanged, the edited row is back at the same index after the reload.
         BS.Position = SavedPosition
         RecordCount()
     End Sub
-    Private Sub UPDATERECORD()
+    Private Function UPDATERECORD() As Boolean
         On Error Resume Next
         Dim thisCommand As New SqlCommand
         ' G1 is the key in WHERE and is never updated, so a record keeps its place in G1 order
@@ -269,10 +275,10 @@ Public Class frmClub6
             SqlConnection1.Close()
         End If
         SqlConnection1.Open()
-        thisCommand.ExecuteNonQuery()
+        UPDATERECORD = (thisCommand.ExecuteNonQuery() > 0)
         SqlConnection1.Close()
 
-    End Sub
+    End Function
 
     Private Sub DISPLAYTREEVIEW()
         On Error Resume Next
@@ -322,7 +328,7 @@ Public Class frmClub6
         Dim dr As SqlClient.SqlDataReader
         Dim i As Integer
 
-        strsql = "SELECT  G10 AS [العنوان],G9 AS [المنطقة],G8 AS [المدرسة],G7 AS [التاريخ ],G6 AS [الموسم],G5 AS [الفصل الدراسى],G4 AS [المرحلة],G3 AS [اسم العضو],G2 AS [كود العضو], G1 AS [رقم الاشتراك]  FROM TCLUB6 "
+        strsql = "SELECT  G10 AS [العنوان],G9 AS [المنطقة],G8 AS [المدرسة],G7 AS [التاريخ ],G6 AS [الموسم],G5 AS [الفصل الدراسى],G4 AS [المرحلة],G3 AS [اسم العضو],G2 AS [كود العضو], G1 AS [رقم الاشتراك]  FROM TCLUB6 ORDER BY G1"
 
         myconnection.ConnectionString = constring4
         myconnection.Open()
