@@ -112,15 +112,16 @@ Partial Public Class Form3
 
                             Try
 
-                                ' The connection is opened and closed per row, and errors are
-                                ' swallowed, so a failed row is skipped and the rest still go
-                                ' in.
+                                ' The connection is opened and closed per row; a failed row is
+                                ' rethrown to the outer Catch, which shows the error and ends
+                                ' the export there.
                                 excelconecton.Open()
 
                                 Dim Reader As Object = excelcommand.ExecuteNonQuery
 
 
                             Catch ex As Exception
+                                Throw
                             Finally
                                 excelconecton.Close()
                             End Try
