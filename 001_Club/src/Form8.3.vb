@@ -143,13 +143,13 @@ Partial Public Class Form8
                             Dim bl2
                             If row2(5).ToString = "编号" Then
                                 ' This drops the last five characters, e.g. "AB1234567" becomes
-                                ' "AB12". A value shorter than five characters throws here,
-                                ' outside the per-row Try, so the whole function returns 0.
-                                bl2 = row2(3).ToString.Substring(0, Len(row2(3).ToString) - 5)
+                                ' "AB12". A value of five characters or fewer gives "", and the
+                                ' row is still imported.
+                                bl2 = row2(3).ToString.Substring(0, Math.Max(0, Len(row2(3).ToString) - 5))
                             Else
                                 ' Rows without "编号" in column 5 get a leading "1", e.g.
                                 ' "AB1234567" becomes "1AB12".
-                                bl2 = "1" & row2(3).ToString.Substring(0, Len(row2(3).ToString) - 5)
+                                bl2 = "1" & row2(3).ToString.Substring(0, Math.Max(0, Len(row2(3).ToString) - 5))
                             End If
 
                             ' The column name comes straight from a cell. hasCmColumn is checked

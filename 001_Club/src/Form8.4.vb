@@ -50,15 +50,14 @@ Partial Public Class Form8
                             Dim pp
                             If drr(5).ToString = "Dorsa" Then
 
-                                ' Drops the last five characters of column 3. A value shorter than
-                                ' five characters throws here, and the outer Catch then skips the
-                                ' rest of this sheet.
-                                pp = drr(3).ToString.Substring(0, drr(3).ToString.Length - 5)
+                                ' Drops the last five characters of column 3. A value of five
+                                ' characters or fewer gives "", and the row is still imported.
+                                pp = drr(3).ToString.Substring(0, Math.Max(0, drr(3).ToString.Length - 5))
 
                             Else
                                 ' Other branches get a leading "1", the same prefix classs1 puts
                                 ' on Kargahan class ids. For example, "12345678" becomes "1123".
-                                pp = 1 & drr(3).ToString.Substring(0, drr(3).ToString.Length - 5)
+                                pp = 1 & drr(3).ToString.Substring(0, Math.Max(0, drr(3).ToString.Length - 5))
 
                             End If
                             ' OLE DB binds "?" markers by position, so the order of the
