@@ -129,6 +129,18 @@ Public Class ScreensTests
                 Assert.Equal(code, C(Of Control)(f, "TEXT1").Text)
             End If
 
+            ' A save on a stored code and an edit of a code that is not stored fail: the screen says so and keeps the text.
+            Press(f, "ADDBUTTON")
+            C(Of Control)(f, "TEXT1").Text = code
+            C(Of Control)(f, editBox).Text = "مكرر"
+            Press(f, "SAVEBUTTON")
+            C(Of Control)(f, "TEXT1").Text = "x" & code
+            Press(f, "EDITBUTTON")
+            Assert.Equal({"حفظ", "تعديل"}, d.Captions)
+            Assert.Equal("مكرر", C(Of Control)(f, editBox).Text)
+            d.Captions.Clear()
+            Press(f, "BUTTONCANCEL")
+
             ' Edit, then read back in a screen opened afresh.
             C(Of Control)(f, editBox).Text = "تعديل"
             Press(f, "EDITBUTTON")
@@ -181,6 +193,30 @@ Public Class ScreensTests
         f.Close()
         Return found
     End Function
+
+    ' Saves the codes 1, 3 and 2 in that order; the list then shows them in code order, and its row selects its record.
+    Private Shared Sub ListInCodeOrder(Of T As Form)(ByVal menu As String, ByVal nameBox As String)
+        For Each code In {"1", "3", "2"}
+            Add(Of T)(menu, "TEXT1", code, nameBox, "رقم " & code)
+        Next
+        Dim f As T = Open(Of T)(menu)
+        Dim list = C(Of ListView)(f, "ListView1")
+        Dim row As ListViewItem = list.Items.Cast(Of ListViewItem)().Single(Function(it) it.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = "رقم 2"))
+        Assert.Equal(1, row.Index)
+        row.Selected = True
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+        Assert.Equal("2", C(Of Control)(f, "TEXT1").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ListsSelectTheirRecordWhenCodesWereTypedOutOfOrder()
+        ListInCodeOrder(Of frmClub1)("MENU1008", "TEXT2")
+        ListInCodeOrder(Of frmClub2)("MENU1009", "TEXT2")
+        ListInCodeOrder(Of frmClub3)("MENU1010", "TEXT2")
+        ListInCodeOrder(Of frmClub5)("MENU1012", "TEXT2")
+        ListInCodeOrder(Of frmClub6)("MENU1013", "TEXT2")
+    End Sub
 
     <Fact>
     Public Sub A7_Supervisors()
