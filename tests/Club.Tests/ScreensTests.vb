@@ -68,6 +68,12 @@ Public Class ScreensTests
         Application.DoEvents()
     End Sub
 
+    ' Selects a row of a list and clicks the list, as the user does.
+    Private Shared Sub ClickRow(ByVal row As ListViewItem)
+        row.Selected = True
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(row.ListView, {EventArgs.Empty})
+    End Sub
+
     ' Adds two records (the second one typed as given), then checks save, the tree, the list, cancel, the four moves,
     ' the duplicate check (a warning, or a refusal where blocks), edit, delete, and that BUTTON1-3 gate save, edit and
     ' delete.
@@ -124,8 +130,7 @@ Public Class ScreensTests
             Assert.Equal(code, C(Of Control)(f, "TEXT1").Text)
             If list IsNot Nothing Then
                 Press(f, "FIRSTBUTTON")
-                list.Items(list.Items.Count - 1).Selected = True
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                ClickRow(list.Items(list.Items.Count - 1))
                 Assert.Equal(code, C(Of Control)(f, "TEXT1").Text)
             End If
 
@@ -203,8 +208,7 @@ Public Class ScreensTests
         Dim list = C(Of ListView)(f, "ListView1")
         Dim row As ListViewItem = list.Items.Cast(Of ListViewItem)().Single(Function(it) it.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = "رقم 2"))
         Assert.Equal(1, row.Index)
-        row.Selected = True
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+        ClickRow(row)
         Assert.Equal("2", C(Of Control)(f, "TEXT1").Text)
         f.Close()
     End Sub
